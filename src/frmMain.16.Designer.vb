@@ -1,0 +1,52 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Bt_Help0500 As System.Windows.Forms.Button
+    Friend WithEvents Tab_C007 As System.Windows.Forms.TabControl
+    Friend WithEvents Tab_P700 As System.Windows.Forms.TabPage
+    Friend WithEvents Bt_Help0700 As System.Windows.Forms.Button
+    Friend WithEvents Tab_P102 As System.Windows.Forms.TabPage
+    Friend WithEvents Tab_P204 As System.Windows.Forms.TabPage
+    Friend WithEvents Tab_P205 As System.Windows.Forms.TabPage
+    Friend WithEvents Tab_P207 As System.Windows.Forms.TabPage
+    Friend WithEvents Tab_P208 As System.Windows.Forms.TabPage
+    Friend WithEvents Tab_P502 As System.Windows.Forms.TabPage
+    Friend WithEvents Tab_P701 As System.Windows.Forms.TabPage
+    Friend WithEvents Tab_P702 As System.Windows.Forms.TabPage
+    Friend WithEvents Tab_P703 As System.Windows.Forms.TabPage
+    Friend WithEvents Gpb_gm0004 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0005 As System.Windows.Forms.TextBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0004 As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0003 As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0002 As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0001 As System.Windows.Forms.TextBox
+    Friend WithEvents Gpb_gm0002 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0003 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0002 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0005 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0009 As System.Windows.Forms.TextBox
+    Friend WithEvents Label15 As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0008 As System.Windows.Forms.TextBox
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0007 As System.Windows.Forms.TextBox
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0006 As System.Windows.Forms.TextBox
+    Friend WithEvents Gpb_gm0000 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_gm0000 As System.Windows.Forms.TextBox
+    Friend WithEvents Pic_gm0000 As System.Windows.Forms.PictureBox
+End Class

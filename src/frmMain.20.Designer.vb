@@ -1,0 +1,52 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Txt_gm0214 As System.Windows.Forms.TextBox
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0213 As System.Windows.Forms.TextBox
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents Btn_gm0203 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0202 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0201 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0200 As System.Windows.Forms.Button
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents Cmb_gm0200 As System.Windows.Forms.ComboBox
+    Friend WithEvents Pic_gm0202 As System.Windows.Forms.PictureBox
+    Friend WithEvents Gpb_gm0208 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents Label161 As System.Windows.Forms.Label
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0218 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0217 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0216 As System.Windows.Forms.TextBox
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0215 As System.Windows.Forms.TextBox
+    Friend WithEvents Label164 As System.Windows.Forms.Label
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents Bt_Help0205 As System.Windows.Forms.Button
+    Friend WithEvents Bt_Help0207 As System.Windows.Forms.Button
+    Friend WithEvents Pic_gm0204 As System.Windows.Forms.PictureBox
+    Friend WithEvents Chk_gm0200 As System.Windows.Forms.CheckBox
+    Friend WithEvents Gpb_gm0211 As System.Windows.Forms.GroupBox
+    Friend WithEvents Bt_Help0208 As System.Windows.Forms.Button
+    Friend WithEvents Gpb_gm0212 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_gm0200 As System.Windows.Forms.TextBox
+    Friend WithEvents Label217 As System.Windows.Forms.Label
+    Friend WithEvents Gpb_gm0221 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label268 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0220 As System.Windows.Forms.TextBox
+    Friend WithEvents Label216 As System.Windows.Forms.Label
+    Friend WithEvents Gpb_gm0223 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0207 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0206 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0213 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label221 As System.Windows.Forms.Label
+    Friend WithEvents Label222 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0202 As System.Windows.Forms.TextBox
+    Friend WithEvents Label223 As System.Windows.Forms.Label
+    Friend WithEvents Label220 As System.Windows.Forms.Label
+    Friend WithEvents Label219 As System.Windows.Forms.Label
+End Class

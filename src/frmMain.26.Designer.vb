@@ -1,0 +1,49 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Tool_Bt05 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tool_Bt01 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tool_Bt02 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tool_Bt04 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tool_Bt06 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tool_Bt07 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents DataGridViewTextBoxColumn9 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents Column3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents MenuItem_Input000 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Input001 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Input002 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Input003 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Input004 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Input005 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Input006 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Input007 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents Gpb_gm0210 As System.Windows.Forms.GroupBox
+    Friend WithEvents Gpb_gm0201 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label100 As System.Windows.Forms.Label
+    Friend WithEvents Label101 As System.Windows.Forms.Label
+    Friend WithEvents Label98 As System.Windows.Forms.Label
+    Friend WithEvents Label99 As System.Windows.Forms.Label
+    Friend WithEvents Gpb_gm0202 As System.Windows.Forms.GroupBox
+    Friend WithEvents GridofRCJBK_Sun0 As Sanbashi.AEC_GRID
+    Friend WithEvents Pic_gm0200 As System.Windows.Forms.PictureBox
+    Friend WithEvents Gpb_gm0010 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label115 As System.Windows.Forms.Label
+    Friend WithEvents Label116 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0016 As System.Windows.Forms.TextBox
+    Friend WithEvents Label108 As System.Windows.Forms.Label
+    Friend WithEvents Label109 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0015 As System.Windows.Forms.TextBox
+    Friend WithEvents Label106 As System.Windows.Forms.Label
+    Friend WithEvents Label107 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0014 As System.Windows.Forms.TextBox
+    Friend WithEvents Label104 As System.Windows.Forms.Label
+    Friend WithEvents Label105 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0013 As System.Windows.Forms.TextBox
+    Friend WithEvents Label102 As System.Windows.Forms.Label
+    Friend WithEvents Label103 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0012 As System.Windows.Forms.TextBox
+    Friend WithEvents Label117 As System.Windows.Forms.Label
+    Friend WithEvents Opt_gm0716 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0715 As System.Windows.Forms.RadioButton
+End Class

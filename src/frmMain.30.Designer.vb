@@ -1,0 +1,64 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Btn_gm0565 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0563 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0562 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0561 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0560 As System.Windows.Forms.Button
+    Friend WithEvents Cmb_gm0545 As System.Windows.Forms.ComboBox
+    Friend WithEvents Cmb_gm0544 As System.Windows.Forms.ComboBox
+    Friend WithEvents Gpb_gm0012 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_gm0017 As System.Windows.Forms.TextBox
+    Friend WithEvents Label142 As System.Windows.Forms.Label
+    Friend WithEvents Gpb_gm0100 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0100 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0101 As System.Windows.Forms.RadioButton
+    Friend WithEvents ComboBox19 As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox87 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button90 As System.Windows.Forms.Button
+    Friend WithEvents Button91 As System.Windows.Forms.Button
+    Friend WithEvents ComboBox20 As System.Windows.Forms.ComboBox
+    Friend WithEvents Button92 As System.Windows.Forms.Button
+    Friend WithEvents Button93 As System.Windows.Forms.Button
+    Friend WithEvents Button94 As System.Windows.Forms.Button
+    Friend WithEvents Button95 As System.Windows.Forms.Button
+    Friend WithEvents Button96 As System.Windows.Forms.Button
+    Friend WithEvents Button97 As System.Windows.Forms.Button
+    Friend WithEvents Button98 As System.Windows.Forms.Button
+    Friend WithEvents Button99 As System.Windows.Forms.Button
+    Friend WithEvents ComboBox21 As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox88 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button100 As System.Windows.Forms.Button
+    Friend WithEvents Button101 As System.Windows.Forms.Button
+    Friend WithEvents ComboBox22 As System.Windows.Forms.ComboBox
+    Friend WithEvents Button102 As System.Windows.Forms.Button
+    Friend WithEvents Button103 As System.Windows.Forms.Button
+    Friend WithEvents Button104 As System.Windows.Forms.Button
+    Friend WithEvents Button105 As System.Windows.Forms.Button
+    Friend WithEvents Button106 As System.Windows.Forms.Button
+    Friend WithEvents Button107 As System.Windows.Forms.Button
+    Friend WithEvents Button108 As System.Windows.Forms.Button
+    Friend WithEvents Button109 As System.Windows.Forms.Button
+    Friend WithEvents ComboBox23 As System.Windows.Forms.ComboBox
+    Friend WithEvents GroupBox89 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox21 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox90 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox18 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox9 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox8 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox91 As System.Windows.Forms.GroupBox
+    Friend WithEvents CheckBox19 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox20 As System.Windows.Forms.CheckBox
+    Friend WithEvents Cmb_gm0011 As System.Windows.Forms.ComboBox
+    Friend WithEvents Cmb_gm0013 As System.Windows.Forms.ComboBox
+    Friend WithEvents Gpb_gm0200 As System.Windows.Forms.GroupBox
+    Friend WithEvents Tab_P501 As System.Windows.Forms.TabPage
+    Friend WithEvents Tab_P503 As System.Windows.Forms.TabPage
+    Friend WithEvents Gpb_gm0506B As System.Windows.Forms.GroupBox
+    Friend WithEvents Label145 As System.Windows.Forms.Label
+    Friend WithEvents Label146 As System.Windows.Forms.Label
+    Friend WithEvents Label147 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0504B As System.Windows.Forms.TextBox
+
+End Class

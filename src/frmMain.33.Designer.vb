@@ -1,0 +1,56 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label578 As System.Windows.Forms.Label
+    Friend WithEvents Label580 As System.Windows.Forms.Label
+    Friend WithEvents Gpb_gm0820 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_gm0854 As System.Windows.Forms.TextBox
+    Friend WithEvents Gpb_gm0823 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label590 As System.Windows.Forms.Label
+    Friend WithEvents Label557 As System.Windows.Forms.Label
+    Friend WithEvents Label558 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0866 As System.Windows.Forms.TextBox
+    Friend WithEvents Gpb_gm0826 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label589 As System.Windows.Forms.Label
+    Friend WithEvents Label559 As System.Windows.Forms.Label
+    Friend WithEvents Label560 As System.Windows.Forms.Label
+    Friend WithEvents Label561 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0865 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0864 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0863 As System.Windows.Forms.TextBox
+    Friend WithEvents Opt_gm0809 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0808 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0825 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0807 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0806 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0824 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0805 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0804 As System.Windows.Forms.RadioButton
+    Friend WithEvents Label562 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0862 As System.Windows.Forms.TextBox
+    Friend WithEvents Label563 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0861 As System.Windows.Forms.TextBox
+    Friend WithEvents Label564 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0860 As System.Windows.Forms.TextBox
+    Friend WithEvents Label565 As System.Windows.Forms.Label
+    Friend WithEvents Label576 As System.Windows.Forms.Label
+    Friend WithEvents Gpb_gm0822 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label588 As System.Windows.Forms.Label
+    Friend WithEvents Label587 As System.Windows.Forms.Label
+    Friend WithEvents Label586 As System.Windows.Forms.Label
+    Friend WithEvents Label585 As System.Windows.Forms.Label
+    Friend WithEvents Label584 As System.Windows.Forms.Label
+    Friend WithEvents Label583 As System.Windows.Forms.Label
+    Friend WithEvents Label566 As System.Windows.Forms.Label
+    Friend WithEvents Label567 As System.Windows.Forms.Label
+    Friend WithEvents Label568 As System.Windows.Forms.Label
+    Friend WithEvents Label569 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0855 As System.Windows.Forms.TextBox
+    Friend WithEvents Label570 As System.Windows.Forms.Label
+    Friend WithEvents Label571 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0859 As System.Windows.Forms.TextBox
+    Friend WithEvents Label572 As System.Windows.Forms.Label
+    Friend WithEvents Label573 As System.Windows.Forms.Label
+    Friend WithEvents Label574 As System.Windows.Forms.Label
+    Friend WithEvents Label575 As System.Windows.Forms.Label
+End Class

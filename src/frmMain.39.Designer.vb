@@ -1,0 +1,51 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Opt_gm0731 As System.Windows.Forms.RadioButton
+    Friend WithEvents Chk_gm0710 As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0214 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0213 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0010 As System.Windows.Forms.RadioButton
+    Friend WithEvents Bt_Help0002 As System.Windows.Forms.Button
+    Friend WithEvents Label30 As System.Windows.Forms.Label
+    Friend WithEvents Label29 As System.Windows.Forms.Label
+    Friend WithEvents Bt_Help0004 As System.Windows.Forms.Button
+    Friend WithEvents Bt_Help0102 As System.Windows.Forms.Button
+    Friend WithEvents Bt_Help0206 As System.Windows.Forms.Button
+    Friend WithEvents Bt_Help0504 As System.Windows.Forms.Button
+    Friend WithEvents Bt_Help0701 As System.Windows.Forms.Button
+    Friend WithEvents Bt_Help0702 As System.Windows.Forms.Button
+    Friend WithEvents Bt_Help0703 As System.Windows.Forms.Button
+    Friend WithEvents Bt_Help0801 As System.Windows.Forms.Button
+    Friend WithEvents Pnl_gm0528A As System.Windows.Forms.Panel
+    Friend WithEvents Pnl_gm0527A As System.Windows.Forms.Panel
+    Friend WithEvents Pnl_gm0528B As System.Windows.Forms.Panel
+    Friend WithEvents Pnl_gm0527B As System.Windows.Forms.Panel
+    Friend WithEvents Pnl_gm0508B As System.Windows.Forms.Panel
+    Friend WithEvents Pnl_gm0507B As System.Windows.Forms.Panel
+    Friend WithEvents Pnl_gm0508A As System.Windows.Forms.Panel
+    Friend WithEvents Pnl_gm0507A As System.Windows.Forms.Panel
+    Friend WithEvents Label48 As System.Windows.Forms.Label
+    Friend WithEvents Tab_P201 As System.Windows.Forms.TabPage
+    Friend WithEvents Tab_P202 As System.Windows.Forms.TabPage
+    Friend WithEvents Tab_P203 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents GridofRCJBK_Jiju1 As Sanbashi.AEC_GRID
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents GridofRCJBK_Sun1 As Sanbashi.AEC_GRID
+    Friend WithEvents Pic_gm0210 As System.Windows.Forms.PictureBox
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents GridofRCJBK_Jiju2 As Sanbashi.AEC_GRID
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents GridofRCJBK_Sun2 As Sanbashi.AEC_GRID
+    Friend WithEvents Pic_gm0220 As System.Windows.Forms.PictureBox
+    Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
+    Friend WithEvents GridofRCJBK_Jiju3 As Sanbashi.AEC_GRID
+    Friend WithEvents GroupBox14 As System.Windows.Forms.GroupBox
+    Friend WithEvents GridofRCJBK_Sun3 As Sanbashi.AEC_GRID
+    Friend WithEvents Pic_gm0230 As System.Windows.Forms.PictureBox
+End Class

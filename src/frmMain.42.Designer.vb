@@ -1,0 +1,51 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Cmb_gm0105 As System.Windows.Forms.ComboBox
+    Friend WithEvents Bt_Help0301 As System.Windows.Forms.Button
+    Friend WithEvents Pnl_gm0700 As System.Windows.Forms.Panel
+    Friend WithEvents Panel14 As System.Windows.Forms.Panel
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox15 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0327 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0326 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0710 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0730 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0729 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0720 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0733 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0734 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0721 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0736 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0735 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0509 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_gm0501 As System.Windows.Forms.TextBox
+    Friend WithEvents Gpb_gm0519 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_gm0511 As System.Windows.Forms.TextBox
+    Friend WithEvents Gpb_gm0529 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_gm0521 As System.Windows.Forms.TextBox
+    Friend WithEvents Gpb_gm0539 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_gm0531 As System.Windows.Forms.TextBox
+    Friend WithEvents Gpb_gm0722 As System.Windows.Forms.GroupBox
+    Friend WithEvents Pnl_gm0702 As System.Windows.Forms.Panel
+    Friend WithEvents Label38 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0708 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_gm0709 As System.Windows.Forms.TextBox
+    Friend WithEvents Label37 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0710 As System.Windows.Forms.TextBox
+    Friend WithEvents Label36 As System.Windows.Forms.Label
+    Friend WithEvents Pnl_gm0701 As System.Windows.Forms.Panel
+    Friend WithEvents Txt_gm0707 As System.Windows.Forms.TextBox
+    Friend WithEvents Opt_gm0738 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0737 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0505 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_gm0505 As System.Windows.Forms.TextBox
+    Friend WithEvents Label39 As System.Windows.Forms.Label
+    Friend WithEvents Chk_gm0502 As System.Windows.Forms.CheckBox
+    Friend WithEvents Gpb_gm0515 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_gm0515 As System.Windows.Forms.TextBox
+    Friend WithEvents Label40 As System.Windows.Forms.Label
+    Friend WithEvents Chk_gm0512 As System.Windows.Forms.CheckBox
+    Friend WithEvents Gpb_gm0525 As System.Windows.Forms.GroupBox
+End Class

@@ -1,0 +1,54 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Opt_gm0500A As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox17 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0510B As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0510A As System.Windows.Forms.RadioButton
+    Friend WithEvents GroupBox16 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0520B As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0520A As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0724 As System.Windows.Forms.GroupBox
+    Friend WithEvents Pnl_gm0703 As System.Windows.Forms.Panel
+    Friend WithEvents Label204 As System.Windows.Forms.Label
+    Friend WithEvents Label203 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0711 As System.Windows.Forms.TextBox
+    Friend WithEvents Opt_gm0739 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0740 As System.Windows.Forms.RadioButton
+    Friend WithEvents MenuItem_Chinka As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GroupBox23 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0307 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0306 As System.Windows.Forms.RadioButton
+    Friend WithEvents Gpb_gm0224 As System.Windows.Forms.GroupBox
+    Friend WithEvents Gpb_gm0225 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0212 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0211 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0210 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0209 As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel34 As System.Windows.Forms.Panel
+    Friend WithEvents Tab_P505 As System.Windows.Forms.TabPage
+    Friend WithEvents Panel35 As System.Windows.Forms.Panel
+    Friend WithEvents Cmb_gm0543 As System.Windows.Forms.ComboBox
+    Friend WithEvents Pic_gm0505 As System.Windows.Forms.PictureBox
+    Friend WithEvents Btn_gm0545 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0546 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0549 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0547 As System.Windows.Forms.Button
+    Friend WithEvents Btn_gm0548 As System.Windows.Forms.Button
+    Friend WithEvents Bt_Help0505 As System.Windows.Forms.Button
+    Friend WithEvents MenuItem_Dsp_KuiPos As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Gpb_gm0723 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0742 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0741 As System.Windows.Forms.RadioButton
+    Friend WithEvents MenuItem_Dsp_KuiPos_00 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Dsp_KuiPos_01 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Dsp_KuiPos_02 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Dsp_KuiPos_03 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Bt_Help0003 As System.Windows.Forms.Button
+    Friend WithEvents Bt_Help0200 As System.Windows.Forms.Button
+    Friend WithEvents Bt_Help0201 As System.Windows.Forms.Button
+    Friend WithEvents Bt_Help0203 As System.Windows.Forms.Button
+    Friend WithEvents Pnl_gm0102 As System.Windows.Forms.Panel
+    Friend WithEvents Chk_gm0100 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_gm0102 As System.Windows.Forms.CheckBox
+End Class

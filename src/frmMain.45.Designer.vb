@@ -1,0 +1,56 @@
+Partial Class frmMain
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Chk_gm0101 As System.Windows.Forms.CheckBox
+    Friend WithEvents Pnl_gm0104 As System.Windows.Forms.Panel
+    Friend WithEvents Pnl_gm0103 As System.Windows.Forms.Panel
+    Friend WithEvents Chk_gm0401 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_gm0400 As System.Windows.Forms.CheckBox
+    Friend WithEvents Pnl_gm0401 As System.Windows.Forms.Panel
+    Friend WithEvents Pnl_gm0400 As System.Windows.Forms.Panel
+    Friend WithEvents Chk_gm0541 As System.Windows.Forms.CheckBox
+    Friend WithEvents Pnl_gm0501 As System.Windows.Forms.Panel
+    Friend WithEvents Chk_gm0540 As System.Windows.Forms.CheckBox
+    Friend WithEvents Pnl_gm0500 As System.Windows.Forms.Panel
+    Friend WithEvents Chk_gm0543 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_gm0542 As System.Windows.Forms.CheckBox
+    Friend WithEvents Pnl_gm0503 As System.Windows.Forms.Panel
+    Friend WithEvents Pnl_gm0502 As System.Windows.Forms.Panel
+    Friend WithEvents Chk_gm0720 As System.Windows.Forms.CheckBox
+    Friend WithEvents Pnl_gm0710 As System.Windows.Forms.Panel
+    Friend WithEvents Pnl_gm0711 As System.Windows.Forms.Panel
+    Friend WithEvents Chk_gm0721 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_gm0103 As System.Windows.Forms.CheckBox
+    Friend WithEvents Pnl_gm0110 As System.Windows.Forms.Panel
+    Friend WithEvents Pnl_gm0112 As System.Windows.Forms.Panel
+    Friend WithEvents Pnl_gm0111 As System.Windows.Forms.Panel
+    Friend WithEvents Chk_gm0105 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_gm0104 As System.Windows.Forms.CheckBox
+    Friend WithEvents Label205 As System.Windows.Forms.Label
+    Friend WithEvents Label206 As System.Windows.Forms.Label
+    Friend WithEvents Label224 As System.Windows.Forms.Label
+    Friend WithEvents Label225 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_gm0212 As System.Windows.Forms.Label
+    Friend WithEvents Pnl_gm0403 As System.Windows.Forms.Panel
+    Friend WithEvents Pnl_gm0402 As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox24 As System.Windows.Forms.GroupBox
+    Friend WithEvents Opt_gm0744 As System.Windows.Forms.RadioButton
+    Friend WithEvents Opt_gm0743 As System.Windows.Forms.RadioButton
+    Friend WithEvents Panel36 As System.Windows.Forms.Panel
+    Friend WithEvents Label238 As System.Windows.Forms.Label
+    Friend WithEvents Label239 As System.Windows.Forms.Label
+    Friend WithEvents Label240 As System.Windows.Forms.Label
+    Friend WithEvents Txt_gm0404 As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox25 As System.Windows.Forms.GroupBox
+    Friend WithEvents MenuItem_Dsp_Moshiki As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Dsp_Moshiki_00 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Dsp_Moshiki_01 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Dsp_Moshiki_02 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MenuItem_Dsp_Moshiki_03 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Opt_gm0745 As System.Windows.Forms.RadioButton
+    Friend WithEvents Pnl_gm0704 As System.Windows.Forms.Panel
+    Friend WithEvents Chk_gm0708 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_gm0707 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_gm0706 As System.Windows.Forms.CheckBox
+    Friend WithEvents Chk_gm0705 As System.Windows.Forms.CheckBox
+End Class
