@@ -76,9 +76,9 @@ Public Class frmKuiNum
         For I = 0 To KNH - 1
             Select Case S_R_Index
                 Case 1, 3
-                    Grid.Rows(I).Cells(0).Value = Format(Blgdata.Cal.KSHH(KINDEX, I), "##0.000")
+                    Grid.Rows(I).Cells(0).Value = Strings.Format(Blgdata.Cal.KSHH(KINDEX, I), "##0.000")
                 Case 0, 2
-                    Grid.Rows(I).Cells(0).Value = Format(Blgdata.Cal.KSHT(KINDEX, I), "##0.000")
+                    Grid.Rows(I).Cells(0).Value = Strings.Format(Blgdata.Cal.KSHT(KINDEX, I), "##0.000")
             End Select
             Grid.Rows(I).Visible = True
         Next

@@ -122,12 +122,6 @@ Partial Public Class frmMain
                     For i = 1 To Pile(Ip).KRow(Jp).Doso.Np
                         Pile(Ip).KRow(Jp).Doso.Hyoko(i) -= ckr
                     Next
-                    '補強工
-                    If Pile(Ip).KRow(Jp).Hky.sw_Hokyo <> 0 Then
-                        For j = 0 To 1
-                            Pile(Ip).KRow(Jp).Hky.Hyoko(j) -= ckr
-                        Next
-                    End If
                     'GHT
                     For i = 0 To 9
                         For j = 0 To Pile(Ip).KRow(Jp).GHT.GK(i).np - 1

@@ -1,0 +1,184 @@
+Imports System.Threading
+
+''' <summary>
+''' Licence check (issue 9), registry/version settings and the help opener (issue 16).
+''' </summary>
+<Collection("PIR_PATH")>
+Public Class LicenceTests
+
+    ' One UI thread for all tests, as the program has one: Mono's WinForms sends the events of
+    ' a BackgroundWorker to the first UI thread it saw.
+    Private Shared ReadOnly Jobs As New System.Collections.Concurrent.BlockingCollection(Of Action)
+    Private Shared UiThread As Thread
+
+    ''' <summary>
+    ''' Runs action on the STA UI thread and rethrows what it throws. With closeDialogs, every
+    ''' window it opens (message boxes included) is closed shortly after it appears; the captions
+    ''' of the windows closed are returned.
+    ''' </summary>
+    Friend Shared Function RunOnSta(ByVal action As Action, Optional ByVal closeDialogs As Boolean = False) As List(Of String)
+        Dim seen As New List(Of String)
+        Dim err As Exception = Nothing
+        Dim done As New ManualResetEventSlim(False)
+
+        SyncLock Jobs
+            If UiThread Is Nothing Then
+                UiThread = New Thread(
+                    Sub()
+                        SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+                        For Each job As Action In Jobs.GetConsumingEnumerable()
+                            job()
+                        Next
+                    End Sub)
+                UiThread.IsBackground = True
+                UiThread.SetApartmentState(ApartmentState.STA)
+                UiThread.Start()
+            End If
+        End SyncLock
+
+        Jobs.Add(
+            Sub()
+                Dim tm As New System.Windows.Forms.Timer()
+                tm.Interval = 300
+                AddHandler tm.Tick,
+                    Sub()
+                        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                            If f.Visible And Not TypeOf f Is frmMain Then
+                                seen.Add(f.Text)
+                                f.Close()
+                            End If
+                        Next
+                    End Sub
+                If closeDialogs Then tm.Start()
+                Try
+                    action()
+                Catch ex As Exception
+                    err = ex
+                End Try
+                tm.Stop()
+                tm.Dispose()
+                done.Set()
+            End Sub)
+        Assert.True(done.Wait(60000), "dialog did not close")
+        If err IsNot Nothing Then Throw New Exception("action failed: " & err.Message, err)
+        Return seen
+    End Function
+
+    ''' <summary>The folder the program starts in: its files are copied beside the tests.</summary>
+    Friend Shared Function StartFolder() As String
+        ' CodeBase: the test runner may load a shadow copy from elsewhere.
+        Return Path.GetDirectoryName(New Uri(GetType(LicenceTests).Assembly.CodeBase).LocalPath)
+    End Function
+
+    Friend Shared Function RunClosingDialogs(ByVal action As Action) As List(Of String)
+        Return RunOnSta(action, True)
+    End Function
+
+    <Fact>
+    Public Sub Start_check_finds_no_licence_whatever_is_set()
+        ' Everything a user could leave behind: registry values, a key file, a serial number.
+        PIR_PATH = StartFolder()
+        File.WriteAllText(Path.Combine(PIR_PATH, "NetKey.DAT"), "99999")
+        Try
+            g_WebLicense = New AECLicense2.Class1
+            oSuperPro = New Superpro
+            Srial_No = "0000-0000"
+            g_UserID = "user"
+            g_UserPass = "pass"
+            g_UserName = "name"
+
+            ' Forms only on the UI thread (Mono ties WinForms to the first thread that makes one).
+            RunOnSta(Sub()
+                         Using owner As New Form
+                             Chk_Protect_Attest(owner)
+                         End Using
+                     End Sub)
+
+            Assert.True(SP_MODE < 0)
+            Assert.Equal(0, NetMode)
+        Finally
+            File.Delete(Path.Combine(PIR_PATH, "NetKey.DAT"))
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Check_before_a_run_refuses_and_tells_the_user()
+        g_WebLicense = New AECLicense2.Class1
+        SP_MODE = 0
+
+        Dim shown = RunClosingDialogs(Sub() Chk_Protect_Attest())
+
+        ' SP_MODE < 0 is what 計算実行 and 帳票印刷 test right after the check.
+        Assert.True(SP_MODE < 0)
+        Assert.Contains("プロテクト確認", shown)
+    End Sub
+
+    <Fact>
+    Public Sub Refusal_keeps_the_save_prompt_at_close()
+        g_WebLicense = New AECLicense2.Class1
+        RunOnSta(Sub()
+                     Using owner As New Form
+                         Chk_Protect_Attest(owner)
+                     End Using
+                 End Sub)
+
+        ' frmMain_FormClosing skips ChkPirData and the save prompt only for SP_MODE = -1.
+        Assert.NotEqual(-1, SP_MODE)
+    End Sub
+
+    <Fact>
+    Public Sub Version_check_choice_stored_at_close_is_read_back_at_start()
+        Dim before As String = GetSetting("PIR_SI3", "Settings", "VerCheckFlag", "")
+        Try
+            For Each v As Boolean In {True, False}
+                ' frmMain_FormClosed stores it this way.
+                SaveSetting("PIR_SI3", "Settings", "VerCheckFlag", CStr(v))
+                g_VerCheckFlag = Not v
+
+                Get_SystemVer()
+
+                Assert.Equal(v, g_VerCheckFlag)
+            Next
+        Finally
+            If before = "" Then
+                DeleteSetting("PIR_SI3", "Settings", "VerCheckFlag")
+            Else
+                SaveSetting("PIR_SI3", "Settings", "VerCheckFlag", before)
+            End If
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Title_version_comes_from_the_assembly()
+        Get_SystemVer()
+        Get_SysVerNum()
+
+        Dim v As Version = GetType(frmMain).Assembly.GetName().Version
+        Assert.Equal(v.ToString(3), SYSTEM_VER)
+        Assert.Equal(v.Major * 10000 + v.Minor * 100 + v.Build, SysVerNum)
+    End Sub
+
+    <Fact>
+    Public Sub Registry_value_missing_gives_empty_and_zero()
+        Assert.Equal("", basOpeReg.GetRegValue("Software\AEC Applications\AECLicense2\NoSuchKey", "NAME"))
+        Assert.Equal(0, basOpeReg.GetRegWORD("Software\AEC Applications\AECLicense2\NoSuchKey", "PDC"))
+    End Sub
+
+    <Fact>
+    Public Sub ShellExecute_on_a_missing_file_returns_31_or_less()
+        Dim r As Integer = Include.ShellExecute(Include.GetDesktopWindow(), "open", "help\no such page.htm", Nothing, Nothing, 5)
+
+        Assert.True(r <= 31)
+    End Sub
+
+    <Fact>
+    Public Sub Update_history_names_a_shipped_file()
+        ' 更新履歴の確認 opens line 7 of AutoVerUp.inf in the program's folder.
+        Dim d As String = StartFolder()
+        Dim lines() As String = File.ReadAllLines(Path.Combine(d, "AutoVerUp.inf"))
+
+        Assert.True(lines.Length >= 7)
+        Assert.True(File.Exists(Path.Combine(d, lines(6).Replace("\"c, Path.DirectorySeparatorChar))))
+    End Sub
+
+End Class
