@@ -9,7 +9,7 @@ Module Ctrl_Tool
     ''' <summary>
     ''' 鉄筋径の名称表（Hky.Tekkn がそのまま添字）。Set_tkmj で設定する。
     ''' </summary>
-    Public TK_Mj() As String
+    Private TK_Mj() As String
 
     ''' <summary>
     ''' 鉄筋径の名称表を設定する（起動時に一度）

@@ -1057,13 +1057,16 @@ Partial Module Include
                 Ix -= Ih
             End If
 
-            ' PC 鋼材（Kei は PC 鋼材表の番号、断面積はその表から）
+            ' PC 鋼材（Kei は公称径、断面積は PC 鋼材表の同じ径の行から）
             Dim Ap As Double = 0, Sp As Double = 0, Ipp As Double = 0
             Dim k As Integer, m As Integer, a1 As Double
             If PCK IsNot Nothing And FILE_IO.PCK_Kozai IsNot Nothing Then
                 For k = 0 To Math.Min(Np, PCK.Length) - 1
-                    m = CInt(PCK(k).Kei)
-                    If m < 0 Or m > FILE_IO.PCK_Kozai.GetUpperBound(0) Then Continue For
+                    m = FILE_IO.PCK_Kozai.GetUpperBound(0)
+                    Do While m >= 0 AndAlso FILE_IO.PCK_Kozai(m).Kei <> PCK(k).Kei
+                        m -= 1
+                    Loop
+                    If m < 0 Then Continue For
                     a1 = FILE_IO.PCK_Kozai(m).Area
                     If PCK(k).X <> 0 Then a1 *= 2
                     Ap += a1

@@ -57,9 +57,6 @@ Partial Public Class frmKuiSun
         Grid.Columns(5).Width = 80
         Grid.Columns(6).Width = 80
         Grid.RowCount = 10
-        For i = 0 To Grid.RowCount - 1
-            Grid.Rows(i).Height = 16
-        Next i
         Grid.Set_KetaMoji(0, "##0.000", True)
         Grid.Set_KetaMoji(1, "###0.0", True)
         Grid.Set_KetaMoji(3, "###0.0", True)
@@ -108,9 +105,6 @@ Partial Public Class frmKuiSun
             Grid.Columns(i).Width = 70
         Next i
         Grid.RowCount = 10
-        For i = 0 To Grid.RowCount - 1
-            Grid.Rows(i).Height = 16
-        Next i
         Grid.Set_KetaMoji(0, "##0.000", True)
         Grid.Set_KetaMoji(2, "##0.0", True)
         Grid.Set_KetaMoji(3, "##0.0", True)
@@ -143,9 +137,6 @@ Partial Public Class frmKuiSun
         Grid.Columns(0).Width = 75
         Grid.Columns(1).Width = 75
         Grid.RowCount = 20
-        For i = 0 To Grid.RowCount - 1
-            Grid.Rows(i).Height = 16
-        Next i
         Grid.Set_KetaMoji(0, "##0.000", True)
         Grid.GARDENIA_LineNoFlag = True
         Grid.GARDENIA_EnterFlg = True

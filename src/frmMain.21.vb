@@ -123,7 +123,7 @@ Partial Public Class frmMain
                         Pile(Ip).KRow(Jp).Doso.Hyoko(i) -= ckr
                     Next
                     'GHT
-                    For i = 0 To 9
+                    For i = 0 To 10
                         For j = 0 To Pile(Ip).KRow(Jp).GHT.GK(i).np - 1
                             ' Each end moves only when its flag (si or sj) is 0; ends with any
                             ' other flag keep their value.

@@ -113,9 +113,6 @@ Partial Public Class frmMain
         Grid.Columns(2).ToolTipText = "その位置より下の腐食速度(mm/年)を入力します"
         Grid.Columns(3).ToolTipText = "電気防食の有無を選択します"
         Grid.RowCount = 9
-        For i = 0 To Grid.RowCount - 1
-            Grid.Rows(i).Height = 16
-        Next i
         Call Grid.Set_KetaMoji(1, "#0.000", True)
         Call Grid.Set_KetaMoji(2, "#0.000", True)
         Grid.Width = Grid.RowHeadersWidth + 72 + 55 + 55 + 66 + 18
@@ -369,9 +366,6 @@ Partial Public Class frmMain
         Grid.Columns(4).Width = 68
         Grid.Columns(5).Width = 52
         Grid.RowCount = 20
-        For i = 0 To Grid.RowCount - 1
-            Grid.Rows(i).Height = 16
-        Next i
         Call Grid.Set_KetaMoji(0, "#0.000", True)
         Call Grid.Set_KetaMoji(1, "#0.000", True)
         Call Grid.Set_KetaMoji(2, "#0.000", True)
@@ -419,7 +413,6 @@ Partial Public Class frmMain
         Grid.Columns(6).ToolTipText = "クレーン荷重を設定します"
         Grid.RowCount = 20
         For i = 0 To Grid.RowCount - 1
-            Grid.Rows(i).Height = 16
             Grid.Set_DisableButtonEnabled(i, 6, False)
         Next i
         Call Grid.Set_KetaMoji(0, "##0.000", True)
@@ -447,9 +440,6 @@ Partial Public Class frmMain
         Grid.Columns(0).Width = 68
         Grid.Columns(1).Width = 70
         Grid.RowCount = 20
-        For i = 0 To Grid.RowCount - 1
-            Grid.Rows(i).Height = 16
-        Next i
         Call Grid.Set_KetaMoji(0, "##0.000", True)
         Call Grid.Set_KetaMoji(1, "##0.000", True)
         Grid.AEC_LineNoFlag = True
@@ -485,9 +475,6 @@ Partial Public Class frmMain
         Grid.Columns(0).ToolTipText = "荷重上端の位置の指定方法を選択します"
         Grid.Columns(3).ToolTipText = "荷重下端の位置の指定方法を選択します"
         Grid.RowCount = 10
-        For i = 0 To Grid.RowCount - 1
-            Grid.Rows(i).Height = 16
-        Next i
         Call Grid.Set_KetaMoji(1, "##0.000", True)
         Call Grid.Set_KetaMoji(2, "##0.000", True)
         Call Grid.Set_KetaMoji(4, "##0.000", True)

@@ -238,6 +238,7 @@ Partial Public Class frmMain
         '. .KuiCount
         Blgdata.Kihon.KuiCount(0) = Val(Txt_Pil(0).Text)
         Blgdata.Kihon.KuiCount(1) = Val(Txt_Pil(1).Text)
+        Blgdata.Num(0) = Blgdata.Kihon.KuiCount(0) : Blgdata.Num(1) = Blgdata.Kihon.KuiCount(1)
         'PC-RC切替時の処理を追加する。
         Chk_PC_RC_Data()
         '. .T_Kui

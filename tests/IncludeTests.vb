@@ -259,10 +259,11 @@ Public Class IncludeTests
         h.PC(11) = 150 : h.PC(16) = 150 : h.PC(13) = 200 : h.PC(17) = 600
         h.PC(12) = 0.000001 : h.PC(15) = 0.000001
         h.Np = 1
-        h.PCK(0).X = 100 : h.PCK(0).Y = 100 : h.PCK(0).Kei = 1   ' steel no. 1 of the table
+        h.PCK(0).X = 100 : h.PCK(0).Y = 100 : h.PCK(0).Kei = 10   ' a 10 mm steel of the table
 
         Dim oldTable = FILE_IO.PCK_Kozai
         ReDim FILE_IO.PCK_Kozai(1)
+        FILE_IO.PCK_Kozai(1).Kei = 10
         FILE_IO.PCK_Kozai(1).Area = Math.PI * 10 ^ 2 / 4
         Try
             h.Cal_HoroShgn(40)   ' n = 200 / 40 = 5
@@ -302,7 +303,7 @@ Public Class IncludeTests
         h.PC(11) = 150 : h.PC(16) = 150 : h.PC(13) = 200 : h.PC(12) = 50 : h.PC(15) = 50
         h.PC(17) = 0   ' one void value 0: DrawHoro shows it solid, so no void here either
         h.Np = 1
-        h.PCK(0).X = 100 : h.PCK(0).Y = 50 : h.PCK(0).Kei = 99   ' not in the PC steel table
+        h.PCK(0).X = 100 : h.PCK(0).Y = 50 : h.PCK(0).Kei = 99   ' a diameter the PC steel table lacks
 
         h.Cal_HoroShgn(0)
 
@@ -312,7 +313,7 @@ Public Class IncludeTests
         Assert.Equal(A / 100, h.Aa(0), 3)
         Assert.Equal(S / A / 10, h.yl(0), 4)
         Assert.Equal(h.Aa(0), h.Aa(1), 6)   ' E = 0: the second set is the first
-        Assert.Equal(0.0, h.ep(0))   ' a steel number the table lacks counts no area
+        Assert.Equal(0.0, h.ep(0))   ' a diameter the table lacks counts no area
         Assert.Equal(0.0, h.wp(0))
     End Sub
 

@@ -92,6 +92,28 @@ Public Class InputScreenTests
     End Sub
 
     <Fact>
+    Public Sub Pile_spacing_out_of_range_or_on_a_neighbour_is_refused_with_a_message()
+        Dim before, after As Double
+        Dim cell As String = ""
+        Dim seen = LicenceTests.RunClosingDialogs(
+            Sub()
+                New_Data()
+                Dim m = Main()
+                m.Tab_C000.SelectedIndex = 1
+                Application.DoEvents()
+                before = T_Pos(2)
+                Dim shown As String = CStr(m.GridofPile(0).Rows(1).Cells(0).Value)
+                ' Beyond the third pile.
+                TypeInto(m.GridofPile(0), 1, 0, "40", 2, 0)
+                after = T_Pos(2)
+                cell = CStr(m.GridofPile(0).Rows(1).Cells(0).Value) & "|" & shown
+            End Sub)
+        Assert.Equal(before, after)
+        Assert.Equal(cell.Split("|"c)(1), cell.Split("|"c)(0))
+        Assert.NotEmpty(seen)
+    End Sub
+
+    <Fact>
     Public Sub Pile_dimensions_edited_in_frmKuiSun_reach_the_pile_screen_and_survive_a_round_trip()
         LicenceTests.RunOnSta(
             Sub()

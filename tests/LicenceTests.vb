@@ -6,10 +6,32 @@ Imports System.Threading
 <Collection("PIR_PATH")>
 Public Class LicenceTests
 
-    ' One UI thread for all tests, as the program has one: Mono's WinForms sends the events of
-    ' a BackgroundWorker to the first UI thread it saw.
+    ' One UI thread for all tests, as the program has one.
     Private Shared ReadOnly Jobs As New System.Collections.Concurrent.BlockingCollection(Of Action)
     Private Shared UiThread As Thread
+    Private Shared UiContext As SynchronizationContext
+
+    ''' <summary>
+    ''' Sends posted work (BackgroundWorker events) to the UI thread. Mono's own WinForms context
+    ''' sends it to whichever thread first made a control, which in a test run may be a test
+    ''' thread that pumps no messages.
+    ''' </summary>
+    Private Class UiPostContext
+        Inherits SynchronizationContext
+        Private ReadOnly Ctl As Control
+        Public Sub New(ByVal c As Control)
+            Ctl = c
+        End Sub
+        Public Overrides Sub Post(ByVal d As SendOrPostCallback, ByVal state As Object)
+            Ctl.BeginInvoke(d, state)
+        End Sub
+        Public Overrides Sub Send(ByVal d As SendOrPostCallback, ByVal state As Object)
+            Ctl.Invoke(d, state)
+        End Sub
+        Public Overrides Function CreateCopy() As SynchronizationContext
+            Return Me
+        End Function
+    End Class
 
     ''' <summary>
     ''' Runs action on the STA UI thread and rethrows what it throws. With closeDialogs, every
@@ -25,8 +47,12 @@ Public Class LicenceTests
             If UiThread Is Nothing Then
                 UiThread = New Thread(
                     Sub()
-                        SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+                        WindowsFormsSynchronizationContext.AutoInstall = False
+                        Dim c As New Control
+                        c.CreateControl()
+                        UiContext = New UiPostContext(c)
                         For Each job As Action In Jobs.GetConsumingEnumerable()
+                            SynchronizationContext.SetSynchronizationContext(UiContext)
                             job()
                         Next
                     End Sub)
