@@ -857,6 +857,40 @@ Public Class GARDENIA_GRID
         Return True
     End Function
 
+    ' テキストのセルと行見出しの文字はグリッドが描く。Mono は文字の高さが行の高さ（から余白を引いた分）
+    ' に収まらないと文字を描かないので、15～16 ピクセルの行が空に見える。背景・選択・罫線（行見出しの
+    ' 矢印も）は普通に描かせ、文字は配置の左右に合わせ、上下は中央に、切り捨てずに描く。
+    ' 編集中のセル、ボタン・イメージ・コンボボックスのセルはそれぞれのセルが描く。
+    Protected Overrides Sub OnCellPainting(ByVal e As DataGridViewCellPaintingEventArgs)
+        MyBase.OnCellPainting(e)
+        If e.Handled OrElse e.RowIndex < 0 OrElse e.RowIndex >= Me.Rows.Count Then Exit Sub
+        If (e.PaintParts And DataGridViewPaintParts.ContentForeground) = 0 Then Exit Sub
+        If e.ColumnIndex >= 0 Then
+            Dim cell As DataGridViewCell = Me.Rows(e.RowIndex).Cells(e.ColumnIndex)
+            If Not TypeOf cell Is DataGridViewTextBoxCell OrElse cell.IsInEditMode Then Exit Sub
+        End If
+        e.Paint(e.ClipBounds, e.PaintParts And Not DataGridViewPaintParts.ContentForeground)
+        Dim s As String = CStr(If(e.FormattedValue, ""))
+        If s <> "" Then
+            Dim fore As Color = e.CellStyle.ForeColor
+            If (e.State And DataGridViewElementStates.Selected) <> 0 Then fore = e.CellStyle.SelectionForeColor
+            Dim flags As TextFormatFlags = TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine Or TextFormatFlags.NoClipping Or
+                                           TextFormatFlags.EndEllipsis Or TextFormatFlags.NoPrefix
+            Select Case e.CellStyle.Alignment
+                Case DataGridViewContentAlignment.TopCenter, DataGridViewContentAlignment.MiddleCenter, DataGridViewContentAlignment.BottomCenter
+                    flags = flags Or TextFormatFlags.HorizontalCenter
+                Case DataGridViewContentAlignment.TopRight, DataGridViewContentAlignment.MiddleRight, DataGridViewContentAlignment.BottomRight
+                    flags = flags Or TextFormatFlags.Right
+            End Select
+            Dim r As New Rectangle(e.CellBounds.X, e.CellBounds.Y, e.CellBounds.Width - 2, e.CellBounds.Height - 1)
+            Dim st As Drawing2D.GraphicsState = e.Graphics.Save()
+            e.Graphics.SetClip(e.CellBounds, Drawing2D.CombineMode.Intersect)
+            TextRenderer.DrawText(e.Graphics, s, e.CellStyle.Font, r, fore, flags)
+            e.Graphics.Restore(st)
+        End If
+        e.Handled = True
+    End Sub
+
     ' 一覧にない値のコンボボックスなどで既定のエラー ダイアログを出さない。
     Protected Overrides Sub OnDataError(ByVal displayErrorDialogIfNoHandler As Boolean, ByVal e As DataGridViewDataErrorEventArgs)
         e.ThrowException = False

@@ -12,10 +12,10 @@ Public Class frmChinka
 
     Private Sub Bt_OK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bt_OK.Click
         Call frmMain.Set_Cal_Chinka(Val(Txt_gm.Text)) '沈下計算
-        Me.Dispose()
+        Me.Close() : Me.Dispose()
     End Sub
 
     Private Sub Bt_Cancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Bt_Cancel.Click
-        Me.Dispose()
+        Me.Close() : Me.Dispose()
     End Sub
 End Class

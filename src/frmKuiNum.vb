@@ -118,12 +118,12 @@ Public Class frmKuiNum
 
     Private Sub Bt_OK_Click(sender As Object, e As EventArgs) Handles Bt_OK.Click
         Call Get_Grid_KuiNum_Data(Me.GridofKuiNum)
-        Me.Dispose()
+        Me.Close() : Me.Dispose()
     End Sub
 
     Private Sub Bt_Cancel_Click(sender As Object, e As EventArgs) Handles Bt_Cancel.Click
         ' Closes without calling Get_Grid_KuiNum_Data, so Blgdata keeps its old values.
-        Me.Dispose()
+        Me.Close() : Me.Dispose()
     End Sub
 #End Region
     Public Sub New()

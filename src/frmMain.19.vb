@@ -109,6 +109,7 @@ Partial Public Class frmMain
     End Sub
 
     Private Sub GridofHoroLen_CurrentCellChanged(sender As Object, e As EventArgs) Handles GridofHoroLen.CurrentCellChanged
+        If GridofHoroLen.CurrentCell Is Nothing Then Exit Sub
         HGyo = GridofHoroLen.CurrentCell.RowIndex + 1
         HRet = GridofHoroLen.CurrentCell.ColumnIndex + 1
 

@@ -239,6 +239,8 @@ Partial Public Class frmMain
         Blgdata.Kihon.KuiCount(0) = Val(Txt_Pil(0).Text)
         Blgdata.Kihon.KuiCount(1) = Val(Txt_Pil(1).Text)
         Blgdata.Num(0) = Blgdata.Kihon.KuiCount(0) : Blgdata.Num(1) = Blgdata.Kihon.KuiCount(1)
+        Blgdata.Cal.KNHT = Blgdata.Kihon.KuiCount(1) : Blgdata.Cal.KNHH = Blgdata.Kihon.KuiCount(0)  ' 杭本数の行 = 各方向の架構の杭の数
+        Blgdata.GPw.yHT = Blgdata.Kihon.KuiCount(1) + 1 : Blgdata.GPw.yHH = Blgdata.Kihon.KuiCount(0) + 1  ' 揚圧力のスパン = 杭間 + 両端の張出し
         'PC-RC切替時の処理を追加する。
         Chk_PC_RC_Data()
         '. .T_Kui

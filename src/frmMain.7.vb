@@ -380,7 +380,7 @@ Partial Public Class frmMain
             ' Epron is read only from the RC tab that is showing; the other three tabs'
             ' Txt_gmRC(i, 1) boxes are ignored. If no tab name matches, j keeps its default 0 and
             ' the first tab's box is used.
-            If Tab_C002.SelectedTab.Name = "Tab_200" Then
+            If Tab_C002.SelectedTab Is Nothing OrElse Tab_C002.SelectedTab.Name = "Tab_200" Then
                 j = 0
             ElseIf Tab_C002.SelectedTab.Name = "Tab_201" Then
                 j = 1

@@ -150,13 +150,13 @@ Public Class frmPYat
 
     Private Sub Bt_OK_Click(sender As Object, e As EventArgs) Handles Bt_OK.Click
         Get_Grid_PYat_Data(GridofPYat)
-        Me.Dispose()
+        Me.Close() : Me.Dispose()
 
     End Sub
 
     Private Sub Bt_Cancel_Click(sender As Object, e As EventArgs) Handles Bt_Cancel.Click
         ' Closes without calling Get_Grid_PYat_Data, so edits are discarded.
-        Me.Dispose()
+        Me.Close() : Me.Dispose()
 
     End Sub
 End Class

@@ -59,10 +59,7 @@ Public Class FormsTests
 
     ''' <summary>The program's main window (its default instance on this thread).</summary>
     Private Shared Function Main() As frmMain
-        ' frmMain.New takes the current folder as PIR_PATH and reads the data files there.
-        If Not Global.Sanbashi.My.MyProject.Forms.m_frmMain Is Nothing Then Return Global.Sanbashi.My.MyProject.Forms.frmMain
-        ChDir(LicenceTests.StartFolder())
-        Return Global.Sanbashi.My.MyProject.Forms.frmMain
+        Return LicenceTests.MainForm()
     End Function
 
     ''' <summary>

@@ -233,6 +233,36 @@ Public Class GridTests
                       End Sub)
     End Sub
 
+    ' The forms set 15-16 px rows; Mono drops the text of a cell or row header whose row is lower than the font.
+    <Fact>
+    Public Sub Text_and_line_numbers_are_drawn_in_a_15_px_row()
+        WithShownGrid(Sub(g)
+                          g.Font = New Font("MS UI Gothic", 9.0!)
+                          For r As Integer = 0 To 9
+                              g.Rows(r).Height = 15
+                          Next
+                          g.Rows(1).Cells(3).Value = "SKK400"
+                          Application.DoEvents()
+                          Using bmp As New Bitmap(g.Width, g.Height)
+                              g.DrawToBitmap(bmp, New Rectangle(Point.Empty, g.Size))
+                              Assert.True(DarkPixels(bmp, g.GetCellDisplayRectangle(3, 1, False)) > 10, "cell text")
+                              Assert.True(DarkPixels(bmp, g.GetCellDisplayRectangle(0, 1, False)) > 10, "numeric cell text")
+                              Assert.True(DarkPixels(bmp, g.GetCellDisplayRectangle(-1, 1, False)) > 3, "line number")
+                          End Using
+                      End Sub)
+    End Sub
+
+    Private Shared Function DarkPixels(bmp As Bitmap, r As Rectangle) As Integer
+        Dim n As Integer = 0
+        For x As Integer = r.Left To r.Right - 1
+            For y As Integer = r.Top To r.Bottom - 1
+                Dim c As Color = bmp.GetPixel(x, y)
+                If CInt(c.R) + c.G + c.B < 250 Then n += 1
+            Next
+        Next
+        Return n
+    End Function
+
     <Fact>
     Public Sub The_results_form_opens_with_its_resources_and_line_shapes()
         RunSta(Sub()

@@ -64,12 +64,14 @@ Public Class LicenceTests
 
         Jobs.Add(
             Sub()
+                ' Windows already open (the main window, a splash left by another test) stay.
+                Dim before As List(Of Form) = Application.OpenForms.Cast(Of Form)().ToList()
                 Dim tm As New System.Windows.Forms.Timer()
                 tm.Interval = 300
                 AddHandler tm.Tick,
                     Sub()
                         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                            If f.Visible And Not TypeOf f Is frmMain Then
+                            If f.Visible And Not before.Contains(f) And Not TypeOf f Is frmMain Then
                                 seen.Add(f.Text)
                                 f.Close()
                             End If
@@ -94,6 +96,18 @@ Public Class LicenceTests
     Friend Shared Function StartFolder() As String
         ' CodeBase: the test runner may load a shadow copy from elsewhere.
         Return Path.GetDirectoryName(New Uri(GetType(LicenceTests).Assembly.CodeBase).LocalPath)
+    End Function
+
+    ''' <summary>The program's main window (its default instance on the UI thread).</summary>
+    Friend Shared Function MainForm() As frmMain
+        ' frmMain.New takes the current folder as PIR_PATH and reads the data files there.
+        Dim made As frmMain = Global.Sanbashi.My.MyProject.Forms.m_frmMain
+        If made IsNot Nothing AndAlso Not made.IsDisposed Then Return made
+        ChDir(StartFolder())
+        Dim m As frmMain = Global.Sanbashi.My.MyProject.Forms.frmMain
+        ' The splash goes when the main window is first shown (frmMain_Shown); it is not shown here.
+        Global.Sanbashi.My.MyProject.Forms.frmSplash.Dispose()
+        Return m
     End Function
 
     Friend Shared Function RunClosingDialogs(ByVal action As Action) As List(Of String)
@@ -137,6 +151,22 @@ Public Class LicenceTests
         ' SP_MODE < 0 is what 計算実行 and 帳票印刷 test right after the check.
         Assert.True(SP_MODE < 0)
         Assert.Contains("プロテクト確認", shown)
+    End Sub
+
+    <Theory>
+    <InlineData("MenuItem_CalRun_Click")>
+    <InlineData("MenuItem_Print_Click")>
+    Public Sub Calculation_and_print_stop_at_the_check_with_its_message(ByVal handler As String)
+        Dim shown = RunClosingDialogs(
+            Sub()
+                Dim m As frmMain = MainForm()
+                GetType(frmMain).GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(m, {m, EventArgs.Empty})
+            End Sub)
+
+        ' Past the check the run would show its own dialogs (input errors, 計算が実行されておりません,
+        ' progress): only the licence message appears.
+        Assert.Equal({"プロテクト確認"}, shown.ToArray())
+        Assert.True(SP_MODE < 0)
     End Sub
 
     <Fact>
