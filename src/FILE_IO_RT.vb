@@ -1,7 +1,7 @@
 Imports System.IO
 ''' <summary>
 ''' 計算結果ファイルの読込み（検討結果一覧 frmRslt・帳票印刷で使う）。
-''' kekka{r}.dat（PirMatrix.exe の杭ごとの断面力・応力度・支持力）と kekkaH{r}.dat（SaveFile_Hky の杭補強の検討結果）を
+''' kekka{r}.dat（PirMatrix.exe の杭ごとの断面力・応力度・支持力・根入れ長）と kekkaH{r}.dat（SaveFile_Hky の杭補強の検討結果）を
 ''' RT(r) に読む。形式は /work/notes/calc-files.md のとおり。
 ''' </summary>
 Module FILE_IO_RT
@@ -31,6 +31,9 @@ Module FILE_IO_RT
         Public R_(,) As Double              ' 押込み力 (kN)
         Public Ra(,) As Double              ' 許容押込み支持力 (kN)
         Public Rt(,) As Double              ' 許容引抜き力 (kN)
+        Public Beta() As Double             ' 杭の特性値 β (1/m)（杭ごと、結果になければ 0）
+        Public NeLen() As Double            ' 根入れ長（杭先端から仮想地表面まで, m）
+        Public NeReq() As Double            ' 必要根入れ長 3/β (m)
         Public Hky As List(Of Double())     ' 杭補強の検討（Cal_Hky.Sekkei の 1 行分ずつ、なければ空）
     End Class
 
@@ -47,7 +50,7 @@ Module FILE_IO_RT
         Dim enc As System.Text.Encoding = System.Text.Encoding.GetEncoding("Shift-JIS")
         Dim fn As String = PIR_PATH & "\kekka" & r.ToString & ".dat"
         Dim d As New Rslt_Data
-        Dim ci, pi As Integer
+        Dim ci, pi, ni As Integer
         Dim ended As Boolean = False
 
         RT(r) = Nothing
@@ -67,7 +70,11 @@ Module FILE_IO_RT
                             ReDim d.N(d.NCase - 1, d.NPile - 1), d.M(d.NCase - 1, d.NPile - 1), d.S(d.NCase - 1, d.NPile - 1)
                             ReDim d.Sig(d.NCase - 1, d.NPile - 1), d.SigA(d.NCase - 1, d.NPile - 1), d.R_(d.NCase - 1, d.NPile - 1)
                             ReDim d.Ra(d.NCase - 1, d.NPile - 1), d.Rt(d.NCase - 1, d.NPile - 1)
-                            ci = -1
+                            ReDim d.Beta(d.NPile - 1), d.NeLen(d.NPile - 1), d.NeReq(d.NPile - 1)
+                            ci = -1 : ni = 0
+                        Case "NE"
+                            d.Beta(ni) = Val(ya(3)) : d.NeLen(ni) = Val(ya(4)) : d.NeReq(ni) = Val(ya(5))
+                            ni += 1
                         Case "CASE"
                             ci += 1 : pi = 0
                             d.CaseNo(ci) = CInt(Val(ya(1))) : d.CaseName(ci) = ya(2)

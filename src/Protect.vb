@@ -7,9 +7,10 @@ Option Explicit On
 ''' </summary>
 ''' <remarks>
 ''' Chk_Protect_Attest looks for a licence each time it is called (at start-up and right before
-''' 計算実行 and 帳票印刷). The only sources are the web licence service (g_WebLicense) and the
-''' hardware key (oSuperPro); when neither grants a licence, SP_MODE stays below 0 and the
-''' callers stop. No setting, file (NetKey.DAT included), date or start option grants one.
+''' 計算実行 and 帳票印刷). The only source it asks is the web licence service (g_WebLicense);
+''' the hardware key (oSuperPro) is only constructed, as the program does. When no licence is
+''' granted, SP_MODE stays below 0 and the callers stop. No setting, file (NetKey.DAT included),
+''' date or start option grants one.
 ''' </remarks>
 Module Protect
 

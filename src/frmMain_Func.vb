@@ -347,6 +347,7 @@ Partial Public Class frmMain
         File_Moshiki_Flg = True
         Opt_gm0602.Checked = False
         Opt_gm0603.Checked = False
+        If Kui_P(0) > 0 And Kui_P(1) > 0 Then Set_Cmb_Msk_Data()
         ' Zg is 0 when Opt_gm0600 is checked and 1 in every other case.
         If Opt_gm0600.Checked = True Then Zg = 0 Else Zg = 1
         Draw_Dan.Draw_Moshiki(Pic_bm(17), Pic_gm(17), Zg, Cmb_gm0600.SelectedIndex)

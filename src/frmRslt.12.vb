@@ -9,7 +9,7 @@ Option Explicit On
 ''' 名前 → コントロールの表 Ctl から引いて 1 つの処理で 4 方向を扱う。
 ''' ページ 0・1・4 は上のコンボと &lt;&lt; &lt; &gt; &gt;&gt; でケースを、下のカウンタ（n/N）とボタンで杭を選ぶ。
 ''' ページ 2・3 は上のコンボで杭を選ぶ（カウンタは非表示）。
-''' 値は FILE_IO_RT.Read_Result(r) が読む RT(r)（杭頭の断面力・応力度・支持力・変位、杭補強の検討）から表示する。
+''' 値は FILE_IO_RT.Read_Result(r) が読む RT(r)（杭頭の断面力・応力度・支持力・変位、根入れ長、杭補強の検討）から表示する。
 ''' </summary>
 Partial Public Class frmRslt
 
@@ -394,7 +394,8 @@ Partial Public Class frmRslt
     End Sub
 
     ''' <summary>
-    ''' 根入れ長：計算結果に根入れ長・継手位置の照査がないので値を表示しない
+    ''' 根入れ長：必要根入れ長 3/β ≦ 根入れ長（杭先端から仮想地表面まで）。
+    ''' 計算結果にほかの根入れ長・継手位置の照査がないので、それらは値を表示しない
     ''' </summary>
     Private Sub Disp_Neire(ByVal d As Integer)
         Dim a As FILE_IO_RT.Rslt_Data = FILE_IO_RT.RT(d)
@@ -402,8 +403,10 @@ Partial Public Class frmRslt
 
         Set_Knt(d, PG_NEI, a.NPile)
         Caption(d, PG_NEI).Text = Pile_Name(d, i)
-        Set_Txt(d, "Lbl_gm", New Integer() {22, 23, 60, 61, 63, 64, 66, 67}, NODATA)
-        Set_Txt(d, "Lbl_gm", New Integer() {24, 62, 65, 68}, "")
+        Set_Txt(d, "Lbl_gm", New Integer() {22, 23, 63, 64, 66, 67}, NODATA)
+        Set_Txt(d, "Lbl_gm", New Integer() {24, 65, 68}, "")
+        Lbl(d, "Lbl_nm", 45).Text = "3.0/β="
+        Set_Chk(d, "Lbl_gm", 60, 62, 61, a.NeReq(i), a.NeLen(i), "0.000", a.Beta(i) > 0)
     End Sub
 
     ''' <summary>

@@ -104,10 +104,10 @@ Public Class LicenceTests
         Dim made As frmMain = Global.Sanbashi.My.MyProject.Forms.m_frmMain
         If made IsNot Nothing AndAlso Not made.IsDisposed Then Return made
         ChDir(StartFolder())
-        Dim m As frmMain = Global.Sanbashi.My.MyProject.Forms.frmMain
-        ' The splash goes when the main window is first shown (frmMain_Shown); it is not shown here.
-        Global.Sanbashi.My.MyProject.Forms.frmSplash.Dispose()
-        Return m
+        ' Shown as at start-up (frmMain_Shown also closes the splash).
+        Global.Sanbashi.My.MyProject.Forms.frmMain.Show()
+        Application.DoEvents()
+        Return Global.Sanbashi.My.MyProject.Forms.frmMain
     End Function
 
     Friend Shared Function RunClosingDialogs(ByVal action As Action) As List(Of String)
@@ -160,6 +160,7 @@ Public Class LicenceTests
         Dim shown = RunClosingDialogs(
             Sub()
                 Dim m As frmMain = MainForm()
+                PIR_PATH = StartFolder()
                 GetType(frmMain).GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(m, {m, EventArgs.Empty})
             End Sub)
 

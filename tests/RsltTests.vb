@@ -183,6 +183,16 @@ Public Class RsltTests
                 Assert.Equal(Format(c(Cal_Hky.Sk_StdPrvT), "0"), f.Lbl_gm2046.Text)
                 Assert.Equal("D22", f.Cmb_hk002.Text)
 
+                ' 根入れ長, pile 1: 3/β ≦ embedded length. Chang β = (kh·D / 4EI)^¼ with kh = 1500·N = 30000 kN/m3,
+                ' E = 2.0e8 kN/m2 and I of φ800×12; embedded = 35 m pile − (1.5 − (−10)) m above the seabed.
+                Dim Ik As Double = Math.PI / 64 * (0.8 ^ 4 - 0.776 ^ 4)
+                Dim beta As Double = (30000 * 0.8 / (4 * 200000000.0 * Ik)) ^ 0.25
+                Assert.Equal("3.0/β=", f.Lbl_nm2045.Text)
+                Assert.Equal(F3(3 / beta), f.Lbl_gm2060.Text)
+                Assert.Equal("23.500", f.Lbl_gm2061.Text)
+                Assert.Equal("≦", f.Lbl_gm2062.Text)
+                Assert.Equal("－", f.Lbl_gm2063.Text)                ' 継手位置: not in the results
+
                 ' 杭頭部 and 負の周面摩擦 are not in the results: their checks are struck out.
                 f.Tab_C002.SelectedIndex = 1
                 Application.DoEvents()
@@ -249,6 +259,11 @@ Public Class RsltTests
         Dim y() As String = lines(pk).Split(","c)
         y(8) = "1000" : y(10) = "99999"
         lines(pk) = String.Join(",", y)
+        ' and its embedded length is first long enough, then shorter than 3/β.
+        Dim ne As Integer = Array.FindIndex(lines, Function(s) s.StartsWith("NE,2,"))
+        Dim z() As String = lines(ne).Split(","c)
+        z(4) = "30"
+        lines(ne) = String.Join(",", z)
         File.WriteAllLines(fn, lines, enc)
 
         With_Rslt(
@@ -257,10 +272,17 @@ Public Class RsltTests
                 Assert.Equal("≦", f.Lbl_gm2004.Text)
                 Assert.Equal("≧", f.Lbl_gm2009.Text)
                 Assert.Equal("OK", f.GridofRslt02.Rows(1).Cells(8).Value)
+                f.Tab_C002.SelectedIndex = 2
+                Application.DoEvents()
+                f.Btn_gm210.PerformClick()
+                Assert.Equal("30.000", f.Lbl_gm2061.Text)
+                Assert.Equal("≦", f.Lbl_gm2062.Text)
             End Sub)
 
         y(8) = "1" : y(10) = "2"
         lines(pk) = String.Join(",", y)
+        z(4) = "2.5"
+        lines(ne) = String.Join(",", z)
         File.WriteAllLines(fn, lines, enc)
 
         With_Rslt(
@@ -271,6 +293,13 @@ Public Class RsltTests
                 Assert.Equal("＜", f.Lbl_gm2009.Text)
                 Assert.Equal("Ra = 2.000", f.Lbl_gm2007.Text)
                 Assert.Equal("NG", f.GridofRslt02.Rows(1).Cells(8).Value)
+                f.Tab_C002.SelectedIndex = 2
+                Application.DoEvents()
+                f.Btn_gm210.PerformClick()
+                Assert.Equal(1, f.Cmb_gm202.SelectedIndex)
+                Assert.Equal(F3(Val(z(5))), f.Lbl_gm2060.Text)
+                Assert.Equal("2.500", f.Lbl_gm2061.Text)
+                Assert.Equal("＞", f.Lbl_gm2062.Text)
             End Sub)
     End Sub
 

@@ -135,7 +135,7 @@ Module Program
             If N0 <= 0 Then wrns.Add("杭" & id & "のN値がないため支持力は０です")
             model.Add("PILE," & id & "," & F(pos) & "," & F(A) & "," & F(Ig) & "," & F(Z) & "," & F(E) & "," & F(h) & "," & _
                       F(beta) & "," & F(KHh) & "," & F(KV) & "," & F(Ru / 3) & "," & F(sa) & "," & p(13) & "," & p(14) & "," & p(15) & "," & _
-                      F(top) & "," & F(Ru) & "," & F(Rt) & "," & F(D) & "," & F(t))
+                      F(top) & "," & F(Ru) & "," & F(Rt) & "," & F(D) & "," & F(t) & "," & F(Le))
         Next
         For Each c() As String In cases
             model.Add(String.Join(",", c))

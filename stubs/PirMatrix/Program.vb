@@ -8,9 +8,9 @@ Imports System.Globalization
 '''   水平力 H は杭頭水平ばね KH の比で分担（S_i = H・KH_i / ΣKH、変位 δ = H / ΣKH）、
 '''   杭頭モーメント M_i = S_i (1 + βh) / (2β)（杭頭固定・突出長 h）、
 '''   鉛直力 V は軸ばね KV の比と、剛な上部工の回転（転倒モーメント）による偶力で分担、
-'''   地中部の断面力は Chang の半無限長杭の式。
+'''   地中部の断面力は Chang の半無限長杭の式、必要根入れ長は 3/β。
 ''' 入力は PirCreateData.exe が書いた jbkdat{r}.csv（r は PIR_CAL.DAT の方向）。出力:
-'''   S_Calcu = 0 … kekka{r}.dat（杭ごとの断面力・応力度・支持力）、kekkaHk{r}.dat（補強部の断面力）
+'''   S_Calcu = 0 … kekka{r}.dat（杭ごとの断面力・応力度・支持力・根入れ長）、kekkaHk{r}.dat（補強部の断面力）
 '''   S_Calcu = 1 … DrtKH{r}{j}.dat（固有周期 T = 2π√(W / gK)。frmShindo.ReadFile_Tsc の形式）
 '''   S_Calcu = 2,3 … EKmtx{r}.csv（単位荷重による杭の断面力＝影響線。PirEffect.exe が読む）
 '''   すべて … CALFLG.DAT（1:正常終了　0,理由:異常）
@@ -72,7 +72,7 @@ Module Program
         n = P.Count
         If n = 0 Then Flag(False, "杭がありません") : Return 1
 
-        ' P(i): 2 pos,3 A,4 I,5 Z,6 E,7 h,8 beta,9 KH,10 KV,11 Ra,12 sa,13 Hky,14 HkyTop,15 HkyBot,16 top,17 Ru,18 Rt
+        ' P(i): 2 pos,3 A,4 I,5 Z,6 E,7 h,8 beta,9 KH,10 KV,11 Ra,12 sa,13 Hky,14 HkyTop,15 HkyBot,16 top,17 Ru,18 Rt,19 D,20 t,21 Le
         Dim sKH, sKV, xb, sKVx2 As Double
         For i = 0 To n - 1
             sKH += P(i)(9) : sKV += P(i)(10) : xb += P(i)(10) * P(i)(2)
@@ -148,6 +148,10 @@ Module Program
                     If V(cc(2)) <> 0 Then nc += 1
                 Next
                 Kk.Add("KEKKA," & r & "," & k & "," & nc & "," & n)
+                ' 根入れ長：杭ごとに β、根入れ長 Le（杭先端から仮想地表面＝海底面まで）、必要根入れ長 3/β
+                For i = 0 To n - 1
+                    Kk.Add("NE," & Pid(i) & "," & F(P(i)(2)) & "," & P(i)(8).ToString("0.00000", INV) & "," & F(P(i)(21)) & "," & F(3 / P(i)(8)))
+                Next
                 For Each cc() As String In Cs
                     If V(cc(2)) = 0 Then Continue For
                     c = CInt(V(cc(1)))

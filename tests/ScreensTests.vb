@@ -1,0 +1,396 @@
+''' <summary>
+''' The input screens as a new user meets them (issue 11): the gating of the toolbar, the change
+''' marking, the dialogs opened from the screens (frmPYat, frmKuiNum, frmChinka), the side windows,
+''' the row buttons and copy buttons, and the paths that failed when tried (RC 上部工 with no
+''' direction, the girder-length page shown for the first time).
+''' </summary>
+<Collection("PIR_PATH")>
+Public Class ScreensTests
+
+    Private Shared Function Main() As frmMain
+        If Global.Sanbashi.My.MyProject.Forms.m_frmMain Is Nothing Then
+            ChDir(LicenceTests.StartFolder())
+            Global.Sanbashi.My.MyProject.Forms.frmMain.Show()
+            Application.DoEvents()
+        End If
+        Return Global.Sanbashi.My.MyProject.Forms.frmMain
+    End Function
+
+    Private Shared Sub Raise(ByVal handler As String, ByVal sender As Object, ByVal e As EventArgs)
+        Dim m = GetType(frmMain).GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public)
+        m.Invoke(Main, {sender, e})
+    End Sub
+
+    Private Shared Sub TypeText(ByVal t As TextBox, ByVal text As String)
+        t.Text = text
+        Raise("Txt_gm_Leave", t, EventArgs.Empty)
+    End Sub
+
+    Private Shared Sub Screen(ByVal i As Integer)
+        Main.ToolBt(i).Checked = True
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>50 m × 20 m PC deck on 4 × 3 piles, allowable stress, no direction or case ticked.</summary>
+    Private Shared Sub New_Data()
+        Dim m = Main()
+        Screen(0)
+        m.Opt_gm0001.Checked = True
+        m.Opt_gm0008.Checked = True
+        For d As Integer = 0 To 3
+            m.Chk_gm01(d).Checked = False
+            For j As Integer = 0 To 6
+                m.Chk_gm00(d, j).Checked = False
+            Next
+        Next
+        TypeText(m.Txt_gm0001, "50")
+        TypeText(m.Txt_gm0002, "20")
+        TypeText(m.Txt_gm0010, "4")
+        TypeText(m.Txt_gm0011, "3")
+        Screen(1)
+        Screen(0)
+    End Sub
+
+    ''' <summary>Runs act on the first new window of type T once it shows, then lets show() open it.</summary>
+    Private Shared Sub OnDialog(Of T As Form)(ByVal act As Action(Of T), ByVal show As Action)
+        Dim tm As New System.Windows.Forms.Timer With {.Interval = 200}
+        AddHandler tm.Tick,
+            Sub()
+                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    If TypeOf f Is T AndAlso f.Visible Then
+                        tm.Stop()
+                        act(DirectCast(f, T))
+                        Exit For
+                    End If
+                Next
+            End Sub
+        tm.Start()
+        Try
+            show()
+        Finally
+            tm.Dispose()
+        End Try
+    End Sub
+
+    ''' <summary>Answers the next message box with its default button (Yes for a Yes/No question).</summary>
+    Private Shared Sub AnswerYes(ByVal show As Action)
+        Dim m = Main()
+        Dim tm As New System.Windows.Forms.Timer With {.Interval = 200}
+        AddHandler tm.Tick,
+            Sub()
+                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                    If f.Visible AndAlso f.Modal AndAlso f.AcceptButton IsNot Nothing AndAlso Not TypeOf f Is frmMain Then
+                        tm.Stop()
+                        f.AcceptButton.PerformClick()
+                        Exit For
+                    End If
+                Next
+            End Sub
+        tm.Start()
+        Try
+            show()
+        Finally
+            tm.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Toolbar_opens_screens_only_with_length_width_and_pile_rows_cases_and_a_limit_state_method()
+        LicenceTests.RunClosingDialogs(
+            Sub()
+                New_Data()
+                Dim m = Main()
+                For Each i As Integer In {1, 2, 4, 6, 7}
+                    Assert.True(m.ToolBt(i).Enabled, "button " & i)
+                Next
+                Assert.False(m.ToolBt(5).Enabled)
+                Assert.False(m.ToolBt(8).Enabled)
+
+                ' A width of 0 locks every screen but 基本条件; a click on one comes back to it.
+                TypeText(m.Txt_gm0002, "0")
+                For Each i As Integer In {1, 2, 4, 5, 6, 7}
+                    Assert.False(m.ToolBt(i).Enabled, "button " & i)
+                Next
+                m.ToolBt(1).Enabled = True
+                Screen(1)
+                Assert.True(m.ToolBt(0).Checked)
+                Assert.Equal(0, SelPtnB)
+                TypeText(m.Txt_gm0002, "20")
+                Assert.True(m.ToolBt(1).Enabled)
+
+                ' 他外力: a case ticked for a ticked direction; 限界状態: H11 or H19.
+                m.Chk_gm01(2).Checked = True
+                Assert.False(m.ToolBt(5).Enabled)
+                m.Chk_gm00(0, 0).Checked = True
+                Assert.True(m.ToolBt(5).Enabled)
+                m.Opt_gm0009.Checked = True
+                Assert.True(m.ToolBt(8).Enabled)
+                m.Opt_gm0008.Checked = True
+                Assert.False(m.ToolBt(8).Enabled)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub A_value_changed_on_a_screen_marks_the_data_changed_and_a_plain_round_trip_does_not()
+        LicenceTests.RunClosingDialogs(
+            Sub()
+                New_Data()
+                Dim m = Main()
+                FILE_IO.FState.Dirty = 0
+                Screen(1)
+                Screen(2)
+                Screen(0)
+                Assert.Equal(0, FILE_IO.FState.Dirty)
+
+                TypeText(m.Txt_gm0003, "4.5")
+                Assert.Equal("4.500", m.Txt_gm0003.Text)
+                Screen(1)
+                Assert.Equal(-1, FILE_IO.FState.Dirty)
+                Assert.Equal(4.5, Blgdata.Kihon.Jobu_Up)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub A_field_shows_its_help_on_entry_and_a_wrong_entry_gets_the_codes_message()
+        Dim shown As String = ""
+        Dim text As String = ""
+        Dim seen = LicenceTests.RunClosingDialogs(
+            Sub()
+                New_Data()
+                Dim m = Main()
+                m.ToolStripStatusLabel1.Text = ""
+                Raise("Txt_gm_Enter", m.Txt_gm0001, EventArgs.Empty)
+                shown = m.ToolStripStatusLabel1.Text
+                TypeText(m.Txt_gm0001, "-5")
+                text = m.Txt_gm0001.Text
+                TypeText(m.Txt_gm0001, "50")
+            End Sub)
+        Assert.NotEqual("", shown)
+        Assert.Equal("0.000", text)
+        Assert.Contains("注意", seen)
+    End Sub
+
+    <Fact>
+    Public Sub RC_superstructure_with_no_direction_ticked_can_be_left()
+        LicenceTests.RunClosingDialogs(
+            Sub()
+                New_Data()
+                Dim m = Main()
+                m.Opt_gm0000.Checked = True             ' RC桟橋, no 計算検討箇所
+                Screen(2)
+                Assert.Equal(0, m.Tab_C002.TabPages.Count)
+                m.Txt_gmRC(0, 1).Text = "2.5"
+                Screen(0)
+                Assert.Equal(0, SelPtnB)
+                Assert.Equal(2.5, Blgdata.Jobuko.RC.Epron)
+                m.Opt_gm0001.Checked = True
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Girder_length_page_opens_and_draws_the_chosen_span()
+        LicenceTests.RunClosingDialogs(
+            Sub()
+                New_Data()
+                Dim m = Main()
+                Screen(2)
+                ' An exception in a handler run by the message loop goes to ThreadException.
+                Dim errs As New List(Of Exception)
+                Dim h As Threading.ThreadExceptionEventHandler = Sub(s, e) errs.Add(e.Exception)
+                AddHandler Application.ThreadException, h
+                m.Tab_C002.SelectedTab = m.Tab_P207
+                Application.DoEvents()
+                RemoveHandler Application.ThreadException, h
+                Assert.Empty(errs)
+                Assert.True(m.GridofHoroLen.IsHandleCreated)
+                m.GridofHoroLen.CurrentCell = m.GridofHoroLen.Rows(1).Cells(0)
+                Assert.Equal(2, m.HGyo)
+                Screen(0)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Uplift_coefficients_set_in_frmPYat_are_stored_per_span()
+        Dim rows As Integer = -1
+        LicenceTests.RunOnSta(
+            Sub()
+                New_Data()
+                Dim m = Main()
+                OnDialog(Of frmPYat)(
+                    Sub(f)
+                        rows = f.GridofPYat.Rows.Cast(Of DataGridViewRow).Count(Function(r) r.Visible)
+                        f.GridofPYat.Rows(1).Cells(0).Value = "1.250"
+                        f.Bt_OK.PerformClick()
+                    End Sub,
+                    Sub() Raise("Btn_gm0505_Click", m.Btn_gm0505, EventArgs.Empty))
+                Assert.True(m.Enabled)
+                Assert.Equal(0, S_K_Index)
+                Assert.Equal(1.25, Blgdata.GPw.PYht(0, 1))
+            End Sub)
+        ' Three piles across the width: two spans between them and one overhang at each end.
+        Assert.Equal(4, rows)
+    End Sub
+
+    <Fact>
+    Public Sub Pile_counts_set_in_frmKuiNum_are_stored_per_pile()
+        Dim rows As Integer = -1
+        LicenceTests.RunOnSta(
+            Sub()
+                New_Data()
+                Dim m = Main()
+                m.Chk_gm01(2).Checked = True             ' 法線直角方向1 (row 2 of the grid)
+                Screen(7)
+                Dim g As GARDENIA_GRID = m.GridofCalJoken
+                g.ImgValue(2, 1) = True
+                g.Set_DisableButtonEnabled(2, 2, True)
+                OnDialog(Of frmKuiNum)(
+                    Sub(f)
+                        rows = f.GridofKuiNum.Rows.Cast(Of DataGridViewRow).Count(Function(r) r.Visible)
+                        f.GridofKuiNum.Rows(2).Cells(0).Value = "4.000"
+                        f.Bt_OK.PerformClick()
+                    End Sub,
+                    Sub() Raise("GridofCalJoken_CellContentClick", g, New DataGridViewCellEventArgs(2, 2)))
+                Assert.True(m.Enabled)
+                Assert.Equal(0, S_R_Index)
+                Assert.Equal(4.0, Blgdata.Cal.KSHT(0, 2))
+                Screen(0)
+                m.Chk_gm01(2).Checked = False
+            End Sub)
+        Assert.Equal(3, rows)
+    End Sub
+
+    <Fact>
+    Public Sub Settlement_entered_in_frmChinka_lowers_the_deck_and_marks_the_data_changed()
+        LicenceTests.RunOnSta(
+            Sub()
+                New_Data()
+                Dim m = Main()
+                TypeText(m.Txt_gm0003, "3.000")
+                Screen(1)
+                FILE_IO.FState.Dirty = 0
+                OnDialog(Of frmChinka)(
+                    Sub(f)
+                        f.Txt_gm.Text = "0.25"
+                        f.Bt_OK.PerformClick()
+                    End Sub,
+                    Sub() Raise("MenuItem_Chinka_Click", m.MenuItem_Chinka, EventArgs.Empty))
+                Assert.True(m.Enabled)
+                Assert.Equal(2.75, Blgdata.Kihon.Jobu_Up, 6)
+                Assert.Equal(-1, FILE_IO.FState.Dirty)
+                Screen(0)
+                Assert.Equal("2.750", m.Txt_gm0003.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Side_windows_dock_to_the_side_ticked_in_their_menus()
+        LicenceTests.RunOnSta(
+            Sub()
+                New_Data()
+                Dim m = Main()
+                Screen(1)
+                m.MenuItem_Dsp_KuiPos.PerformClick()
+                Dim b = Global.Sanbashi.My.MyProject.Forms.frmBKDsp
+                Assert.True(b.Visible)
+                m.MenuItem_Dsp_KuiPos_01.PerformClick()          ' 下固定
+                Assert.True(m.MenuItem_Dsp_KuiPos_01.Checked)
+                Assert.Equal(m.Top + m.Height, b.Top)
+                Assert.Equal(m.Left, b.Left)
+
+                m.MenuItem_Dsp_Moshiki.PerformClick()
+                Dim s = Global.Sanbashi.My.MyProject.Forms.frmMSK
+                Assert.True(s.Visible)
+                m.MenuItem_Dsp_Moshiki_03.PerformClick()         ' 右固定
+                Assert.Equal(m.Left + m.Width, s.Left)
+                m.MenuItem_Dsp_Moshiki_03.PerformClick()
+                Assert.False(m.MenuItem_Dsp_Moshiki_03.Checked)
+
+                m.MenuItem_Dsp_Moshiki.PerformClick()
+                m.MenuItem_Dsp_KuiPos_01.PerformClick()
+                m.MenuItem_Dsp_KuiPos.PerformClick()
+                Application.DoEvents()
+                Assert.False(m.MenuItem_Dsp_KuiPos.Checked)
+                Screen(0)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Row_buttons_step_through_the_pile_lines_and_copy_spreads_the_shown_line()
+        LicenceTests.RunOnSta(
+            Sub()
+                New_Data()
+                Dim m = Main()
+                Screen(1)
+                m.Chk_gm0100.Checked = True                     ' 法線平行方向毎に設定
+                Dim c As ComboBox = m.Cmb_gm0100
+                Assert.Equal(4, c.Items.Count)
+                m.Btn_gm0102.PerformClick()                     ' >
+                Assert.Equal(1, c.SelectedIndex)
+                m.Btn_gm0103.PerformClick()                     ' >>
+                Assert.Equal(3, c.SelectedIndex)
+                m.Btn_gm0101.PerformClick()                     ' <
+                Assert.Equal(2, c.SelectedIndex)
+                m.Btn_gm0100.PerformClick()                     ' <<
+                Assert.Equal(0, c.SelectedIndex)
+
+                Pile(1).KRow(2).Kui.length = 31.5
+                AnswerYes(Sub() m.Btn_gm0104.PerformClick())    ' 法線平行方向一括コピー
+                For i As Integer = 2 To 4
+                    Assert.Equal(31.5, Pile(i).KRow(2).Kui.length)
+                Next
+                m.Chk_gm0100.Checked = False
+                Screen(0)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Ground_level_button_puts_a_flat_sea_bed_into_every_pile_and_copy_spreads_the_layers()
+        LicenceTests.RunOnSta(
+            Sub()
+                New_Data()
+                Dim m = Main()
+                TypeText(m.Txt_gm0006, "-8")
+                TypeText(m.Txt_gm0007, "-8")
+                Screen(4)
+                m.Btn_gm0420.PerformClick()                     ' 地表面計算
+                For i As Integer = 1 To 4
+                    For j As Integer = 1 To 3
+                        Assert.Equal(-8.0, Pile(i).KRow(j).Doso.Hyoko(1), 3)
+                    Next
+                Next
+                Assert.Equal("-8.000", CStr(m.GridofDoso.Rows(0).Cells(0).Value))
+
+                m.Chk_gm0400.Checked = True                     ' 法線平行方向毎に設定
+                m.GridofDoso.Rows(1).Cells(0).Value = "-20.000"
+                AnswerYes(Sub() m.Btn_gm0404.PerformClick())    ' 法線平行方向一括コピー
+                Assert.Equal(-20.0, Pile(4).KRow(kuiNum(3)).Doso.Hyoko(2), 3)
+                m.Chk_gm0400.Checked = False
+                Screen(0)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Model_screen_lists_the_pile_lines_and_its_buttons_step_through_them()
+        LicenceTests.RunOnSta(
+            Sub()
+                New_Data()
+                Dim m = Main()
+                m.Opt_gm0600.Checked = True                     ' 法線平行方向: 4 pile lines
+                Screen(6)
+                Dim c As ComboBox = m.Cmb_gm0600
+                Assert.Equal(4, c.Items.Count)
+                Assert.Equal(0, c.SelectedIndex)
+                m.Btn_gm0603.PerformClick()                     ' >>
+                Assert.Equal(3, c.SelectedIndex)
+                m.Btn_gm0601.PerformClick()                     ' <
+                Assert.Equal(2, c.SelectedIndex)
+                m.Btn_gm0600.PerformClick()                     ' <<
+                Assert.Equal(0, c.SelectedIndex)
+                m.Opt_gm0601.Checked = True                     ' 法線直角方向: 3 pile rows
+                Assert.Equal(3, c.Items.Count)
+                m.Opt_gm0600.Checked = True
+                Screen(0)
+            End Sub)
+    End Sub
+
+End Class
