@@ -34,7 +34,7 @@ Partial Class frmAbout
         Me.Lbl_Name.Name = "Lbl_Name"
         Me.Lbl_Name.Size = New System.Drawing.Size(316, 28)
         Me.Lbl_Name.TabIndex = 0
-        Me.Lbl_Name.Text = "横桟橋設計計算2007"
+        Me.Lbl_Name.Text = "Sanbashi"
         Me.Lbl_Name.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'Lbl_Ver

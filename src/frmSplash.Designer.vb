@@ -35,7 +35,7 @@ Partial Class frmSplash
         Me.Lbl_Name.Name = "Lbl_Name"
         Me.Lbl_Name.Size = New System.Drawing.Size(396, 40)
         Me.Lbl_Name.TabIndex = 0
-        Me.Lbl_Name.Text = "横桟橋設計計算2007"
+        Me.Lbl_Name.Text = "Sanbashi"
         Me.Lbl_Name.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'Lbl_Ver
@@ -72,7 +72,7 @@ Partial Class frmSplash
         Me.Name = "frmSplash"
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "横桟橋設計計算2007"
+        Me.Text = "Sanbashi"
         Me.ResumeLayout(False)
 
     End Sub

@@ -21,7 +21,7 @@ Public Class FormsTests
 
         LicenceTests.RunOnSta(
             Sub()
-                Using dlg As New ProgressDialog("横桟橋設計計算2007", work, 100)
+                Using dlg As New ProgressDialog("Sanbashi", work, 100)
                     AddHandler dlg.BackgroundWorker1.ProgressChanged, Sub(s, e) status = dlg.Lbl_Status.Text
                     dlg.ShowDialog()
                     Assert.Equal(6, dlg.ProgressBar1.Value)

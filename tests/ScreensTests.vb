@@ -74,7 +74,6 @@ Public Class ScreensTests
 
     ''' <summary>Answers the next message box with its default button (Yes for a Yes/No question).</summary>
     Private Shared Sub AnswerYes(ByVal show As Action)
-        Dim m = Main()
         Dim tm As New System.Windows.Forms.Timer With {.Interval = 200}
         AddHandler tm.Tick,
             Sub()
@@ -117,6 +116,11 @@ Public Class ScreensTests
                 Assert.Equal(0, SelPtnB)
                 TypeText(m.Txt_gm0002, "20")
                 Assert.True(m.ToolBt(1).Enabled)
+                Assert.True(m.MenuItem_Input004.Enabled)
+                m.MenuItem_Input004.PerformClick()             ' データ入力 › 土質条件
+                Assert.Equal(4, SelPtnB)
+                Assert.True(m.Tab_C004.Visible)
+                Screen(0)
 
                 ' 他外力: a case ticked for a ticked direction; 限界状態: H11 or H19.
                 m.Chk_gm01(2).Checked = True
@@ -334,6 +338,7 @@ Public Class ScreensTests
                 Assert.Equal(0, c.SelectedIndex)
 
                 Pile(1).KRow(2).Kui.length = 31.5
+                Pile(3).KRow(2).Kui.length = 0
                 AnswerYes(Sub() m.Btn_gm0104.PerformClick())    ' 法線平行方向一括コピー
                 For i As Integer = 2 To 4
                     Assert.Equal(31.5, Pile(i).KRow(2).Kui.length)
@@ -361,7 +366,9 @@ Public Class ScreensTests
                 Assert.Equal("-8.000", CStr(m.GridofDoso.Rows(0).Cells(0).Value))
 
                 m.Chk_gm0400.Checked = True                     ' 法線平行方向毎に設定
+                Assert.True(m.Btn_gm0404.Enabled)
                 m.GridofDoso.Rows(1).Cells(0).Value = "-20.000"
+                Pile(4).KRow(kuiNum(3)).Doso.Hyoko(2) = 0
                 AnswerYes(Sub() m.Btn_gm0404.PerformClick())    ' 法線平行方向一括コピー
                 Assert.Equal(-20.0, Pile(4).KRow(kuiNum(3)).Doso.Hyoko(2), 3)
                 m.Chk_gm0400.Checked = False
@@ -389,6 +396,208 @@ Public Class ScreensTests
                 m.Opt_gm0601.Checked = True                     ' 法線直角方向: 3 pile rows
                 Assert.Equal(3, c.Items.Count)
                 m.Opt_gm0600.Checked = True
+                Screen(0)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Seismic_and_crane_dialogs_open_from_their_grid_buttons_with_the_current_data()
+        Dim damping As String = "", length As String = ""
+        LicenceTests.RunOnSta(
+            Sub()
+                New_Data()
+                Dim m = Main()
+                m.Chk_gm01(2).Checked = True                    ' 法線直角方向1 = data direction 0
+                m.Chk_gm00(0, 0).Checked = True
+                Blgdata.Spc(0).Gensui = 0.05
+                Screen(7)
+                Dim g As GARDENIA_GRID = m.GridofCalJoken
+                g.Set_DisableButtonEnabled(2, 5, True)
+                OnDialog(Of frmShindo)(
+                    Sub(f)
+                        damping = f.Txt_gm00.Text
+                        f.Bt_Cancel.PerformClick()
+                    End Sub,
+                    Sub() Raise("GridofCalJoken_CellContentClick", g, New DataGridViewCellEventArgs(5, 2)))
+                Assert.True(m.Enabled)
+
+                Screen(5)
+                Blgdata.GPw.Sh_Kju(0, GNum(0)).TK(0).TK_leng = 12.5
+                Dim p As GARDENIA_GRID = m.GridofGPow(0)
+                p.Rows(0).Cells(0).Value = "3.000" : p.Rows(0).Cells(1).Value = "100.000" : p.Rows(0).Cells(2).Value = "ｸﾚｰﾝ"
+                OnDialog(Of frmTKList)(
+                    Sub(f)
+                        length = f.Txt_gm000.Text
+                        f.Bt_Cancel.PerformClick()
+                    End Sub,
+                    Sub() Raise("GridofGPow00_CellContentClick", p, New DataGridViewCellEventArgs(6, 0)))
+                Assert.True(m.Enabled)
+                p.Rows(0).Cells(0).Value = "" : p.Rows(0).Cells(1).Value = "" : p.Rows(0).Cells(2).Value = ""
+                Screen(0)
+                m.Chk_gm00(0, 0).Checked = False
+                m.Chk_gm01(2).Checked = False
+            End Sub)
+        Assert.Equal("0.05", damping)
+        Assert.Equal("12.500", length)
+    End Sub
+
+    ''' <summary>All controls under c.</summary>
+    Private Shared Function Controls_In(ByVal c As Control) As List(Of Control)
+        Dim acc As New List(Of Control)
+        For Each k As Control In c.Controls
+            acc.Add(k)
+            acc.AddRange(Controls_In(k))
+        Next
+        Return acc
+    End Function
+
+    <Theory>
+    <InlineData(False)>
+    <InlineData(True)>
+    Public Sub Every_text_box_typed_on_every_screen_survives_a_round_trip(ByVal rc As Boolean)
+        Dim lost As New List(Of String)
+        Dim count As Integer = 0
+        LicenceTests.RunClosingDialogs(
+            Sub()
+                New_Data()
+                Dim m = Main()
+                m.Opt_gm0000.Checked = rc
+                m.Opt_gm0001.Checked = Not rc
+                m.Opt_gm0010.Checked = True                     ' H19: every screen and page
+                For d As Integer = 0 To 3
+                    m.Chk_gm01(d).Checked = True
+                    For j As Integer = 0 To 6
+                        m.Chk_gm00(d, j).Checked = True
+                    Next
+                Next
+                ' 延長, 幅 and the pile-row counts stay; 舗装厚 and 上部工勾配 of the RC blocks are
+                ' one value each, shown on the four block pages.
+                Dim kept As String() = {"Txt_gm0001", "Txt_gm0002", "Txt_gm0010", "Txt_gm0011",
+                                        "Txt_gm0230", "Txt_gm0231", "Txt_gm0232", "Txt_gm0233", "Txt_gm0234", "Txt_gm0235", "Txt_gm0236", "Txt_gm0237"}
+                Dim typed As New Dictionary(Of TextBox, String)
+                Dim n As Integer = 0
+                For i As Integer = 0 To 8
+                    If i = 3 Then Continue For
+                    Screen(i)
+                    Assert.Equal(i, SelPtnB)
+                    For p As Integer = 0 To m.Tab_gm(i).TabPages.Count - 1
+                        m.Tab_gm(i).SelectedIndex = p
+                        Application.DoEvents()
+                        For Each t In Controls_In(m.Tab_gm(i).TabPages(p)).OfType(Of TextBox)()
+                            If Not t.Visible OrElse Not t.Enabled OrElse t.ReadOnly OrElse kept.Contains(t.Name) Then Continue For
+                            n += 1
+                            t.Text = CStr(n Mod 9 + 1) & "." & CStr(n Mod 7 + 1)
+                            Raise("Txt_gm_Leave", t, EventArgs.Empty)
+                            typed(t) = t.Text
+                        Next
+                    Next
+                Next
+                count = typed.Count
+                For i As Integer = 8 To 0 Step -1
+                    If i = 3 Then Continue For
+                    Screen(i)
+                    For Each kv In typed
+                        If m.Tab_gm(i).Contains(kv.Key) AndAlso kv.Key.Text <> kv.Value Then lost.Add(kv.Key.Name & " " & kv.Value & " -> " & kv.Key.Text)
+                    Next
+                Next
+                m.Opt_gm0001.Checked = True
+            End Sub)
+        Assert.True(count > 90, count & " boxes")
+        Assert.Empty(lost)
+    End Sub
+
+    <Fact>
+    Public Sub Partial_factors_are_kept_for_each_kind_and_case_chosen_with_the_buttons()
+        LicenceTests.RunClosingDialogs(
+            Sub()
+                New_Data()
+                Dim m = Main()
+                m.Opt_gm0010.Checked = True                     ' 港湾基準（H19）: page 部分係数
+                Assert.True(m.Tab_C000.TabPages.Contains(m.Tab_P003))
+                m.Tab_C000.SelectedTab = m.Tab_P003
+                m.Cmb_gm0020.SelectedIndex = 0
+                m.Cmb_gm0021.SelectedIndex = 0
+                TypeText(m.Txt_gm0020, "1.1")
+                m.Btn_gm0023.PerformClick()                     ' next 検討条件
+                Assert.Equal(1, m.Cmb_gm0021.SelectedIndex)
+                TypeText(m.Txt_gm0020, "1.2")
+                m.Btn_gm0022.PerformClick()                     ' back
+                Assert.Equal("1.10", m.Txt_gm0020.Text)
+                m.Btn_gm0023.PerformClick()
+                Assert.Equal("1.20", m.Txt_gm0020.Text)
+                Screen(1)
+                Assert.Equal(1.1, Blgdata.BK(0).Gn(0).Gko(0))
+                Assert.Equal(1.2, Blgdata.BK(1).Gn(0).Gko(0))
+                Screen(0)
+                m.Opt_gm0008.Checked = True
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Loads_are_kept_per_case_and_the_bulk_copy_gives_them_to_every_case()
+        LicenceTests.RunOnSta(
+            Sub()
+                New_Data()
+                Dim m = Main()
+                m.Chk_gm01(2).Checked = True                    ' 法線直角方向1 = data direction 0
+                m.Chk_gm00(0, 0).Checked = True                 ' 常時
+                m.Chk_gm00(0, 1).Checked = True                 ' 地震時 (海→陸, 陸→海)
+                Screen(5)
+                Dim c As ComboBox = m.Cmb_gm50(0)
+                Dim g As GARDENIA_GRID = m.GridofGPow(0)
+                Assert.Equal(3, c.Items.Count)
+                c.SelectedIndex = 0
+                g.Rows(0).Cells(0).Value = "2.000" : g.Rows(0).Cells(1).Value = "50.000"
+                m.Btn_gm0502.PerformClick()                     ' next case
+                Assert.Equal(1, GNum(0))
+                Assert.Equal("", g.Rows(0).Cells(1).Value & "")
+                g.Rows(0).Cells(0).Value = "4.000" : g.Rows(0).Cells(1).Value = "70.000"
+                m.Btn_gm0500.PerformClick()                     ' first case
+                Assert.Equal(0, GNum(0))
+                Assert.Equal("50.000", CStr(g.Rows(0).Cells(1).Value))
+
+                AnswerYes(Sub() m.Btn_gm0504.PerformClick())    ' 一括コピー
+                For Each k As Integer In {0, 1, 2}
+                    Assert.Equal(1, Blgdata.GPw.Sh_Kju(0, k).GPNum)
+                    Assert.Equal(50.0, Blgdata.GPw.Sh_Kju(0, k).Kaju(0))
+                Next
+                g.Rows(0).Cells(0).Value = "" : g.Rows(0).Cells(1).Value = ""
+                Screen(0)
+                m.Chk_gm00(0, 0).Checked = False
+                m.Chk_gm00(0, 1).Checked = False
+                m.Chk_gm01(2).Checked = False
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Reinforcement_set_in_frmKuiSun_reaches_the_pile_and_its_summary()
+        LicenceTests.RunOnSta(
+            Sub()
+                New_Data()
+                Dim m = Main()
+                Screen(1)
+                m.Opt_gm0105.Checked = True                     ' 杭の補強 する
+                Assert.True(m.Tab_C001.TabPages(1).Enabled)
+                m.Tab_C001.SelectedIndex = 1
+                Application.DoEvents()
+                OnDialog(Of frmKuiSun)(
+                    Sub(f)
+                        f.Opt_gm03.Checked = True               ' コンクリート被覆
+                        f.Txt_gm12.Text = "1.500"
+                        f.Txt_gm13.Text = "-6.000"
+                        f.Bt_OK.PerformClick()
+                    End Sub,
+                    Sub() Raise("GridofKuiHky0_CellDoubleClick", m.GridofKuiHky0, New DataGridViewCellEventArgs(1, 0)))
+                Assert.True(m.Enabled)
+                With Pile(KuHNum(1)).KRow(2).Hky
+                    Assert.Equal(1, .sw_Hokyo)
+                    Assert.Equal(1.5, .Hyoko(0))
+                    Assert.Equal(-6.0, .Hyoko(1))
+                End With
+                Screen(0)
+                Screen(1)
+                Assert.Equal("1.500", CStr(m.GridofKuiHky0.Rows(1).Cells(1).Value))
+                m.Opt_gm0104.Checked = True
                 Screen(0)
             End Sub)
     End Sub

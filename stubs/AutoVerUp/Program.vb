@@ -9,7 +9,7 @@ Imports System.IO
 Module Program
 
     Function Main(ByVal args() As String) As Integer
-        Dim name As String = "横桟橋設計計算2007"
+        Dim name As String = "Sanbashi"
         Dim exe As String = ""
         Dim ver As String = ""
 
