@@ -182,7 +182,7 @@ Module Draw_BK
             For j = 1 To n1
                 s = CStr(j)
                 sz = Pic_bm.MeasureString(s, Font_S)
-                Pic_bm.DrawString(s, Font_S, Brushes.White, Knt_Px(0) - sz.Width - 2, Knt_Py(Get_Pos(1, j)) - sz.Height / 2)
+                Pic_bm.DrawString(s, Font_S, Brushes.White, Knt_Px(0) - sz.Width - 12, Knt_Py(Get_Pos(1, j)) - sz.Height / 2)
             Next
             '延長
             y1 = Knt_Py(0) + 30

@@ -10,6 +10,8 @@ Public Class ProgressDialog
     ''' </summary>
     Public Sub New(ByVal caption As String, ByVal doWork As System.ComponentModel.DoWorkEventHandler, ByVal maximum As Integer)
         InitializeComponent()
+        ' Mono drops the caption height from ClientSize when FormBorderStyle follows it (no control box).
+        Me.ClientSize = New System.Drawing.Size(360, 72)
 
         Me.Text = caption
         ProgressBar1.Minimum = 0
@@ -33,7 +35,8 @@ Public Class ProgressDialog
         If e.Error IsNot Nothing Then
             MsgBox(e.Error.Message, MsgBoxStyle.Critical, Me.Text)
         End If
-        Me.Close()
+        ' Mono ignores Close() while another modal form (the owner) is the active form.
+        Me.DialogResult = DialogResult.OK
     End Sub
 
 End Class

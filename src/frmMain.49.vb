@@ -393,14 +393,14 @@ Partial Public Class frmMain
         Call Grid.Set_GridofCol_ComboBox(3, "休止時|作業時")
         Call Grid.Set_GridofCol_Button(6, "設定")
         Set_Grid_Common(Grid)
-        Grid.ColumnHeadersHeight = 20
+        Grid.ColumnHeadersHeight = 28
         Grid.RowHeadersWidth = 30
         Grid.Columns(0).HeaderText = "位置(m)"
         Grid.Columns(1).HeaderText = "荷重(kN)"
         Grid.Columns(2).HeaderText = "クレーン"
         Grid.Columns(3).HeaderText = "状態"
-        Grid.Columns(4).HeaderText = "水平力(kN)"
-        Grid.Columns(5).HeaderText = "ﾓｰﾒﾝﾄ(kN･m)"
+        Grid.Columns(4).HeaderText = "水平力" & vbCrLf & "(kN)"
+        Grid.Columns(5).HeaderText = "ﾓｰﾒﾝﾄ" & vbCrLf & "(kN･m)"
         Grid.Columns(6).HeaderText = "荷重"
         Grid.Columns(0).Width = 58
         Grid.Columns(1).Width = 58
