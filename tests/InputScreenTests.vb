@@ -6,7 +6,7 @@
 Public Class InputScreenTests
 
     ''' <summary>The program's main window (its default instance on this thread), shown.</summary>
-    Private Shared Function Main() As frmMain
+    Friend Shared Function Main() As frmMain
         If Global.Sanbashi.My.MyProject.Forms.m_frmMain Is Nothing Then
             ChDir(LicenceTests.StartFolder())
             Global.Sanbashi.My.MyProject.Forms.frmMain.Show()
@@ -16,19 +16,19 @@ Public Class InputScreenTests
     End Function
 
     ''' <summary>Runs a private handler of frmMain as its control would.</summary>
-    Private Shared Sub Raise(ByVal handler As String, ByVal sender As Object, ByVal e As EventArgs)
+    Friend Shared Sub Raise(ByVal handler As String, ByVal sender As Object, ByVal e As EventArgs)
         Dim m = GetType(frmMain).GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public)
         m.Invoke(Main, {sender, e})
     End Sub
 
     ''' <summary>Types text into a text box of frmMain and leaves it.</summary>
-    Private Shared Sub TypeText(ByVal t As TextBox, ByVal text As String)
+    Friend Shared Sub TypeText(ByVal t As TextBox, ByVal text As String)
         t.Text = text
         Raise("Txt_gm_Leave", t, EventArgs.Empty)
     End Sub
 
     ''' <summary>Shows input screen i as its toolbar button does (the screen left is stored first).</summary>
-    Private Shared Sub Screen(ByVal i As Integer)
+    Friend Shared Sub Screen(ByVal i As Integer)
         Main.ToolBt(i).Checked = True
         Application.DoEvents()
     End Sub
@@ -37,7 +37,7 @@ Public Class InputScreenTests
     ''' A data set on the basic screen: a 50 m × 20 m PC deck on 4 × 3 piles, allowable-stress
     ''' design, no direction or case ticked. A test before may have left the window on another screen.
     ''' </summary>
-    Private Shared Sub New_Data()
+    Friend Shared Sub New_Data()
         Dim m = Main()
         Screen(0)
         m.Opt_gm0001.Checked = True
@@ -52,9 +52,6 @@ Public Class InputScreenTests
         TypeText(m.Txt_gm0002, "20")
         TypeText(m.Txt_gm0010, "4")
         TypeText(m.Txt_gm0011, "3")
-        ' Num is read by the 上部工 screen and set by no input screen: one receiving beam per pile row.
-        Blgdata.Num(0) = Blgdata.Kihon.KuiCount(0)
-        Blgdata.Num(1) = Blgdata.Kihon.KuiCount(1)
     End Sub
 
     ''' <summary>Types text into a grid cell and moves to another cell, as the user does.</summary>

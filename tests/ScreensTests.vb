@@ -1,3 +1,5 @@
+Imports Sanbashi.Tests.InputScreenTests
+
 ''' <summary>
 ''' The input screens as a new user meets them (issue 11): the gating of the toolbar, the change
 ''' marking, the dialogs opened from the screens (frmPYat, frmKuiNum, frmChinka), the side windows,
@@ -7,46 +9,9 @@
 <Collection("PIR_PATH")>
 Public Class ScreensTests
 
-    Private Shared Function Main() As frmMain
-        If Global.Sanbashi.My.MyProject.Forms.m_frmMain Is Nothing Then
-            ChDir(LicenceTests.StartFolder())
-            Global.Sanbashi.My.MyProject.Forms.frmMain.Show()
-            Application.DoEvents()
-        End If
-        Return Global.Sanbashi.My.MyProject.Forms.frmMain
-    End Function
-
-    Private Shared Sub Raise(ByVal handler As String, ByVal sender As Object, ByVal e As EventArgs)
-        Dim m = GetType(frmMain).GetMethod(handler, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public)
-        m.Invoke(Main, {sender, e})
-    End Sub
-
-    Private Shared Sub TypeText(ByVal t As TextBox, ByVal text As String)
-        t.Text = text
-        Raise("Txt_gm_Leave", t, EventArgs.Empty)
-    End Sub
-
-    Private Shared Sub Screen(ByVal i As Integer)
-        Main.ToolBt(i).Checked = True
-        Application.DoEvents()
-    End Sub
-
-    ''' <summary>50 m × 20 m PC deck on 4 × 3 piles, allowable stress, no direction or case ticked.</summary>
+    ''' <summary>The data set of InputScreenTests, with the basic screen stored by leaving it once.</summary>
     Private Shared Sub New_Data()
-        Dim m = Main()
-        Screen(0)
-        m.Opt_gm0001.Checked = True
-        m.Opt_gm0008.Checked = True
-        For d As Integer = 0 To 3
-            m.Chk_gm01(d).Checked = False
-            For j As Integer = 0 To 6
-                m.Chk_gm00(d, j).Checked = False
-            Next
-        Next
-        TypeText(m.Txt_gm0001, "50")
-        TypeText(m.Txt_gm0002, "20")
-        TypeText(m.Txt_gm0010, "4")
-        TypeText(m.Txt_gm0011, "3")
+        InputScreenTests.New_Data()
         Screen(1)
         Screen(0)
     End Sub
