@@ -146,41 +146,20 @@ Partial Public Class frmKuiSun
     ''' コンクリート被覆の鉄筋グリッド（2行×2列）　行 0:段数 1:本数　列 0:上部 1:下部
     ''' </summary>
     Private Sub Set_Grid_Hkyo_C(ByVal Grid As GARDENIA_GRID)
-        Dim i As Integer
-        Grid.Set_GridofRowCount_TxtAll(2)
-        Grid.AllowUserToAddRows = False
-        Grid.AllowUserToDeleteRows = False
-        Grid.AllowUserToResizeRows = False
-        Grid.AllowUserToResizeColumns = False
-        Grid.BorderStyle = BorderStyle.None
-        Grid.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
-        Grid.RowHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft
-        Grid.ColumnHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-        Grid.ColumnHeadersHeight = 20
-        Grid.RowHeadersWidth = 112
-        Grid.Columns(0).HeaderText = "上部"
-        Grid.Columns(1).HeaderText = "下部"
-        Grid.RowCount = 2
-        Grid.Rows(0).HeaderCell.Value = "段数      (段)"
-        Grid.Rows(1).HeaderCell.Value = "本数   (本/段)"
-        Dim h As Integer = Grid.ColumnHeadersHeight
-        For i = 0 To Grid.RowCount - 1
-            Grid.Rows(i).Height = 16
-            h += Grid.Rows(i).Height
-        Next i
-        For i = 0 To Grid.ColumnCount - 1
-            Grid.Columns(i).Width = 60
-            Grid.Set_KetaMoji(i, "##0", True)
-        Next i
-        Grid.Width = Grid.RowHeadersWidth + Grid.Columns(0).Width * 2
-        Grid.Height = h
-        Grid.GARDENIA_EnterFlg = True
+        Set_Grid_Hkyo(Grid, {"段数      (段)", "本数   (本/段)"})
     End Sub
 
     ''' <summary>
     ''' 鉄板被覆のスリットグリッド（3行×2列）　行 0:スリット数 1:スリット長 2:スリット幅　列 0:上部 1:下部
     ''' </summary>
     Private Sub Set_Grid_Hkyo_S(ByVal Grid As GARDENIA_GRID)
+        Set_Grid_Hkyo(Grid, {"スリット数  (個)", "スリット長  (mm)", "スリット幅  (mm)"})
+    End Sub
+
+    ''' <summary>
+    ''' 補強のグリッド（RowNames の行×2列、整数）　列 0:上部 1:下部
+    ''' </summary>
+    Private Sub Set_Grid_Hkyo(ByVal Grid As GARDENIA_GRID, ByVal RowNames() As String)
         Dim i As Integer
         Grid.Set_GridofRowCount_TxtAll(2)
         Grid.AllowUserToAddRows = False
@@ -195,12 +174,10 @@ Partial Public Class frmKuiSun
         Grid.RowHeadersWidth = 112
         Grid.Columns(0).HeaderText = "上部"
         Grid.Columns(1).HeaderText = "下部"
-        Grid.RowCount = 3
-        Grid.Rows(0).HeaderCell.Value = "スリット数  (個)"
-        Grid.Rows(1).HeaderCell.Value = "スリット長  (mm)"
-        Grid.Rows(2).HeaderCell.Value = "スリット幅  (mm)"
+        Grid.RowCount = RowNames.Length
         Dim h As Integer = Grid.ColumnHeadersHeight
         For i = 0 To Grid.RowCount - 1
+            Grid.Rows(i).HeaderCell.Value = RowNames(i)
             Grid.Rows(i).Height = 16
             h += Grid.Rows(i).Height
         Next i
