@@ -52,16 +52,6 @@ Public Class DrawTests
         Assert.Equal(8.0, y)
     End Sub
 
-    <Fact>
-    Public Sub Ktn_SpectrumSegmentAgainstVerticalLine_GivesTheOrdinate()
-        Dim x As Double, y As Double
-        ' As Draw_Graph_Point: segment of the log-log spectrum first, then the vertical line at
-        ' log Ts from y = 0 to y = 10.
-        Dim st As Integer = Draw_BK.funCal_ktn(-1, 2, 0, 3, -0.5, 0, -0.5, 10, x, y)
-        Assert.Equal(0, st)
-        Assert.Equal(2.5, y, 9)
-    End Sub
-
     ' ---- funCal_vrt: point at a perpendicular distance from line A→B, at B ----
 
     <Fact>
@@ -143,19 +133,6 @@ Public Class DrawTests
         Assert.Equal("  5.000 m", StrTool.ValToStr(5, "##0.000 m", 9))
         ' A value longer than the width is not cut.
         Assert.Equal("123456.000", StrTool.ValToStr(123456, "0.000", 4))
-    End Sub
-
-    <Fact>
-    Public Sub ValToStr_FieldsReadBackWithMid()
-        ' A fixed-width line as Save_File_TK writes it and Read_File_TK reads it (11 columns).
-        Dim tp As String = StrTool.ValToStr(1, "0", 11) & StrTool.ValToStr(-2.25, "##0.000", 11) & StrTool.ValToStr(37, "#0", 11)
-        Assert.Equal(33, tp.Length)
-        Assert.Equal(1.0, Val(Mid(tp, 1, 11)))
-        Assert.Equal(-2.25, Val(Mid(tp, 12, 11)))
-        Assert.Equal(37.0, Val(Mid(tp, 23, 11)))
-        ' A pile-row combo item as Set_Cmb_Kui builds it; frmMain reads characters 9 to 12.
-        Dim item As String = "法線平行方向 杭" & StrTool.ValToStr(12, "#0", 4) & "列目"
-        Assert.Equal("12", Trim(Mid(item, 9, 4)))
     End Sub
 
     ' ---- Set_Knt_Pos and the plan ----

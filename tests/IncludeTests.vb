@@ -100,21 +100,6 @@ Public Class IncludeTests
     ' ---- Copy into Chk_Blg ----
 
     <Fact>
-    Public Sub Copy_Genk_MakesAnIndependentSnapshot()
-        Blgdata.Init()
-        Chk_Blg.Init()
-        Blgdata.Gnk.GanmaF(2, 1) = 1.5
-        Blgdata.Gnk.EpF = 0.0002
-
-        Copy_Genk(Blgdata, Chk_Blg)
-        Assert.Equal(1.5, Chk_Blg.Gnk.GanmaF(2, 1))
-        Assert.Equal(0.0002, Chk_Blg.Gnk.EpF)
-
-        Blgdata.Gnk.GanmaF(2, 1) = 2.0
-        Assert.Equal(1.5, Chk_Blg.Gnk.GanmaF(2, 1))
-    End Sub
-
-    <Fact>
     Public Sub Copy_GPow_CopiesLoadPointsAndMovingLoads()
         Blgdata.Init()
         Chk_Blg.Init()

@@ -135,6 +135,8 @@ Public Class LicenceTests
                      End Sub)
 
             Assert.True(SP_MODE < 0)
+            ' frmMain_FormClosing skips ChkPirData and the save prompt only for SP_MODE = -1.
+            Assert.NotEqual(-1, SP_MODE)
             Assert.Equal(0, NetMode)
         Finally
             File.Delete(Path.Combine(PIR_PATH, "NetKey.DAT"))
@@ -168,19 +170,6 @@ Public Class LicenceTests
         ' progress): only the licence message appears.
         Assert.Equal({"プロテクト確認"}, shown.ToArray())
         Assert.True(SP_MODE < 0)
-    End Sub
-
-    <Fact>
-    Public Sub Refusal_keeps_the_save_prompt_at_close()
-        g_WebLicense = New AECLicense2.Class1
-        RunOnSta(Sub()
-                     Using owner As New Form
-                         Chk_Protect_Attest(owner)
-                     End Using
-                 End Sub)
-
-        ' frmMain_FormClosing skips ChkPirData and the save prompt only for SP_MODE = -1.
-        Assert.NotEqual(-1, SP_MODE)
     End Sub
 
     <Fact>

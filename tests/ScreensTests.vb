@@ -3,8 +3,8 @@ Imports Sanbashi.Tests.InputScreenTests
 ''' <summary>
 ''' The input screens as a new user meets them (issue 11): the gating of the toolbar, the change
 ''' marking, the dialogs opened from the screens (frmPYat, frmKuiNum, frmChinka), the side windows,
-''' the row buttons and copy buttons, and the paths that failed when tried (RC 上部工 with no
-''' direction, the girder-length page shown for the first time).
+''' the row buttons and copy buttons, RC 上部工 with no direction and the girder-length page
+''' shown for the first time.
 ''' </summary>
 <Collection("PIR_PATH")>
 Public Class ScreensTests

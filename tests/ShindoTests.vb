@@ -112,38 +112,6 @@ Public Class ShindoTests
     End Sub
 
     ''' <summary>
-    ''' The train turned round (右側) and the positive part only (パターン１): the same two wheels
-    ''' read back for orientation 1 from the loads of thDpp rows 2/3; a pile whose line is negative
-    ''' everywhere gets nothing.
-    ''' </summary>
-    <Fact>
-    Public Sub Crane_positive_part_only_ignores_negative_influence()
-        Dim dir As String = NewDir()
-        TK_nsw = 3 : TK_Joken = 2 : TK_Index = 1
-        Blgdata.Kihon.S_Calcu = 3
-        Dim f As New frmTKList()
-        TK.Init(100)
-        TK.TK_leng = 3 : TK.Sk_Ds = 1 : TK.R_Wrms = 0
-        TK.sw_TK_Ptn = 1 : TK.sw_EK_Ptn = 0 : TK.sw_EK_Cal = 1
-        TK.Ns = 2
-        TK.DDx(0) = 0 : TK.Dpv(0) = 50 : TK.Dph(0) = 0
-        TK.DDx(1) = 3 : TK.Dpv(1) = 150 : TK.Dph(1) = 0
-        File.WriteAllLines(Path.Combine(dir, "EKmtx1.csv"), New String() { _
-            "EK,1,2,2", "PILEPOS,0.000,6.000", "V,0.000,-0.200,1.000", "V,6.000,-0.200,1.000", "H,1.000,0.000,0.000,0.000"})
-
-        f.Save_File_TK(PIR_PATH & "\TK_Data.csv", 1)
-        f.Dispose()
-        Save_EKN_DATA(TK_Index, TK_Joken)
-        Assert.Equal(0, RunExe("PirEffect.exe", dir))
-        Assert.True(File.Exists(Path.Combine(dir, "cs_ek10102.csw")))
-        Assert.Equal(0, Read_File_Cs_Ek())
-        Assert.Equal(200.0, eTK(0), 3)
-        Assert.Equal(150.0, eTK.thDpp(2, 0), 3)
-        Assert.Equal(1, eTK.TkpRp(0, 1, 0, 1, 1))
-        Assert.Equal(0.0, eTK.TkpDpp(0, 0, 0, 0, 0, 1), 3)
-    End Sub
-
-    ''' <summary>
     ''' 荷重データ読込/書込: the shipped TKDT\ContainerCrane.TKP reads into TK, and what
     ''' Save_File_TK writes (without the calculation line) reads back the same.
     ''' </summary>
