@@ -592,6 +592,9 @@ Public Class GARDENIA_GRID
     ''' <summary>データを入れた後、全セルの色を編集可否に合わせ直す。</summary>
     Public Sub Set_GridofCellEditData()
         Set_GridofCellEditColor(0, Me.Columns.Count - 1)
+        ' Mono は大きさが変わった時だけ描き始めの行を決め直し、そのとき隠した行も数えるので、行の表示を
+        ' 切り替えた後は隠れた行から描き始めて行が空に見えることがある。データを入れ終えたここで決め直させる。
+        Me.OnResize(EventArgs.Empty)
     End Sub
 
     ' 1 セルの色。編集できないセルだけ色を付け、編集できるセルは自分が付けた色だけ戻す

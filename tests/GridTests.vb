@@ -252,6 +252,38 @@ Public Class GridTests
                       End Sub)
     End Sub
 
+    ' 計算条件のグリッドのように高さを表示行に合わせたグリッドで、行の表示を入れ替えた後も表示行が描かれる。
+    <Fact>
+    Public Sub A_row_shown_after_the_rows_were_swapped_and_the_grid_resized_is_drawn()
+        RunSta(Sub()
+                   Using f As New Form With {.Width = 800, .Height = 320}
+                       Dim g As New AEC_GRID With {.Location = New Point(0, 0), .Size = New Size(300, 48), .BorderStyle = BorderStyle.None}
+                       f.Controls.Add(g)
+                       g.AllowUserToAddRows = False
+                       g.Set_GridofRowCount_TxtAll(2)
+                       g.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
+                       g.ColumnHeadersHeight = 28
+                       g.RowCount = 4
+                       For r As Integer = 0 To 3
+                           g.Rows(r).Height = 20
+                           g.Rows(r).Cells(0).Value = "WWWWWW"
+                           g.Rows(r).Visible = (r = 3)
+                       Next
+                       f.Show()
+                       Application.DoEvents()
+                       g.Width = 400
+                       g.Rows(0).Visible = True
+                       g.Rows(3).Visible = False
+                       g.Set_GridofCellEditData()
+                       Application.DoEvents()
+                       Using bmp As New Bitmap(g.Width, g.Height)
+                           g.DrawToBitmap(bmp, New Rectangle(Point.Empty, g.Size))
+                           Assert.True(DarkPixels(bmp, New Rectangle(g.RowHeadersWidth, 28, 150, 20)) > 10, "row text")
+                       End Using
+                   End Using
+               End Sub)
+    End Sub
+
     Private Shared Function DarkPixels(bmp As Bitmap, r As Rectangle) As Integer
         Dim n As Integer = 0
         For x As Integer = r.Left To r.Right - 1
