@@ -42,7 +42,7 @@ Public Class CalcTests
     ' 30 m × 20 m deck, 3 pile lines × 4 rows of φ800×12 steel pipes, directions 直角1 (k=0) and
     ' 平行1 (k=1) with 常時 and 地震時. Pile(2).KRow(1) has a concrete encasement, Pile(2).KRow(4) a
     ' steel plate.
-    Private Shared Sub EnterData()
+    Friend Shared Sub EnterData()
         Blgdata.Init()
         With Blgdata.Kihon
             .B_Length = 30 : .B_Width = 20 : .Jobu_Up = 3.0 : .Jobu_Dw = 1.5
@@ -89,7 +89,7 @@ Public Class CalcTests
     End Sub
 
     ' MenuItem_CalRun_Click behind the licence check (frmMain.3.vb:655-790), without the forms.
-    Private Shared Function CalRun() As Integer
+    Friend Shared Function CalRun() As Integer
         If Chk_Data() = 1 Then Return -1
         Blgdata.Kihon.S_Calcu = 0
         FILE_IO.SaveFileAs("PIR_WIN.CAL", 1)

@@ -7,7 +7,6 @@ Imports System.Diagnostics
 Public Class RsltTests
     Implements IDisposable
 
-    Private Shared ReadOnly RtoK() As Integer = {1, 3, 0, 2}
     Private WorkDir As String = ""
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -36,75 +35,16 @@ Public Class RsltTests
         WorkDir = d
     End Sub
 
-    ' 30 m × 20 m deck, 3 pile lines × 4 rows of φ800×12 steel pipes; only 法線直角方向1 (k = 0, tab r = 2)
-    ' is calculated, with 常時 and 地震時. In its frame (Pile(2).KRow(1..4)) pile 1 is encased in
-    ' concrete and pile 4 has a steel plate.
+    ' The data set of CalcTests with only 法線直角方向1 (k = 0, tab r = 2) calculated, with 常時 and 地震時.
+    ' In its frame (Pile(2).KRow(1..4)) pile 1 is encased in concrete and pile 4 has a steel plate.
     Private Shared Sub EnterData()
-        Blgdata.Init()
-        With Blgdata.Kihon
-            .B_Length = 30 : .B_Width = 20 : .Jobu_Up = 3.0 : .Jobu_Dw = 1.5
-            .F_Suishin = -10 : .B_Suishin = -10
-            .KuiCount(0) = 3 : .KuiCount(1) = 4
-            ReDim .T_Kui(4) : ReDim .Y_Kui(5)
-            .T_Kui(1) = 5 : .T_Kui(2) = 15 : .T_Kui(3) = 25
-            .Y_Kui(1) = 2 : .Y_Kui(2) = 7 : .Y_Kui(3) = 12 : .Y_Kui(4) = 17
-            .S_Sekkei = 0
-            .sw_Cal(0) = 1
-            .Pattern(0, 0) = 1 : .Pattern(0, 1) = 1
-            .HoH(0) = 1
-            .Fck = 24
-        End With
-        Blgdata.Cal.Jsn_H11(0, 0) = 0.2
-
-        ReDim Pile(3)
-        For x As Integer = 0 To 3
-            ReDim Pile(x).KRow(4)
-            For j As Integer = 0 To 4
-                Pile(x).KRow(j).Set_Pile_Array(0)
-                With Pile(x).KRow(j)
-                    .Kui.Kuikei = 800 : .Kui.Atsusa(0) = 12 : .Kui.length = 35 : .Kui.kui(0) = 0
-                    .Doso.Np = 1 : .Doso.Hyoko(0) = -10 : .Doso.N0(0) = 20
-                End With
-            Next
-        Next
-        With Pile(2).KRow(1).Hky
-            .sw_Hokyo = 1 : .Hyoko(0) = 1.0 : .Hyoko(1) = -3.0
-            .Atsu_C = 150 : .TK_Num = 16 : .YkKb = 70 : .Tekkn = 4 : .sw_TK = 1
-            .Std_j = 19 : .Std_h = 150 : .TKDan(0) = 2 : .TKDan(1) = 2 : .TKHon(0) = 8 : .TKHon(1) = 8
-        End With
-        With Pile(2).KRow(4).Hky
-            .sw_Hokyo = 2 : .Hyoko(0) = 1.0 : .Hyoko(1) = -3.0
-            .Atsu_S = 9 : .Yst_nd = 6 : .YstTgn = 100 : .Kzi = 1
-            .Slt_N(0) = 4 : .Slt_N(1) = 4 : .Slt_L(0) = 100 : .Slt_L(1) = 100
-        End With
+        CalcTests.EnterData()
+        Blgdata.Kihon.sw_Cal(1) = 0
     End Sub
 
-    Private Shared Sub RunExe(name As String)
-        Using ps As Process = Process.Start(name)
-            ps.WaitForExit()
-        End Using
-    End Sub
-
-    ' The loop of MenuItem_CalRun_Click (frmMain.3.vb:715-760) for the switched-on directions.
+    ' MenuItem_CalRun_Click behind the licence check, as CalcTests runs it.
     Private Shared Sub CalRun()
-        Assert.NotEqual(1, Chk_Data())
-        FILE_IO.SaveFileAs("PIR_WIN.CAL", 1)
-        Dim s As Integer = 0
-        For i As Integer = 0 To 3
-            If Blgdata.Kihon.sw_Cal(RtoK(i)) <> 0 Then
-                FILE_IO.Save_CAL_DATA(i, s)
-                s += 1
-                RunExe("PirCreateData.exe")
-                Assert.Equal(0, Chk_Data_Kui(i))
-                RunExe("PirMatrix.exe")
-                Assert.Equal(0, Read_Cal_FLG())
-                HKhn(i).SWC = OpenFile_Hky_kg(i)
-                If HKhn(i).SWC <> 0 Then
-                    Cal_KuiHky(i)
-                    SaveFile_Hky(i, HKhn(i).Sekkei)
-                End If
-            End If
-        Next
+        Assert.Equal(0, CalcTests.CalRun())
     End Sub
 
     ' Shows a new frmRslt on the test UI thread, runs check on it, then presses OK.
