@@ -50,4 +50,18 @@ Module Ctrl_Tool
         If TK_Mj Is Nothing Then Set_tkmj()
     End Sub
 
+    ''' <summary>
+    ''' グリッド共通の外観（行列のサイズ変更・追加削除をさせない、枠線なし、見出しは中央）
+    ''' </summary>
+    Public Sub Set_Grid_Common(ByVal Grid As GARDENIA_GRID)
+        Grid.AllowUserToAddRows = False
+        Grid.AllowUserToDeleteRows = False
+        Grid.AllowUserToResizeRows = False
+        Grid.AllowUserToResizeColumns = False
+        Grid.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Grid.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
+        Grid.RowHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        Grid.ColumnHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+    End Sub
+
 End Module

@@ -33,14 +33,7 @@ Partial Public Class frmKuiSun
         Else
             Grid.Set_GridofCol_ComboBox(5, "SKK400|SKK490|HT570PC")
         End If
-        Grid.AllowUserToAddRows = False
-        Grid.AllowUserToDeleteRows = False
-        Grid.AllowUserToResizeRows = False
-        Grid.AllowUserToResizeColumns = False
-        Grid.BorderStyle = BorderStyle.None
-        Grid.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
-        Grid.RowHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-        Grid.ColumnHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        Set_Grid_Common(Grid)
         Grid.ColumnHeadersHeight = 20
         Grid.RowHeadersWidth = 40
         Grid.Columns(0).HeaderText = "継手位置(m)"
@@ -85,14 +78,7 @@ Partial Public Class frmKuiSun
         Else
             Grid.Set_GridofCol_ComboBox(1, "SKK400|SKK490|HT570PC")
         End If
-        Grid.AllowUserToAddRows = False
-        Grid.AllowUserToDeleteRows = False
-        Grid.AllowUserToResizeRows = False
-        Grid.AllowUserToResizeColumns = False
-        Grid.BorderStyle = BorderStyle.None
-        Grid.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
-        Grid.RowHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-        Grid.ColumnHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        Set_Grid_Common(Grid)
         Grid.ColumnHeadersHeight = 20
         Grid.RowHeadersWidth = 40
         Grid.Columns(0).HeaderText = "継手位置(m)"
@@ -122,14 +108,7 @@ Partial Public Class frmKuiSun
         Grid.GARDENIA_LineMenuFlag = True
         Grid.Set_GridofRowCount_TxtAll(2)
         Grid.Set_GridofCol_ComboBox(1, "充填有|充填無")
-        Grid.AllowUserToAddRows = False
-        Grid.AllowUserToDeleteRows = False
-        Grid.AllowUserToResizeRows = False
-        Grid.AllowUserToResizeColumns = False
-        Grid.BorderStyle = BorderStyle.None
-        Grid.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
-        Grid.RowHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-        Grid.ColumnHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+        Set_Grid_Common(Grid)
         Grid.ColumnHeadersHeight = 20
         Grid.RowHeadersWidth = 35
         Grid.Columns(0).HeaderText = "標高(m)"
@@ -162,14 +141,8 @@ Partial Public Class frmKuiSun
     Private Sub Set_Grid_Hkyo(ByVal Grid As GARDENIA_GRID, ByVal RowNames() As String)
         Dim i As Integer
         Grid.Set_GridofRowCount_TxtAll(2)
-        Grid.AllowUserToAddRows = False
-        Grid.AllowUserToDeleteRows = False
-        Grid.AllowUserToResizeRows = False
-        Grid.AllowUserToResizeColumns = False
-        Grid.BorderStyle = BorderStyle.None
-        Grid.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
+        Set_Grid_Common(Grid)
         Grid.RowHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft
-        Grid.ColumnHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
         Grid.ColumnHeadersHeight = 20
         Grid.RowHeadersWidth = 112
         Grid.Columns(0).HeaderText = "上部"

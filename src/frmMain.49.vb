@@ -6,18 +6,11 @@ Partial Public Class frmMain
 
 #Region "グリッドの設定（共通）"
     ''' <summary>
-    ''' グリッド共通の外観（行列のサイズ変更・追加削除をさせない、枠線なし）
+    ''' グリッド共通の外観（Ctrl_Tool.Set_Grid_Common）、セル単位で選択
     ''' </summary>
     Private Sub Set_Grid_Common(ByVal Grid As GARDENIA_GRID)
-        Grid.AllowUserToAddRows = False
-        Grid.AllowUserToDeleteRows = False
-        Grid.AllowUserToResizeRows = False
-        Grid.AllowUserToResizeColumns = False
-        Grid.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Ctrl_Tool.Set_Grid_Common(Grid)
         Grid.SelectionMode = DataGridViewSelectionMode.CellSelect
-        Grid.ColumnHeadersHeightSizeMode = DataGridViewColumnHeadersHeightSizeMode.DisableResizing
-        Grid.RowHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-        Grid.ColumnHeadersDefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
     End Sub
 
     ''' <summary>
