@@ -96,7 +96,7 @@ Module Cal_Hky
         For Each f As Double() In HkyKg(r)
             Dim c As Integer = CInt(f(0)), i As Integer = CInt(f(1))
             If i < 1 Or i > Lines.Length Then Continue For
-            Dim v() As Double = Cal_Hky_Row(Pile(Lines(i - 1)).KRow(Rows(i - 1)), c, f(2), f(3), f(4), f(5), f(6))
+            Dim v() As Double = Cal_Hky_Row(FILE_IO.Cal_Pile(Lines(i - 1), Rows(i - 1)), c, f(2), f(3), f(4), f(5), f(6))
             If v Is Nothing Then Continue For
             v(Sk_Pile) = i : v(Sk_Line) = Lines(i - 1) : v(Sk_Row) = Rows(i - 1)
             Out.AddRange(v)

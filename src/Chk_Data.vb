@@ -51,7 +51,7 @@ Module Data_Chk
                     Err.Add(nm & "の杭データがありません")
                     Continue For
                 End If
-                With Pile(Lines(i)).KRow(Rows(i))
+                With FILE_IO.Cal_Pile(Lines(i), Rows(i))
                     If .Kui.Kuikei <= 0 Then
                         Err.Add(nm & "の杭径を入力して下さい")
                     ElseIf .Kui.Atsusa Is Nothing OrElse .Kui.Atsusa(0) <= 0 OrElse 2 * .Kui.Atsusa(0) >= .Kui.Kuikei Then

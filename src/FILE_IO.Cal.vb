@@ -2,14 +2,22 @@ Imports System.IO
 ''' <summary>
 ''' 外部計算プログラム（PirCreateData.exe / PirMatrix.exe / PirChkList.exe / PirPrint.exe）へ渡すファイルの作成と、
 ''' 杭設計用外部データ(CSV)の作成。ファイルはすべて PIR_PATH（呼出し元がカレントにしている）に置く。
-''' 形式は /work/notes/calc-files.md の表のとおり（Shift-JIS のカンマ区切り、先頭はレコード名）。
+''' 形式は Shift-JIS のカンマ区切りで、先頭はレコード名。計算条件ファイル PIR_CAL.DAT（Save_CAL_DATA）:
+'''   CAL,r,k,s,S_Calcu,S_Sekkei,k_sw　　方向(行)番号、モデル番号、計算する方向の通し番号、計算モード、設計法
+'''   DIRNAME,方向名
+'''   DECK,上部工天端高,下端高,スパン(m),負担幅(m),上部工自重(kN),前面水深,背面水深
+'''   SEIS,設計震度
+'''   CASE,c,検討する(1/0),ケース名,水平力 H(kN),鉛直力 V(kN)　　c = 0..6、V は上部工自重を除く他外力
+'''   PILE,骨組の杭番号,杭列,行,位置(m),杭径(mm),杭厚(mm),ヤング係数(kN/mm2),杭長(m),傾斜(°),杭種,
+'''        kh(kN/m3),N値,補強(0/1/2),補強上限,補強下限,海底面標高　　kh・N値は第１層の値
+'''   END
 ''' </summary>
 Partial Module FILE_IO
 
     ''' <summary>RC上部工の単位体積重量 (kN/m3)：上部工自重の算定に用いる</summary>
     Public Const Cal_GammaRC As Double = 24.5
 
-    ''' <summary>方向(行)番号 r からモデル番号 k への対応 (calc.md §0)</summary>
+    ''' <summary>方向(行)番号 r (0:平行1 1:平行2 2:直角1 3:直角2) からモデル番号 k (0:直角1 1:平行1 2:直角2 3:平行2) への対応</summary>
     Public ReadOnly Cal_R2K() As Integer = {1, 3, 0, 2}
 
     ''' <summary>モデル番号 k の方向名</summary>
@@ -86,6 +94,35 @@ Partial Module FILE_IO
     End Sub
 
     '*******************************************************************************
+    '　　機能：	杭 (x, j) について画面が示すデータ。コピーのスイッチが 0 の項目は、どの杭列（行）も
+    '　　　　　	コピー元 Nm_cpy + 1 の値を示す：杭寸法 sw_cpy_Kui(0)、補強 sw_cpy_Kui(1)（杭列）、
+    '　　　　　	土層 sw_cpy_Dos(0)（杭列）・(1)（行）。第１層の標高は地表面計算で杭ごとに決まる杭自身の値。
+    '*******************************************************************************
+    Public Function Cal_Pile(ByVal x As Integer, ByVal j As Integer) As Pile_Shgn_Data
+        Dim p As Pile_Shgn_Data = Pile(x).KRow(j)
+        p.Kui = Pile(Cal_Cpy(Blgdata.sw_cpy_Kui(0), Blgdata.Nm_cpy_Kui(0), x)).KRow(j).Kui
+        p.Hky = Pile(Cal_Cpy(Blgdata.sw_cpy_Kui(1), Blgdata.Nm_cpy_Kui(1), x)).KRow(j).Hky
+        p.Doso = Pile(Cal_Cpy(Blgdata.sw_cpy_Dos(0), Blgdata.Nm_cpy_Dos(0), x)).KRow(Cal_Cpy(Blgdata.sw_cpy_Dos(1), Blgdata.Nm_cpy_Dos(1), j)).Doso
+        Return p
+    End Function
+
+    Private Function Cal_Cpy(ByVal sw As Integer, ByVal Nm As Integer, ByVal x As Integer) As Integer
+        If sw = 0 Then Return Nm + 1
+        Return x
+    End Function
+
+    '*******************************************************************************
+    '　　機能：	方向 k・ケース c の他外力のスロット Sh_Kju(k, g)：ケースごとのページのうち、
+    '　　　　　	他外力の画面がそのケースで最初に示す向き（常時 0、地震時 1,2、クレーン設置時 3,4、
+    '　　　　　	クレーン設置時（地震時）5,6、牽引時 7、接岸時 8、暴風時 9,10）
+    '*******************************************************************************
+    Public Function Cal_KjuSlot(ByVal k As Integer, ByVal c As Integer) As Integer
+        Dim g As Integer = New Integer() {0, 1, 3, 5, 7, 8, 9}(c)
+        If (c = 1 Or c = 2 Or c = 3 Or c = 6) And Blgdata.Kihon.sw_gHk(k) <> 0 And Blgdata.Kihon.gKt_Hk(k) <> 0 Then g += 1
+        Return g
+    End Function
+
+    '*******************************************************************************
     '　　機能：	計算条件ファイル(PIR_CAL.DAT)の作成（スタンドアロン専用）
     '　引　　数	：  r  方向(行)番号 0:平行1 1:平行2 2:直角1 3:直角2
     '　　　　　	：  s  計算する方向の通し番号
@@ -109,18 +146,6 @@ Partial Module FILE_IO
         Wdeck = Span * Trib * (Blgdata.Kihon.Jobu_Up - Blgdata.Kihon.Jobu_Dw) * Cal_GammaRC
         kh = Cal_Kh(k)
 
-        ' クレーン等の集中荷重（他外力）の合計
-        Vc = 0 : Hc = 0
-        Try
-            For g = 0 To 10
-                For i = 0 To Blgdata.GPw.Sh_Kju(k, g).GPNum - 1
-                    Vc += Blgdata.GPw.Sh_Kju(k, g).Kaju(i)
-                    Hc += Blgdata.GPw.Sh_Kju(k, g).HKju(i)
-                Next
-            Next
-        Catch ex As Exception
-        End Try
-
         Cal_FramePiles(k, Lines, Rows, Pos)
 
         Using wr As New StreamWriter(PIR_PATH & "\PIR_CAL.DAT", False, Cal_SJIS())
@@ -130,32 +155,41 @@ Partial Module FILE_IO
                          Cal_F(Wdeck) & "," & Cal_F(Blgdata.Kihon.F_Suishin) & "," & Cal_F(Blgdata.Kihon.B_Suishin))
             wr.WriteLine("SEIS," & Cal_F(kh))
             For c = 0 To 6
+                ' そのケースのページに入力された集中荷重（他外力）の合計
+                Vc = 0 : Hc = 0
+                g = Cal_KjuSlot(k, c)
+                Try
+                    For i = 0 To Blgdata.GPw.Sh_Kju(k, g).GPNum - 1
+                        Vc += Blgdata.GPw.Sh_Kju(k, g).Kaju(i)
+                        Hc += Blgdata.GPw.Sh_Kju(k, g).HKju(i)
+                    Next
+                Catch ex As Exception
+                End Try
+                H = Hc : V = Vc
                 Select Case c
-                    Case 1 : H = kh * Wdeck : V = 0
-                    Case 2 : H = Hc : V = Vc
-                    Case 3 : H = Hc + kh * (Wdeck + Vc) : V = Vc
-                    Case 4 : H = Blgdata.GPw.Kenin(w) : V = 0
-                    Case 5 : H = Blgdata.GPw.Setgn(w) : V = 0
-                    Case Else : H = 0 : V = 0
+                    Case 1, 3 : H += kh * (Wdeck + Vc)
+                    Case 4 : H += Blgdata.GPw.Kenin(w)
+                    Case 5 : H += Blgdata.GPw.Setgn(w)
                 End Select
                 wr.WriteLine("CASE," & c & "," & IIf(Blgdata.Kihon.Pattern(k, c) <> 0, 1, 0) & "," & Cal_CaseName(r, c) & "," & Cal_F(H) & "," & Cal_F(V))
             Next
             For i = 0 To Pos.Length - 1
-                Dim p As Pile_Shgn_Data = Pile(Lines(i)).KRow(Rows(i))
+                Dim p As Pile_Shgn_Data = Cal_Pile(Lines(i), Rows(i))
                 Dim khs As Double = 0, n0 As Double = 0, top As Double
                 Dim hky As Integer = 0, ht As Double = 0, hb As Double = 0
-                top = Cal_Seabed(p, Pos(i))
+                top = Cal_Seabed(Lines(i), Rows(i), Pos(i))
                 Try
                     If p.Doso.Np > 0 Then
-                        khs = p.Doso.KH(0) : n0 = p.Doso.N0(0)
+                        khs = p.Doso.KH(1) : n0 = p.Doso.N0(1)
                     End If
                 Catch ex As Exception
                 End Try
                 If Not p.Hky.Hyoko Is Nothing Then
                     hky = p.Hky.sw_Hokyo : ht = p.Hky.Hyoko(0) : hb = p.Hky.Hyoko(1)
                 End If
+                ' ヤング係数は frmKuiSun の入力値（未入力なら鋼材の 200 kN/mm2）
                 wr.WriteLine("PILE," & (i + 1) & "," & Lines(i) & "," & Rows(i) & "," & Cal_F(Pos(i)) & "," & Cal_F(p.Kui.Kuikei) & "," & _
-                             Cal_F(p.Kui.Atsusa(0)) & ",200," & Cal_F(p.Kui.length) & "," & Cal_F(p.Kui.Keisya) & "," & p.Kui.kui(0) & "," & _
+                             Cal_F(p.Kui.Atsusa(0)) & "," & Cal_F(IIf(p.Kui.m_dEss > 0, p.Kui.m_dEss, 200)) & "," & Cal_F(p.Kui.length) & "," & Cal_F(p.Kui.Keisya) & "," & p.Kui.kui(0) & "," & _
                              Cal_F(khs) & "," & Cal_F(n0) & "," & hky & "," & Cal_F(ht) & "," & Cal_F(hb) & "," & Cal_F(top))
             Next
             wr.WriteLine("END")
@@ -164,11 +198,12 @@ Partial Module FILE_IO
     End Sub
 
     '*******************************************************************************
-    '　　機能：	杭位置の海底面標高（土層の上面、なければ設計水深の勾配から）
+    '　　機能：	杭位置の海底面標高（第１層の上面、なければ設計水深の勾配から）
     '*******************************************************************************
-    Private Function Cal_Seabed(ByRef p As Pile_Shgn_Data, ByVal x As Double) As Double
+    Private Function Cal_Seabed(ByVal xl As Integer, ByVal j As Integer, ByVal x As Double) As Double
         Try
-            If p.Doso.Np > 0 Then Return p.Doso.Hyoko(0)
+            If Pile(xl).KRow(j).Doso.Np > 0 Then Return Pile(xl).KRow(j).Doso.Hyoko(1)
+            If Cal_Pile(xl, j).Doso.Np > 0 Then Return Cal_Pile(xl, j).Doso.Hyoko(1)
         Catch ex As Exception
         End Try
         Dim x0 As Double = Blgdata.Kihon.KobaiPos(0), x1 As Double = Blgdata.Kihon.KobaiPos(1)
@@ -186,7 +221,7 @@ Partial Module FILE_IO
         Using wr As New StreamWriter(PIR_PATH & "\" & FileName, False, Cal_SJIS())
             For x = 1 To Blgdata.Kihon.KuiCount(0)
                 For j = 1 To Blgdata.Kihon.KuiCount(1)
-                    With Pile(x).KRow(j).Kui.KKS
+                    With Cal_Pile(x, j).Kui.KKS
                         Dim n As Integer = 0
                         If Not .m_dAs Is Nothing Then n = Math.Min(.m_in, .m_dAs.Length)
                         wr.WriteLine("KUI," & x & "," & j & "," & n)

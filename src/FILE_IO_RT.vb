@@ -2,7 +2,9 @@ Imports System.IO
 ''' <summary>
 ''' 計算結果ファイルの読込み（検討結果一覧 frmRslt・帳票印刷で使う）。
 ''' kekka{r}.dat（PirMatrix.exe の杭ごとの断面力・応力度・支持力・根入れ長）と kekkaH{r}.dat（SaveFile_Hky の杭補強の検討結果）を
-''' RT(r) に読む。形式は /work/notes/calc-files.md のとおり。
+''' RT(r) に読む。kekka{r}.dat の形式（Shift-JIS のカンマ区切り）:
+'''   KEKKA,r,k,ケース数,杭数 ／ NE,杭番号,位置,β,根入れ長,必要根入れ長（杭ごと）
+'''   CASE,c,ケース名,H,V,変位 ／ PK,c,杭番号,位置,N,M,S,σ,σa,押込み力,Ra,変位,Rt（ケースの杭ごと） ／ END
 ''' </summary>
 Module FILE_IO_RT
 

@@ -447,7 +447,7 @@ Partial Public Class frmRslt
             Dim x As Integer = CInt(v(Cal_Hky.Sk_Line)), j As Integer = CInt(v(Cal_Hky.Sk_Row))
             Cmb_hk(d).SelectedIndex = -1
             If x <= UBound(Pile) AndAlso j <= UBound(Pile(x).KRow) Then
-                With Pile(x).KRow(j).Hky
+                With FILE_IO.Cal_Pile(x, j).Hky
                     If .Tekkn >= 0 And .Tekkn < Cmb_hk(d).Items.Count Then Cmb_hk(d).SelectedIndex = .Tekkn
                 End With
             End If

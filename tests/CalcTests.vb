@@ -40,8 +40,10 @@ Public Class CalcTests
     End Function
 
     ' 30 m × 20 m deck, 3 pile lines × 4 rows of φ800×12 steel pipes, directions 直角1 (k=0) and
-    ' 平行1 (k=1) with 常時 and 地震時. Pile(2).KRow(1) has a concrete encasement, Pile(2).KRow(4) a
-    ' steel plate.
+    ' 平行1 (k=1) with 常時 and 地震時. Stored as the screens store it: the copy switches of a new
+    ' data set are off, so the sizes entered on line 1 and the soil of Pile(1).KRow(1) (layers from
+    ' index 1) stand for every pile; the reinforcement is set per line: Pile(2).KRow(1) has a
+    ' concrete encasement, Pile(2).KRow(4) a steel plate.
     Friend Shared Sub EnterData()
         Blgdata.Init()
         With Blgdata.Kihon
@@ -64,12 +66,17 @@ Public Class CalcTests
             ReDim Pile(x).KRow(4)
             For j As Integer = 0 To 4
                 Pile(x).KRow(j).Set_Pile_Array(0)
-                With Pile(x).KRow(j)
-                    .Kui.Kuikei = 800 : .Kui.Atsusa(0) = 12 : .Kui.length = 35 : .Kui.kui(0) = 0
-                    .Doso.Np = 1 : .Doso.Hyoko(0) = -10 : .Doso.N0(0) = 20
-                End With
             Next
         Next
+        For j As Integer = 1 To 4
+            With Pile(1).KRow(j).Kui
+                .Kuikei = 800 : .Atsusa(0) = 12 : .length = 35 : .kui(0) = 0
+            End With
+        Next
+        With Pile(1).KRow(1).Doso
+            .Np = 1 : .Hyoko(1) = -10 : .N0(1) = 20
+        End With
+        Blgdata.sw_cpy_Kui(1) = 1
         With Pile(2).KRow(1).Hky
             .sw_Hokyo = 1 : .Hyoko(0) = 1.0 : .Hyoko(1) = -3.0
             .Atsu_C = 150 : .TK_Num = 16 : .YkKb = 70 : .Tekkn = 4 : .sw_TK = 1
@@ -173,6 +180,33 @@ Public Class CalcTests
     End Sub
 
     <Fact>
+    Public Sub Each_case_takes_the_loads_of_its_own_page_and_the_entered_Young_modulus()
+        NewWorkDir()
+        EnterData()
+        Assert.Equal(0, CalRun())
+        FILE_IO_RT.Read_Result(2)
+        Dim m1 As Double = FILE_IO_RT.RT(2).M(1, 0)
+
+        ' 直角1 (k = 0): 1000 kN on the 常時 page (slot 0), 500 kN on the page of 地震時(陸→海)
+        ' (slot 2), the only seismic direction listed with sw_gHk 1 and gKt_Hk 1.
+        Blgdata.GPw.Sh_Kju(0, 0).GPNum = 1 : Blgdata.GPw.Sh_Kju(0, 0).Kaju(0) = 1000
+        Blgdata.GPw.Sh_Kju(0, 2).GPNum = 1 : Blgdata.GPw.Sh_Kju(0, 2).Kaju(0) = 500
+        Blgdata.Kihon.sw_gHk(0) = 1 : Blgdata.Kihon.gKt_Hk(0) = 1
+        For j As Integer = 1 To 4 : Pile(1).KRow(j).Kui.m_dEss = 100 : Next
+        Assert.Equal(0, CalRun())
+        Assert.Equal(1, FILE_IO_RT.Read_Result(2))
+        Dim a As FILE_IO_RT.Rslt_Data = FILE_IO_RT.RT(2)
+        Assert.Equal(8350.0, a.CaseV(0), 1)
+        Assert.Equal(7850.0, a.CaseV(1), 1)
+        Assert.Equal(0.2 * 7850.0, a.CaseH(1), 1)
+        Dim sumN As Double = 0
+        For i As Integer = 0 To 3 : sumN += a.N(0, i) : Next
+        Assert.Equal(8350.0, sumN, 1)
+        ' A softer pile (E 100 instead of 200 kN/mm2) has a larger β and a smaller head moment.
+        Assert.True(a.M(1, 0) < m1 * 7850.0 / 7350.0 - 1)
+    End Sub
+
+    <Fact>
     Public Sub Concrete_encasement_check_uses_the_transformed_section()
         NewWorkDir()
         EnterData()
@@ -218,7 +252,7 @@ Public Class CalcTests
     Public Sub Chk_Data_error_stops_the_run_and_sets_the_message()
         NewWorkDir()
         EnterData()
-        Pile(2).KRow(3).Kui.Kuikei = 0
+        Pile(1).KRow(3).Kui.Kuikei = 0
 
         Assert.Equal(1, Chk_Data())
         Assert.Equal(1, Chk_Data())           ' no side effects: the second call gives the same answer
@@ -228,7 +262,7 @@ Public Class CalcTests
         Assert.Equal(-1, CalRun())
         Assert.False(File.Exists(Path.Combine(PIR_PATH, "PIR_WIN_SI.CAL")))
 
-        Pile(2).KRow(3).Kui.Kuikei = 800
+        Pile(1).KRow(3).Kui.Kuikei = 800
         Blgdata.Kihon.sw_Cal(0) = 0 : Blgdata.Kihon.sw_Cal(1) = 0
         Assert.Equal(1, Chk_Data())
         Assert.Contains("計算検討箇所", ErMsgMoji)
@@ -248,7 +282,7 @@ Public Class CalcTests
     Public Sub Check_file_error_of_PirCreateData_stops_the_direction()
         NewWorkDir()
         EnterData()
-        Pile(2).KRow(2).Doso.N0(0) = 0           ' no subgrade reaction for one pile of 直角1
+        Pile(1).KRow(1).Doso.N0(1) = 0           ' no subgrade reaction in the soil every pile shows
         FILE_IO.SaveFileAs("PIR_WIN.CAL", 1)
         FILE_IO.Save_CAL_DATA(2, 0)
         RunExe("PirCreateData.exe")

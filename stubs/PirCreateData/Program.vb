@@ -10,7 +10,7 @@ Imports System.Globalization
 ''' Ru = 300・N・Ap + 2・N・U・Le）を求め、PirMatrix.exe の入力 jbkdat{r}.csv とチェックファイル
 ''' datalst{r}.csv を書く。固有周期計算（S_Calcu = 1）では PIR_JSN.DAT のケース j について
 ''' 自重ファイル jbkdatJ{r}{j}.csj と datalstJ{r}{j}.csj も書く。
-''' 交換ファイルの形式は本体の FILE_IO.Cal.vb / calc-files.md のとおり。
+''' PIR_CAL.DAT の形式は本体の FILE_IO.Cal.vb の先頭のとおり。
 ''' </summary>
 Module Program
 
