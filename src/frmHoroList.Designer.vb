@@ -197,14 +197,14 @@ Partial Class frmHoroList
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterParent
         Me.Text = "ホロー桁"
-        Me.Gpb_Gai.ResumeLayout(False)
+        Me.Gpb_Gai.ResumeLayout()
         CType(Me.Grd_Gai, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.Gpb_Chu.ResumeLayout(False)
+        Me.Gpb_Chu.ResumeLayout()
         CType(Me.Grd_Chu, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.Gpb_PCK.ResumeLayout(False)
+        Me.Gpb_PCK.ResumeLayout()
         CType(Me.Grd_PCK, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.Pic_Horo, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.Gpb_Sei.ResumeLayout(False)
+        Me.Gpb_Sei.ResumeLayout()
         CType(Me.Grd_Sei, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()

@@ -99,11 +99,13 @@ Public Class FormsTests
             Sub()
                 Main.Set_Cmb_Horo(0)
                 Dim count As Integer = HoroNumber + HoroCstmNm
+                Dim shown As Integer = -1
 
                 ' 新規追加 copies the selected girder into a new slot and opens the editor.
                 Edit_Horo("Btn_gm0220_Click",
                           Sub(f)
                               f.Cmb_Name.Text = "テスト桁"
+                              shown = f.Grd_Sei.DisplayedColumnCount(False)   ' 断面性能: both columns whole
                               f.Grd_Gai.Rows(2).Cells(0).Value = "850.0"   ' 桁高 PC(7)
                               f.Grd_Chu.Rows(4).Cells(0).Value = "120.0"   ' 上床版厚 PC(16)
                           End Sub, True)
@@ -114,6 +116,7 @@ Public Class FormsTests
                 Assert.Equal(850.0, Blgdata.Jobuko.PC.Horo(FHN).PC(7))
                 Assert.Equal(120.0, Blgdata.Jobuko.PC.Horo(FHN).PC(16))
                 Assert.Equal(1, Blgdata.Jobuko.PC.Horo(FHN).sw_Edt)
+                Assert.Equal(2, shown)
                 ' The combo of the main screen lists and selects it.
                 Assert.Equal(count + 1, Main.Cmb_gm0200.Items.Count)
                 Assert.Equal(FHN, Main.Cmb_gm0200.SelectedIndex)

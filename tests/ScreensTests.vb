@@ -203,6 +203,7 @@ Public Class ScreensTests
     <Fact>
     Public Sub Pile_counts_set_in_frmKuiNum_are_stored_per_pile()
         Dim rows As Integer = -1
+        Dim whole As Boolean = False
         LicenceTests.RunOnSta(
             Sub()
                 New_Data()
@@ -215,6 +216,7 @@ Public Class ScreensTests
                 OnDialog(Of frmKuiNum)(
                     Sub(f)
                         rows = f.GridofKuiNum.Rows.Cast(Of DataGridViewRow).Count(Function(r) r.Visible)
+                        whole = f.ClientRectangle.Contains(f.Bt_OK.Bounds)
                         f.GridofKuiNum.Rows(2).Cells(0).Value = "4.000"
                         f.Bt_OK.PerformClick()
                     End Sub,
@@ -226,6 +228,7 @@ Public Class ScreensTests
                 m.Chk_gm01(2).Checked = False
             End Sub)
         Assert.Equal(3, rows)
+        Assert.True(whole, "OK and キャンセル inside the client area")
     End Sub
 
     <Fact>
