@@ -621,7 +621,7 @@ Partial Public Class frmMain
         ret = 0
         ' The factor values currently on screen are gathered before any dialog is shown.
         Call Get_BKS_Data()
-        ' The loop repeats while ret is 0, and it ends only once a name is accepted.
+        ' The loop repeats while ret is 0 and ends once a name is accepted (a cancel leaves the sub).
         Do While ret = 0
 
             With SaveFileDialog1
@@ -642,7 +642,8 @@ Partial Public Class frmMain
                 filename = SaveFileDialog1.FileName
             Else
                 filename = ""
-
+                ' A cancelled dialog saves nothing and leaves PIR_BPATH unchanged.
+                Exit Sub
             End If
             If Dir(filename, FileAttribute.Normal) <> "" And filename <> "" Then
                 ' The buttons are 3 (Yes/No/Cancel) plus 48 (exclamation icon). The file name is

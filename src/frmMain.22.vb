@@ -94,6 +94,8 @@ End Sub
 Private Sub frmMain_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
     ' The splash form is disposed once the main window first appears.
     frmSplash.Dispose()
+    ' 起動時に最新バージョンをチェック: the same check as the menu's 最新バージョンの確認.
+    If g_VerCheckFlag Then MenuItem_Update_Click(Me, EventArgs.Empty)
 End Sub
 
 Private Sub Bt_Help0000_Click(ByVal sender As Object, ByVal e As System.EventArgs) _

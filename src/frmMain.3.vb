@@ -934,7 +934,9 @@ kitai:
         ChDrive(PIR_PATH)
         ChDir(PIR_PATH)
 
-        ' WaitForExit blocks the UI thread until the updater ends.
+        ' WaitForExit blocks the UI thread until the updater ends. The pending messages are run
+        ' first, so the menu closes and lets go of the mouse, and the window is drawn, before that.
+        Application.DoEvents()
         ps = Process.Start("AutoVerUp.exe", "/update")
 
         ps.WaitForExit()

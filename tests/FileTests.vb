@@ -204,6 +204,25 @@ Public Class FileTests
     End Sub
 
     <Fact>
+    Public Sub Partial_factor_export_cancelled_leaves_the_data_and_the_program()
+        Dim before As String = ""
+        Dim shown = LicenceTests.RunClosingDialogs(
+            Sub()
+                Dim m = InputScreenTests.Main()
+                ' The basic screen, left and shown again, shows the data the export stores.
+                InputScreenTests.New_Data()
+                InputScreenTests.Screen(1)
+                InputScreenTests.Screen(0)
+                before = AsXml(Blgdata.BK) & AsXml(Blgdata.KK) & AsXml(Blgdata.MK) & PIR_BPATH
+                ' The save dialog is closed unanswered.
+                InputScreenTests.Raise("Btn_gm0025_Click", m.Btn_gm0025, EventArgs.Empty)
+            End Sub)
+
+        Assert.Equal(1, shown.Count)
+        Assert.Equal(before, AsXml(Blgdata.BK) & AsXml(Blgdata.KK) & AsXml(Blgdata.MK) & PIR_BPATH)
+    End Sub
+
+    <Fact>
     Public Sub Default_factor_set_is_read_at_start_and_is_not_a_change()
         Start_Data()
         For i As Integer = 0 To 2

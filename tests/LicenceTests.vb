@@ -1,7 +1,7 @@
 Imports System.Threading
 
 ''' <summary>
-''' Licence check (issue 9), registry/version settings and the help opener (issue 16).
+''' Licence check (issue 9), registry/version settings and the help opener (issues 16, 21).
 ''' </summary>
 <Collection("PIR_PATH")>
 Public Class LicenceTests
@@ -195,6 +195,34 @@ Public Class LicenceTests
     End Sub
 
     <Fact>
+    Public Sub Start_up_runs_the_update_check_only_when_it_is_on()
+        ' A stand-in updater in a folder of its own writes down its argument.
+        Dim d As String = Path.Combine(Path.GetTempPath(), "sanbashi_" & Guid.NewGuid().ToString("N"))
+        Dim ran As String = Path.Combine(d, "ran.txt")
+        Directory.CreateDirectory(d)
+        File.WriteAllText(Path.Combine(d, "AutoVerUp.exe"), "#!/bin/sh" & vbLf & "echo ""$1"" >> ran.txt" & vbLf)
+        Diagnostics.Process.Start("chmod", "+x " & Path.Combine(d, "AutoVerUp.exe")).WaitForExit()
+        Try
+            RunOnSta(
+                Sub()
+                    Dim m As frmMain = MainForm()
+                    PIR_PATH = d
+                    For Each v As Boolean In {False, True}
+                        g_VerCheckFlag = v
+                        InputScreenTests.Raise("frmMain_Shown", m, EventArgs.Empty)
+                        Assert.Equal(v, File.Exists(ran))
+                    Next
+                End Sub)
+            Assert.Equal({"/update"}, File.ReadAllLines(ran))
+        Finally
+            g_VerCheckFlag = False
+            PIR_PATH = StartFolder()
+            ChDir(PIR_PATH)
+            Directory.Delete(d, True)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub Title_version_comes_from_the_assembly()
         Get_SystemVer()
         Get_SysVerNum()
@@ -218,13 +246,44 @@ Public Class LicenceTests
     End Sub
 
     <Fact>
-    Public Sub Update_history_names_a_shipped_file()
-        ' 更新履歴の確認 opens line 7 of AutoVerUp.inf in the program's folder.
+    Public Sub Help_buttons_and_help_menu_hand_shipped_files_to_the_opener()
+        ' A stand-in opener, first on PATH, writes down each file it is handed.
+        Dim bin As String = Path.Combine(Path.GetTempPath(), "sanbashi_" & Guid.NewGuid().ToString("N"))
+        Dim log As String = Path.Combine(bin, "opened.txt")
+        Dim oldPath As String = Environment.GetEnvironmentVariable("PATH")
+        Directory.CreateDirectory(bin)
+        File.WriteAllText(Path.Combine(bin, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""$1"" >> """ & log & """" & vbLf)
+        Diagnostics.Process.Start("chmod", "+x " & Path.Combine(bin, "xdg-open")).WaitForExit()
+        Environment.SetEnvironmentVariable("PATH", bin & Path.PathSeparator & oldPath)
         Dim d As String = StartFolder()
-        Dim lines() As String = File.ReadAllLines(Path.Combine(d, "AutoVerUp.inf"))
+        Dim expected As New List(Of String)
+        Try
+            Dim shown = RunClosingDialogs(
+                Sub()
+                    Dim m As frmMain = MainForm()
+                    PIR_PATH = d
+                    ' Every ヘルプ button with a page in Set_HelpName's table, then 操作説明, 商品概説, 更新履歴の確認.
+                    For i As Integer = 0 To 8
+                        For j As Integer = 0 To 8
+                            If HlpNm(i, j) Is Nothing Then Continue For
+                            expected.Add(Path.Combine(d, "help", HlpNm(i, j)))
+                            Dim b = GetType(frmMain).GetProperty("Bt_Help" & Format(i, "00") & Format(j, "00"), Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(m)
+                            InputScreenTests.Raise("Bt_Help0000_Click", b, EventArgs.Empty)
+                        Next
+                    Next
+                    For Each h As String In {"MenuItem_HelpM_Click", "MenuItem_HelpN_Click", "MenuItem_RevRec_Click"}
+                        InputScreenTests.Raise(h, m, EventArgs.Empty)
+                    Next
+                End Sub)
+            expected.AddRange({Path.Combine(d, "操作説明.pdf"), Path.Combine(d, "商品概説.pdf"), Path.Combine(d, "history.txt")})
 
-        Assert.True(lines.Length >= 7)
-        Assert.True(File.Exists(Path.Combine(d, lines(6).Replace("\"c, Path.DirectorySeparatorChar))))
+            Assert.Empty(shown)
+            Assert.Equal(expected, File.ReadAllLines(log))
+            Assert.All(expected, Sub(f) Assert.True(File.Exists(f), f))
+        Finally
+            Environment.SetEnvironmentVariable("PATH", oldPath)
+            Directory.Delete(bin, True)
+        End Try
     End Sub
 
 End Class

@@ -1,8 +1,9 @@
 ' Stand-in for the online updater AutoVerUp.exe. The real updater asks the maker's update
 ' server for a newer version; that server cannot be reached here, so this one never finds an
 ' update. It reads AutoVerUp.inf in the current folder (line 2: program name, line 3: the
-' program file whose version is installed), reports that no newer version is available and
-' exits with 0, the code the program takes as "no update" (3 would end the program).
+' program file whose version is installed), shows in a message box that no newer version is
+' available and, once it is closed, exits with 0, the code the program takes as "no update" (3
+' would end the program). Like the updater, it is a window program.
 
 Imports System.IO
 
@@ -22,14 +23,16 @@ Module Program
             ver = System.Reflection.AssemblyName.GetAssemblyName(Path.GetFullPath(exe)).Version.ToString(3)
         End If
 
+        Dim msg As String
         If ver <> "" Then
-            Console.WriteLine(name & " Ver" & ver & " : 新しいバージョンはありません。")
+            msg = name & " Ver" & ver & " : 新しいバージョンはありません。"
         Else
-            Console.WriteLine(name & " : 新しいバージョンはありません。")
+            msg = name & " : 新しいバージョンはありません。"
         End If
         If args.Length > 0 AndAlso args(0).ToLower() = "/update" Then
-            Console.WriteLine("更新は行いませんでした。")
+            msg &= vbCrLf & "更新は行いませんでした。"
         End If
+        MsgBox(msg, MsgBoxStyle.Information, "最新バージョンの確認")
         Return 0
     End Function
 
