@@ -177,7 +177,7 @@ Partial Module FILE_IO
                 Dim p As Pile_Shgn_Data = Cal_Pile(Lines(i), Rows(i))
                 Dim khs As Double = 0, n0 As Double = 0, top As Double
                 Dim hky As Integer = 0, ht As Double = 0, hb As Double = 0
-                top = Cal_Seabed(Lines(i), Rows(i), Pos(i))
+                top = Cal_Seabed(Pile(Lines(i)).KRow(Rows(i)), p, Pos(i))
                 Try
                     If p.Doso.Np > 0 Then
                         khs = p.Doso.KH(1) : n0 = p.Doso.N0(1)
@@ -198,12 +198,13 @@ Partial Module FILE_IO
     End Sub
 
     '*******************************************************************************
-    '　　機能：	杭位置の海底面標高（第１層の上面、なければ設計水深の勾配から）
+    '　　機能：	杭位置の海底面標高（第１層の上面：杭自身 own の値、なければ画面が示す p の値、
+    '　　　　　	どちらもなければ設計水深の勾配から）
     '*******************************************************************************
-    Private Function Cal_Seabed(ByVal xl As Integer, ByVal j As Integer, ByVal x As Double) As Double
+    Private Function Cal_Seabed(ByRef own As Pile_Shgn_Data, ByRef p As Pile_Shgn_Data, ByVal x As Double) As Double
         Try
-            If Pile(xl).KRow(j).Doso.Np > 0 Then Return Pile(xl).KRow(j).Doso.Hyoko(1)
-            If Cal_Pile(xl, j).Doso.Np > 0 Then Return Cal_Pile(xl, j).Doso.Hyoko(1)
+            If own.Doso.Np > 0 Then Return own.Doso.Hyoko(1)
+            If p.Doso.Np > 0 Then Return p.Doso.Hyoko(1)
         Catch ex As Exception
         End Try
         Dim x0 As Double = Blgdata.Kihon.KobaiPos(0), x1 As Double = Blgdata.Kihon.KobaiPos(1)
