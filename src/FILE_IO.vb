@@ -48,6 +48,7 @@ Partial Module FILE_IO
         If SaveCheck() = DialogResult.Cancel Then Return 2
 
         New_Data()
+        SelPtnB = -1                  '係留杭選択パターン非選択に初期化（空のデータへ前の画面を読み込まない）
 
         Cur_FileName = ""
         FState.Dirty = 0

@@ -100,6 +100,23 @@ Public Class ScreensTests
     End Sub
 
     <Fact>
+    Public Sub New_from_any_screen_leaves_an_empty_data_set_on_the_basic_screen()
+        LicenceTests.RunClosingDialogs(
+            Sub()
+                Dim m = Main()
+                For Each i As Integer In {0, 4}                 ' 基本条件, 土質条件
+                    New_Data()
+                    Screen(i)
+                    FILE_IO.FState.Dirty = 0
+                    m.MenuItem_New.PerformClick()               ' ファイル › 新規
+                    Assert.True(m.ToolBt(0).Checked)
+                    Assert.Equal(0.0, Blgdata.Kihon.B_Length)   ' the left screen is not read into it
+                    Assert.Equal("0.000", m.Txt_gm0001.Text)
+                Next
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub A_value_changed_on_a_screen_marks_the_data_changed_and_a_plain_round_trip_does_not()
         LicenceTests.RunClosingDialogs(
             Sub()
