@@ -143,7 +143,7 @@ Module Draw_BK
                 Dim KPen As New Pen(Knt_Color(k), 2)
                 KPen.DashStyle = DashStyle.DashDot
                 Dim KBrush As New SolidBrush(Knt_Color(k))
-                If k < 2 Then
+                If k >= 2 Then
                     If i < 1 Or i > n0 Then Continue For
                     x1 = Knt_Px(Get_Pos(0, i))
                     Pic_bm.DrawLine(KPen, x1, Knt_Py(W) - 6, x1, Knt_Py(0) + 6)
@@ -334,7 +334,7 @@ Module Draw_BK
         ' 杭位置が決まった（側面の杭配置位置・検討模式図の窓が選択位置を読込める）
         sw_KntPos = (n(0) > 0 And n(1) > 0)
 
-        '計算検討箇所のコンボ（frmMain が開いているときだけ）
+        '計算検討箇所のコンボ（法線平行方向１,２ は行、法線直角方向１,２ は杭列。frmMain が開いているときだけ）
         f = Main_Form()
         If f Is Nothing Then Exit Sub
         Cmb = f.Cmb_gm00
@@ -344,8 +344,8 @@ Module Draw_BK
             sel = Cmb(k).SelectedIndex
             Cmb(k).BeginUpdate()
             Cmb(k).Items.Clear()
-            For i = 1 To n(k \ 2)
-                Cmb(k).Items.Add(Knt_Pos_Moji(k \ 2, i))
+            For i = 1 To n(1 - k \ 2)
+                Cmb(k).Items.Add(Knt_Pos_Moji(1 - k \ 2, i))
             Next
             Cmb(k).EndUpdate()
             If Cmb(k).Items.Count > 0 Then

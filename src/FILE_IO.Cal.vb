@@ -66,15 +66,15 @@ Partial Module FILE_IO
 
     '*******************************************************************************
     '　　機能：	方向 k の骨組を構成する杭の並び (Pile(line).KRow(row), 位置)
-    '　　　　　	k = 0,2 (直角)：杭列 HoH(0|1)+1 の KRow(1..KuiCount(1))、位置 Y_Kui
-    '　　　　　	k = 1,3 (平行)：Pile(1..KuiCount(0)) の KRow(HoT(0|1)+1)、位置 T_Kui
+    '　　　　　	k = 0,2 (直角)：杭列 HoT(0|1)+1 の KRow(1..KuiCount(1))、位置 Y_Kui
+    '　　　　　	k = 1,3 (平行)：Pile(1..KuiCount(0)) の KRow(HoH(0|1)+1)、位置 T_Kui
     '*******************************************************************************
     Public Sub Cal_FramePiles(ByVal k As Integer, ByRef Lines() As Integer, ByRef Rows() As Integer, ByRef Pos() As Double)
         Dim n, i, sel As Integer
         Dim w As Integer = k \ 2
         If k = 0 Or k = 2 Then
             n = Blgdata.Kihon.KuiCount(1)
-            sel = Blgdata.Kihon.HoH(w) + 1
+            sel = Blgdata.Kihon.HoT(w) + 1
             If sel < 1 Or sel > Blgdata.Kihon.KuiCount(0) Then sel = 1
             ReDim Lines(n - 1) : ReDim Rows(n - 1) : ReDim Pos(n - 1)
             For i = 1 To n
@@ -83,7 +83,7 @@ Partial Module FILE_IO
             Next
         Else
             n = Blgdata.Kihon.KuiCount(0)
-            sel = Blgdata.Kihon.HoT(w) + 1
+            sel = Blgdata.Kihon.HoH(w) + 1
             If sel < 1 Or sel > Blgdata.Kihon.KuiCount(1) Then sel = 1
             ReDim Lines(n - 1) : ReDim Rows(n - 1) : ReDim Pos(n - 1)
             For i = 1 To n

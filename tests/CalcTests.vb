@@ -56,7 +56,7 @@ Public Class CalcTests
             .S_Sekkei = 0
             .sw_Cal(0) = 1 : .sw_Cal(1) = 1
             .Pattern(0, 0) = 1 : .Pattern(0, 1) = 1 : .Pattern(1, 0) = 1 : .Pattern(1, 1) = 1
-            .HoH(0) = 1 : .HoT(0) = 0
+            .HoH(0) = 0 : .HoT(0) = 1       ' 平行1 は行 1、直角1 は杭列 2
             .Fck = 24
         End With
         Blgdata.Cal.Jsn_H11(0, 0) = 0.2 : Blgdata.Cal.Jsn_H11(1, 0) = 0.15
