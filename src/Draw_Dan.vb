@@ -124,6 +124,11 @@ Module Draw_Dan
     Public CmbNum6 As Integer
     Public KePos As Integer
     Public sw_Pile_KRow As Integer
+    ''' <summary>
+    ''' The picture, direction and row Draw_Moshiki last built the shared outline and scale for. A
+    ''' view whose section differs rebuilds them before it paints.
+    ''' </summary>
+    Public Msk_Pic As PictureBox, Msk_Hoko As Integer, Msk_Idx As Integer
 
 
     ''' <summary>
@@ -141,6 +146,7 @@ Module Draw_Dan
         zx_max = Pic_gm.ClientRectangle.Width
         zy_min = Pic_gm.ClientRectangle.Top
         zy_max = Pic_gm.ClientRectangle.Height
+        Msk_Pic = Pic_gm : Msk_Hoko = Hoko : Msk_Idx = Index
         '縮尺作成
         If MK_Pir_xy(Hoko, Index) = 0 Then
             MK_PIR_MIN_MAX(0)

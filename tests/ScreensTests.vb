@@ -369,6 +369,27 @@ Public Class ScreensTests
     End Sub
 
     <Fact>
+    Public Sub Model_page_and_model_window_each_paint_their_own_section_one_after_the_other()
+        LicenceTests.RunOnSta(
+            Sub()
+                New_Data()
+                Dim m = Main()
+                Screen(6)
+                m.Opt_gm0601.Checked = True                     ' the page: pile row 1 of 3
+                m.MenuItem_Dsp_Moshiki.PerformClick()           ' the window: pile line 1 of 4
+                Dim s = Global.Sanbashi.My.MyProject.Forms.frmMSK
+                s.Btn_gm0603.PerformClick()                     ' >>: pile line 4
+                Dim paintMsk = GetType(frmMSK).GetMethod("Pic_gm_Paint", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                Raise("Pic_gm0600_Paint", m.Pic_gm0600, Nothing)
+                paintMsk.Invoke(s, {s.Pic_gm, Nothing})
+                Raise("Pic_gm0600_Paint", m.Pic_gm0600, Nothing)
+                m.MenuItem_Dsp_Moshiki.PerformClick()
+                m.Opt_gm0600.Checked = True
+                Screen(0)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Seismic_and_crane_dialogs_open_from_their_grid_buttons_with_the_current_data()
         Dim damping As String = "", length As String = ""
         LicenceTests.RunOnSta(
