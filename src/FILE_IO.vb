@@ -306,6 +306,7 @@ Partial Module FILE_IO
             For i = 0 To PKui.Length - 1
                 PKui(i).Set_Pile_Array(0)
             Next
+            sw_Pile_KRow = 1                  '杭の配列あり（検討模式図の窓が描ける）
         End If
 
         Set_Chk_Data()
