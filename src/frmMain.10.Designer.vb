@@ -16,6 +16,7 @@ Partial Class frmMain
         '
         'Btn_gm0530
         '
+        Me.Btn_gm0530.Font = New System.Drawing.Font("MS UI Gothic", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Btn_gm0530.Location = New System.Drawing.Point(3, 24)
         Me.Btn_gm0530.Name = "Btn_gm0530"
         Me.Btn_gm0530.Size = New System.Drawing.Size(57, 19)
@@ -34,6 +35,7 @@ Partial Class frmMain
         '
         'Btn_gm0531
         '
+        Me.Btn_gm0531.Font = New System.Drawing.Font("MS UI Gothic", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Btn_gm0531.Location = New System.Drawing.Point(59, 24)
         Me.Btn_gm0531.Name = "Btn_gm0531"
         Me.Btn_gm0531.Size = New System.Drawing.Size(57, 19)
@@ -43,6 +45,7 @@ Partial Class frmMain
         '
         'Btn_gm0533
         '
+        Me.Btn_gm0533.Font = New System.Drawing.Font("MS UI Gothic", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Btn_gm0533.Location = New System.Drawing.Point(171, 24)
         Me.Btn_gm0533.Name = "Btn_gm0533"
         Me.Btn_gm0533.Size = New System.Drawing.Size(57, 19)
@@ -52,6 +55,7 @@ Partial Class frmMain
         '
         'Btn_gm0532
         '
+        Me.Btn_gm0532.Font = New System.Drawing.Font("MS UI Gothic", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Btn_gm0532.Location = New System.Drawing.Point(115, 24)
         Me.Btn_gm0532.Name = "Btn_gm0532"
         Me.Btn_gm0532.Size = New System.Drawing.Size(57, 19)
@@ -364,6 +368,7 @@ Partial Class frmMain
         '
         'Btn_gm0540
         '
+        Me.Btn_gm0540.Font = New System.Drawing.Font("MS UI Gothic", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Btn_gm0540.Location = New System.Drawing.Point(4, 24)
         Me.Btn_gm0540.Name = "Btn_gm0540"
         Me.Btn_gm0540.Size = New System.Drawing.Size(58, 19)
@@ -373,6 +378,7 @@ Partial Class frmMain
         '
         'Btn_gm0541
         '
+        Me.Btn_gm0541.Font = New System.Drawing.Font("MS UI Gothic", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Btn_gm0541.Location = New System.Drawing.Point(62, 24)
         Me.Btn_gm0541.Name = "Btn_gm0541"
         Me.Btn_gm0541.Size = New System.Drawing.Size(58, 19)
@@ -391,6 +397,7 @@ Partial Class frmMain
         '
         'Btn_gm0542
         '
+        Me.Btn_gm0542.Font = New System.Drawing.Font("MS UI Gothic", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Btn_gm0542.Location = New System.Drawing.Point(120, 24)
         Me.Btn_gm0542.Name = "Btn_gm0542"
         Me.Btn_gm0542.Size = New System.Drawing.Size(58, 19)
@@ -400,6 +407,7 @@ Partial Class frmMain
         '
         'Btn_gm0543
         '
+        Me.Btn_gm0543.Font = New System.Drawing.Font("MS UI Gothic", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Btn_gm0543.Location = New System.Drawing.Point(178, 24)
         Me.Btn_gm0543.Name = "Btn_gm0543"
         Me.Btn_gm0543.Size = New System.Drawing.Size(58, 19)
@@ -465,6 +473,7 @@ Partial Class frmMain
         '
         'Btn_gm0555
         '
+        Me.Btn_gm0555.Font = New System.Drawing.Font("MS UI Gothic", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Btn_gm0555.Location = New System.Drawing.Point(0, 21)
         Me.Btn_gm0555.Name = "Btn_gm0555"
         Me.Btn_gm0555.Size = New System.Drawing.Size(49, 19)
@@ -483,6 +492,7 @@ Partial Class frmMain
         '
         'Btn_gm0556
         '
+        Me.Btn_gm0556.Font = New System.Drawing.Font("MS UI Gothic", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Btn_gm0556.Location = New System.Drawing.Point(48, 21)
         Me.Btn_gm0556.Name = "Btn_gm0556"
         Me.Btn_gm0556.Size = New System.Drawing.Size(49, 19)
@@ -492,6 +502,7 @@ Partial Class frmMain
         '
         'Btn_gm0557
         '
+        Me.Btn_gm0557.Font = New System.Drawing.Font("MS UI Gothic", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Btn_gm0557.Location = New System.Drawing.Point(96, 21)
         Me.Btn_gm0557.Name = "Btn_gm0557"
         Me.Btn_gm0557.Size = New System.Drawing.Size(49, 19)
@@ -501,6 +512,7 @@ Partial Class frmMain
         '
         'Btn_gm0558
         '
+        Me.Btn_gm0558.Font = New System.Drawing.Font("MS UI Gothic", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Btn_gm0558.Location = New System.Drawing.Point(144, 21)
         Me.Btn_gm0558.Name = "Btn_gm0558"
         Me.Btn_gm0558.Size = New System.Drawing.Size(49, 19)
@@ -551,6 +563,7 @@ Partial Class frmMain
         '
         'Btn_gm0550
         '
+        Me.Btn_gm0550.Font = New System.Drawing.Font("MS UI Gothic", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Btn_gm0550.Location = New System.Drawing.Point(0, 21)
         Me.Btn_gm0550.Name = "Btn_gm0550"
         Me.Btn_gm0550.Size = New System.Drawing.Size(49, 19)
@@ -560,6 +573,7 @@ Partial Class frmMain
         '
         'Btn_gm0551
         '
+        Me.Btn_gm0551.Font = New System.Drawing.Font("MS UI Gothic", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Btn_gm0551.Location = New System.Drawing.Point(48, 21)
         Me.Btn_gm0551.Name = "Btn_gm0551"
         Me.Btn_gm0551.Size = New System.Drawing.Size(49, 19)
@@ -569,6 +583,7 @@ Partial Class frmMain
         '
         'Btn_gm0552
         '
+        Me.Btn_gm0552.Font = New System.Drawing.Font("MS UI Gothic", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Btn_gm0552.Location = New System.Drawing.Point(96, 21)
         Me.Btn_gm0552.Name = "Btn_gm0552"
         Me.Btn_gm0552.Size = New System.Drawing.Size(49, 19)
@@ -578,6 +593,7 @@ Partial Class frmMain
         '
         'Btn_gm0553
         '
+        Me.Btn_gm0553.Font = New System.Drawing.Font("MS UI Gothic", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Btn_gm0553.Location = New System.Drawing.Point(144, 21)
         Me.Btn_gm0553.Name = "Btn_gm0553"
         Me.Btn_gm0553.Size = New System.Drawing.Size(49, 19)
@@ -641,6 +657,7 @@ Partial Class frmMain
         '
         'Btn_gm0545
         '
+        Me.Btn_gm0545.Font = New System.Drawing.Font("MS UI Gothic", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Btn_gm0545.Location = New System.Drawing.Point(4, 24)
         Me.Btn_gm0545.Name = "Btn_gm0545"
         Me.Btn_gm0545.Size = New System.Drawing.Size(58, 19)
@@ -650,6 +667,7 @@ Partial Class frmMain
         '
         'Btn_gm0546
         '
+        Me.Btn_gm0546.Font = New System.Drawing.Font("MS UI Gothic", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Btn_gm0546.Location = New System.Drawing.Point(62, 24)
         Me.Btn_gm0546.Name = "Btn_gm0546"
         Me.Btn_gm0546.Size = New System.Drawing.Size(58, 19)
@@ -668,6 +686,7 @@ Partial Class frmMain
         '
         'Btn_gm0547
         '
+        Me.Btn_gm0547.Font = New System.Drawing.Font("MS UI Gothic", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Btn_gm0547.Location = New System.Drawing.Point(120, 24)
         Me.Btn_gm0547.Name = "Btn_gm0547"
         Me.Btn_gm0547.Size = New System.Drawing.Size(58, 19)
@@ -677,6 +696,7 @@ Partial Class frmMain
         '
         'Btn_gm0548
         '
+        Me.Btn_gm0548.Font = New System.Drawing.Font("MS UI Gothic", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Btn_gm0548.Location = New System.Drawing.Point(178, 24)
         Me.Btn_gm0548.Name = "Btn_gm0548"
         Me.Btn_gm0548.Size = New System.Drawing.Size(58, 19)
@@ -742,6 +762,7 @@ Partial Class frmMain
         '
         'Btn_gm0565
         '
+        Me.Btn_gm0565.Font = New System.Drawing.Font("MS UI Gothic", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Btn_gm0565.Location = New System.Drawing.Point(0, 21)
         Me.Btn_gm0565.Name = "Btn_gm0565"
         Me.Btn_gm0565.Size = New System.Drawing.Size(49, 19)
@@ -751,6 +772,7 @@ Partial Class frmMain
         '
         'Btn_gm0566
         '
+        Me.Btn_gm0566.Font = New System.Drawing.Font("MS UI Gothic", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Btn_gm0566.Location = New System.Drawing.Point(48, 21)
         Me.Btn_gm0566.Name = "Btn_gm0566"
         Me.Btn_gm0566.Size = New System.Drawing.Size(49, 19)
@@ -769,6 +791,7 @@ Partial Class frmMain
         '
         'Btn_gm0568
         '
+        Me.Btn_gm0568.Font = New System.Drawing.Font("MS UI Gothic", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Btn_gm0568.Location = New System.Drawing.Point(144, 21)
         Me.Btn_gm0568.Name = "Btn_gm0568"
         Me.Btn_gm0568.Size = New System.Drawing.Size(49, 19)
@@ -778,6 +801,7 @@ Partial Class frmMain
         '
         'Btn_gm0567
         '
+        Me.Btn_gm0567.Font = New System.Drawing.Font("MS UI Gothic", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Btn_gm0567.Location = New System.Drawing.Point(96, 21)
         Me.Btn_gm0567.Name = "Btn_gm0567"
         Me.Btn_gm0567.Size = New System.Drawing.Size(49, 19)
@@ -809,6 +833,7 @@ Partial Class frmMain
         '
         'Btn_gm0560
         '
+        Me.Btn_gm0560.Font = New System.Drawing.Font("MS UI Gothic", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Btn_gm0560.Location = New System.Drawing.Point(0, 21)
         Me.Btn_gm0560.Name = "Btn_gm0560"
         Me.Btn_gm0560.Size = New System.Drawing.Size(49, 19)
@@ -818,6 +843,7 @@ Partial Class frmMain
         '
         'Btn_gm0561
         '
+        Me.Btn_gm0561.Font = New System.Drawing.Font("MS UI Gothic", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Btn_gm0561.Location = New System.Drawing.Point(48, 21)
         Me.Btn_gm0561.Name = "Btn_gm0561"
         Me.Btn_gm0561.Size = New System.Drawing.Size(49, 19)
@@ -836,6 +862,7 @@ Partial Class frmMain
         '
         'Btn_gm0562
         '
+        Me.Btn_gm0562.Font = New System.Drawing.Font("MS UI Gothic", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Btn_gm0562.Location = New System.Drawing.Point(96, 21)
         Me.Btn_gm0562.Name = "Btn_gm0562"
         Me.Btn_gm0562.Size = New System.Drawing.Size(49, 19)
@@ -845,6 +872,7 @@ Partial Class frmMain
         '
         'Btn_gm0563
         '
+        Me.Btn_gm0563.Font = New System.Drawing.Font("MS UI Gothic", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.Btn_gm0563.Location = New System.Drawing.Point(144, 21)
         Me.Btn_gm0563.Name = "Btn_gm0563"
         Me.Btn_gm0563.Size = New System.Drawing.Size(49, 19)

@@ -1364,6 +1364,7 @@ Partial Public Class frmMain
         '
         'Btn_gm0500
         '
+        Btn_gm0500.Font = New System.Drawing.Font("MS UI Gothic", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Btn_gm0500.Location = New System.Drawing.Point(3, 24)
         Btn_gm0500.Name = "Btn_gm0500"
         Btn_gm0500.Size = New System.Drawing.Size(57, 19)
@@ -1382,6 +1383,7 @@ Partial Public Class frmMain
         '
         'Btn_gm0501
         '
+        Btn_gm0501.Font = New System.Drawing.Font("MS UI Gothic", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Btn_gm0501.Location = New System.Drawing.Point(59, 24)
         Btn_gm0501.Name = "Btn_gm0501"
         Btn_gm0501.Size = New System.Drawing.Size(57, 19)
@@ -1391,6 +1393,7 @@ Partial Public Class frmMain
         '
         'Btn_gm0503
         '
+        Btn_gm0503.Font = New System.Drawing.Font("MS UI Gothic", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Btn_gm0503.Location = New System.Drawing.Point(171, 24)
         Btn_gm0503.Name = "Btn_gm0503"
         Btn_gm0503.Size = New System.Drawing.Size(57, 19)
@@ -1400,6 +1403,7 @@ Partial Public Class frmMain
         '
         'Btn_gm0502
         '
+        Btn_gm0502.Font = New System.Drawing.Font("MS UI Gothic", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Btn_gm0502.Location = New System.Drawing.Point(115, 24)
         Btn_gm0502.Name = "Btn_gm0502"
         Btn_gm0502.Size = New System.Drawing.Size(57, 19)

@@ -473,7 +473,9 @@ ERROR_TIM:
             Wk_k = 0
             ' Setting SelectedIndex raises SelectedIndexChanged, which runs Draw_Cmb_Point_Data
             ' for that case. SndData is read straight after each change. Because Wk_k starts at 0,
-            ' a case whose SndData is not above zero is never chosen.
+            ' a case whose SndData is not above zero is never chosen. Each change also stores its
+            ' case as Cmb_Fpc, so with sw = 0 the stored choice is kept in Wk_C and put back.
+            If sw = 0 Then Wk_C = Blgdata.Spc(S_R_Index).Cmb_Fpc
             For i = 0 To Cmb.Items.Count - 1
                 Cmb.SelectedIndex = i
                 If sw <> 0 Then
@@ -483,9 +485,7 @@ ERROR_TIM:
                     End If
                 End If
             Next i
-            If sw <> 0 Then
-                Blgdata.Spc(S_R_Index).Cmb_Fpc = Wk_C
-            End If
+            Blgdata.Spc(S_R_Index).Cmb_Fpc = Wk_C
             ' If no entry matches Cmb_Fpc, the loop ends with i = nPtn + 1, which equals
             ' Items.Count. Example: with 4 entries, i = 4 and the selection falls back to 0.
             For i = 0 To nPtn

@@ -394,6 +394,12 @@ Public Class CalcTests
         Dim enc As System.Text.Encoding = System.Text.Encoding.GetEncoding("Shift-JIS")
         Assert.Contains("法線直角方向１", File.ReadAllText(Path.Combine(d, "Pir2.pdt"), enc))
         Assert.Contains("杭補強部の検討", File.ReadAllText(Path.Combine(d, "Pir2.pdt"), enc))
+        ' ChkList.pdt: each value ends under the end of its heading (Shift-JIS bytes are columns).
+        Dim chk() As String = File.ReadAllLines(Path.Combine(d, "ChkList.pdt"), enc)
+        Dim hd As Integer = Array.FindIndex(chk, Function(l) l.Contains("応力度比"))
+        Dim Ends = Function(l As String, re As String) Text.RegularExpressions.Regex.Matches(l, re).Cast(Of Text.RegularExpressions.Match) _
+                       .Select(Function(m) enc.GetByteCount(l.Substring(0, m.Index + m.Length))).ToArray()
+        Assert.Equal(Ends(chk(hd), "応力度比|支持力比|変位量\(mm\)|判定"), Ends(chk(hd + 1), "\d+\.\d+|ＯＫ|ＮＧ"))
         Dim book As String = File.ReadAllText(Path.Combine(d, "Sanbashi.pfm"), enc)
         Assert.Contains("ChkList.pdt", book)
         Assert.Contains("Pir0.pdt", book)

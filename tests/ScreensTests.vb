@@ -511,6 +511,13 @@ Public Class ScreensTests
                 m.Chk_gm00(0, 0).Checked = True                 ' 常時
                 m.Chk_gm00(0, 1).Checked = True                 ' 地震時 (海→陸, 陸→海)
                 Screen(5)
+                ' The 19-pixel case buttons of 他外力 and 杭外力 show their captions.
+                For Each b As Button In {m.Btn_gm0503, m.Btn_gm0543}
+                    Using bmp As New Bitmap(b.Width, b.Height)
+                        b.DrawToBitmap(bmp, New Rectangle(Point.Empty, b.Size))
+                        Assert.True(Enumerable.Range(4, b.Width - 8).Sum(Function(x) Enumerable.Range(4, b.Height - 8).Count(Function(y) bmp.GetPixel(x, y).GetBrightness() < 0.5)) > 3, b.Name)
+                    End Using
+                Next
                 Dim c As ComboBox = m.Cmb_gm50(0)
                 Dim g As GARDENIA_GRID = m.GridofGPow(0)
                 Assert.Equal(3, c.Items.Count)

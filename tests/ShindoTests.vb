@@ -194,6 +194,25 @@ Public Class ShindoTests
     End Sub
 
     ''' <summary>
+    ''' 設計震度の算定 reopened after the natural-period run: the case chosen before (Cmb_Fpc) is
+    ''' selected again, not the last case of the list.
+    ''' </summary>
+    <Fact>
+    Public Sub Shindo_reopened_selects_the_case_chosen_before()
+        NewDir()
+        S_R_Index = 0
+        With Blgdata.Spc(0)
+            .Cal_Fp = 1 : .Cmb_Fpc = 13
+            For i As Integer = 12 To 15 : .jPtn(i) = 1 : Next
+        End With
+        Using f As New frmShindo()
+            CallPrivate(f, "frmShindo_Load", f, EventArgs.Empty)
+            Assert.Equal(1, f.Cmb_gm.SelectedIndex)
+        End Using
+        Assert.Equal(13, Blgdata.Spc(0).Cmb_Fpc)
+    End Sub
+
+    ''' <summary>
     ''' クレーン荷重 with a wheel placed beyond the overall length: the load picture names it
     ''' ("No.2の作用位置が全長の範囲外です", drawn in yellow at the top left); with the wheel inside
     ''' the length the line is not there.

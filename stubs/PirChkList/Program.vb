@@ -61,7 +61,7 @@ Module Program
                     If V(ya(9)) > 0 Then w(1) = Math.Max(w(1), IIf(V(ya(10)) > 0, V(ya(9)) / V(ya(10)), 99.99))
                 End If
             Next
-            L.Add("　ケース　　　　　　　　　　　応力度比　支持力比　変位量(mm)　判定")
+            L.Add("　ケース　　　　　　　　　　　　　　応力度比　支持力比　変位量(mm)　判定")
             For Each c As String In cases.Keys
                 Dim w() As Double = worst(c)
                 Dim ok As Boolean = w(0) <= 1 And w(1) <= 1
