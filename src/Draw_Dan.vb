@@ -126,9 +126,14 @@ Module Draw_Dan
     Public sw_Pile_KRow As Integer
     ''' <summary>
     ''' The picture, direction and row Draw_Moshiki last built the shared outline and scale for. A
-    ''' view whose section differs rebuilds them before it paints.
+    ''' view whose section differs rebuilds them before it paints (Msk_Build).
     ''' </summary>
-    Public Msk_Pic As PictureBox, Msk_Hoko As Integer, Msk_Idx As Integer
+    Private Msk_Pic As PictureBox, Msk_Hoko As Integer, Msk_Idx As Integer
+
+    ''' <summary>Runs Draw_Moshiki for this picture's section unless the shared data was built last for it.</summary>
+    Public Sub Msk_Build(ByVal Pic_bm As Graphics, ByVal Pic_gm As PictureBox, ByVal Hoko As Integer, ByVal Index As Integer)
+        If Msk_Pic IsNot Pic_gm OrElse Msk_Hoko <> Hoko OrElse Msk_Idx <> Index Then Draw_Moshiki(Pic_bm, Pic_gm, Hoko, Index)
+    End Sub
 
 
     ''' <summary>

@@ -240,7 +240,7 @@ Public Class frmMSK
                 idx = 1
             End If
             If sw_Pile_KRow <> 0 Then
-                If Msk_Pic IsNot Pic_gm OrElse Msk_Hoko <> idx OrElse Msk_Idx <> Cmb_gm0600.SelectedIndex Then Call Draw_Moshiki(Pic_bm, Pic_gm, idx, Cmb_gm0600.SelectedIndex)
+                Call Msk_Build(Pic_bm, Pic_gm, idx, Cmb_gm0600.SelectedIndex)
                 Call Mk_Pir_Disp(0, Pic_bm, Pic_gm, idx)
             Else
                 Pic_bm.Clear(Color.Black)

@@ -391,7 +391,7 @@ Partial Public Class frmMain
             Else
                 sw = 1
             End If
-            If Msk_Pic IsNot Pic_gm(17) OrElse Msk_Hoko <> sw OrElse Msk_Idx <> Cmb_gm0600.SelectedIndex Then Draw_Moshiki(Pic_bm(17), Pic_gm(17), sw, Cmb_gm0600.SelectedIndex)
+            Msk_Build(Pic_bm(17), Pic_gm(17), sw, Cmb_gm0600.SelectedIndex)
             Mk_Pir_Disp(0, Pic_bm(17), Pic_gm(17), sw)
             ' The outline is drawn as four lines after the diagram, so it lies on top and works
             ' whichever side of the first corner the second one is.
