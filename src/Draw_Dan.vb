@@ -125,14 +125,14 @@ Module Draw_Dan
     Public KePos As Integer
     Public sw_Pile_KRow As Integer
     ''' <summary>
-    ''' The picture, direction and row Draw_Moshiki last built the shared outline and scale for. A
-    ''' view whose section differs rebuilds them before it paints (Msk_Build).
+    ''' The picture, direction, row and pile data Draw_Moshiki last built the shared outline and
+    ''' scale for. A view whose section differs rebuilds them before it paints (Msk_Build).
     ''' </summary>
-    Private Msk_Pic As PictureBox, Msk_Hoko As Integer, Msk_Idx As Integer
+    Private Msk_Pic As PictureBox, Msk_Hoko As Integer, Msk_Idx As Integer, Msk_Pile As PileData()
 
     ''' <summary>Runs Draw_Moshiki for this picture's section unless the shared data was built last for it.</summary>
     Public Sub Msk_Build(ByVal Pic_bm As Graphics, ByVal Pic_gm As PictureBox, ByVal Hoko As Integer, ByVal Index As Integer)
-        If Msk_Pic IsNot Pic_gm OrElse Msk_Hoko <> Hoko OrElse Msk_Idx <> Index Then Draw_Moshiki(Pic_bm, Pic_gm, Hoko, Index)
+        If Msk_Pic IsNot Pic_gm OrElse Msk_Hoko <> Hoko OrElse Msk_Idx <> Index OrElse Msk_Pile IsNot Pile Then Draw_Moshiki(Pic_bm, Pic_gm, Hoko, Index)
     End Sub
 
 
@@ -151,7 +151,7 @@ Module Draw_Dan
         zx_max = Pic_gm.ClientRectangle.Width
         zy_min = Pic_gm.ClientRectangle.Top
         zy_max = Pic_gm.ClientRectangle.Height
-        Msk_Pic = Pic_gm : Msk_Hoko = Hoko : Msk_Idx = Index
+        Msk_Pic = Pic_gm : Msk_Hoko = Hoko : Msk_Idx = Index : Msk_Pile = Pile
         '縮尺作成
         If MK_Pir_xy(Hoko, Index) = 0 Then
             MK_PIR_MIN_MAX(0)

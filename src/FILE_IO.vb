@@ -45,6 +45,8 @@ Partial Module FILE_IO
     '************************************************************************************
     Public Function File_Open_New() As Integer
 
+        '入力中のボックスを終える（その Leave はデータを置き換える前の今のデータに書く）
+        If SelPtnB >= 0 Then frmMain.Tab_gm(SelPtnB).Focus()
         If SaveCheck() = DialogResult.Cancel Then Return 2
 
         New_Data()
@@ -67,6 +69,7 @@ Partial Module FILE_IO
     Public Function File_Open(ByVal sw As Integer, ByVal FilePath As String) As Integer
         Dim FileTitle As String = ""
 
+        If SelPtnB >= 0 Then frmMain.Tab_gm(SelPtnB).Focus()   '入力中のボックスを終える
         If SaveCheck() = DialogResult.Cancel Then Return 2
 
         If sw = 0 Then
@@ -308,6 +311,9 @@ Partial Module FILE_IO
             Next
             sw_Pile_KRow = 1                  '杭の配列あり（検討模式図の窓が描ける）
         End If
+        '杭本数・杭位置もファイルのものにする（画面を作り直す途中で検討模式図の窓が描いても前のデータと混ざらない）
+        Kui_P(0) = Blgdata.Kihon.KuiCount(0) : Kui_P(1) = Blgdata.Kihon.KuiCount(1)
+        T_Pos = Data_Clone(Blgdata.Kihon.T_Kui) : Y_Pos = Data_Clone(Blgdata.Kihon.Y_Kui)
 
         Set_Chk_Data()
 
@@ -324,6 +330,7 @@ Partial Module FILE_IO
 
         Pile = Nothing
         PKui = Nothing
+        sw_Pile_KRow = 0                      '杭の配列なし（検討模式図の窓は描かない）
         If Kui_P IsNot Nothing Then
             For i = 0 To Kui_P.Length - 1
                 Kui_P(i) = 0

@@ -58,6 +58,17 @@ Public Class ScreensTests
         End Try
     End Sub
 
+    ''' <summary>Leaves the data as if just saved, then opens file f as ファイル › a recent file does (the recent list is put back).</summary>
+    Private Shared Sub Open_Recent(ByVal f As String)
+        Dim keep = Enumerable.Range(0, 5).Select(Function(i) GetSetting("PIR_SI3", "Recent Files", "RecentFile" & i, "")).ToArray()
+        Main.ChkPirData() : FILE_IO.Set_Chk_Data() : FILE_IO.FState.Dirty = 0
+        Main.RecentFile(0).Text = f
+        Main.RecentFile(0).PerformClick()
+        For i As Integer = 0 To 4
+            SaveSetting("PIR_SI3", "Recent Files", "RecentFile" & i, keep(i))
+        Next
+    End Sub
+
     <Fact>
     Public Sub Toolbar_opens_screens_only_with_length_width_and_pile_rows_cases_and_a_limit_state_method()
         LicenceTests.RunClosingDialogs(
@@ -113,6 +124,30 @@ Public Class ScreensTests
                     Assert.Equal(0.0, Blgdata.Kihon.B_Length)   ' the left screen is not read into it
                     Assert.Equal("0.000", m.Txt_gm0001.Text)
                 Next
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Open_and_new_with_the_cursor_in_the_length_box_leave_its_value_with_the_data_left()
+        Dim f As String = Path.Combine(Path.GetTempPath(), "edit32.pir")
+        LicenceTests.RunOnSta(
+            Sub()
+                New_Data()                                      ' 延長 50
+                Dim m = Main()
+                Assert.Equal(0, FILE_IO.SaveFileAs(f, 1))
+                TypeText(m.Txt_gm0001, "70")
+                m.Txt_gm0001.Focus()                            ' the cursor in 延長, nothing typed
+                Application.DoEvents()
+                Open_Recent(f)
+                Assert.Equal(50.0, Blgdata.Kihon.B_Length)
+                Assert.Equal("50.000", m.Txt_gm0001.Text)
+
+                m.Txt_gm0001.Focus()
+                Application.DoEvents()
+                m.MenuItem_New.PerformClick()
+                Assert.Equal(0.0, Blgdata.Kihon.B_Length)
+                Assert.Equal("0.000", m.Txt_gm0001.Text)
+                Assert.False(m.ToolBt(1).Enabled)
             End Sub)
     End Sub
 
@@ -612,6 +647,45 @@ Public Class ScreensTests
                 Assert.Equal("1.500", CStr(m.GridofKuiHky0.Rows(1).Cells(1).Value))
                 m.Opt_gm0104.Checked = True
                 Screen(0)
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub New_and_open_with_the_model_window_shown_draw_the_data_now_entered()
+        Dim f As String = Path.Combine(Path.GetTempPath(), "msk31.pir")
+        LicenceTests.RunOnSta(
+            Sub()
+                New_Data()                                      ' 50 m × 20 m on 4 × 3 piles
+                Dim m = Main()
+                Assert.Equal(0, FILE_IO.SaveFileAs(f, 1))
+                m.MenuItem_Dsp_Moshiki.PerformClick()           ' the 検討模式図 window open throughout
+                Dim s = Global.Sanbashi.My.MyProject.Forms.frmMSK
+                Dim paintMsk = GetType(frmMSK).GetMethod("Pic_gm_Paint", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                ' The window paints the extent a fresh build from the data now entered gives.
+                Dim paintsDataNow = Sub()
+                                        paintMsk.Invoke(s, {s.Pic_gm, Nothing})
+                                        Dim drawn As Double = Draw_Dan.x_max
+                                        Draw_Moshiki(s.Pic_bm, s.Pic_gm, If(s.Opt_gm0600.Checked, 0, 1), s.Cmb_gm0600.SelectedIndex)
+                                        Assert.Equal(Draw_Dan.x_max, drawn)
+                                    End Sub
+                Try
+                    FILE_IO.FState.Dirty = 0
+                    m.MenuItem_New.PerformClick()
+                    paintMsk.Invoke(s, {s.Pic_gm, Nothing})     ' no pile arrays: nothing drawn
+                    TypeText(m.Txt_gm0001, "20") : TypeText(m.Txt_gm0002, "10")
+                    m.Tab_C000.SelectedIndex = 1                ' 条件その２, where the pile grids take their rows
+                    Application.DoEvents()
+                    TypeText(m.Txt_gm0010, "2") : TypeText(m.Txt_gm0011, "1")
+                    paintsDataNow()
+
+                    Open_Recent(f)                              ' the 4 × 3 file
+                    Assert.Equal(4, s.Cmb_gm0600.Items.Count)
+                    paintsDataNow()
+                Finally
+                    m.MenuItem_Dsp_Moshiki.PerformClick()
+                    m.Tab_C000.SelectedIndex = 0
+                    Screen(0)
+                End Try
             End Sub)
     End Sub
 
