@@ -354,7 +354,7 @@ Partial Public Class frmMain
         Grid.Columns(4).ToolTipText = "支持地盤・負の周面摩擦の扱いを選択します"
         Grid.Columns(5).ToolTipText = "水平方向地盤反力係数の算定方法（1～6）を選択します"
         For i = 0 To Grid.ColumnCount - 1
-            Grid.Columns(i).Width = 62
+            Grid.Columns(i).Width = 60
         Next i
         Grid.Columns(4).Width = 68
         Grid.Columns(5).Width = 52

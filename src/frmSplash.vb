@@ -8,4 +8,15 @@ Public Class frmSplash
         Lbl_Ver.Text = "Ver" & SYSTEM_VER
     End Sub
 
+    ' frmMain's New shows the splash and reads data with no message loop; under Mono Refresh paints
+    ' the form alone, so the labels are painted here too, and PointToScreen (a round trip to the X
+    ' server) sends the last label's drawing on.
+    Public Overrides Sub Refresh()
+        MyBase.Refresh()
+        For Each c As Control In Controls
+            c.Update()
+        Next
+        PointToScreen(Point.Empty)
+    End Sub
+
 End Class

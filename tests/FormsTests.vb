@@ -34,6 +34,22 @@ Public Class FormsTests
     End Sub
 
     <Fact>
+    Public Sub Splash_paints_its_labels_when_shown_and_refreshed_with_no_message_loop()
+        Dim painted As New List(Of String)
+        LicenceTests.RunOnSta(
+            Sub()
+                Using f As New frmSplash
+                    For Each c As Control In f.Controls
+                        AddHandler c.Paint, Sub(s, e) painted.Add(CType(s, Control).Name)
+                    Next
+                    f.Show()
+                    f.Refresh()
+                End Using
+            End Sub)
+        Assert.Equal({"Lbl_Load", "Lbl_Name", "Lbl_Ver"}, painted.Distinct().OrderBy(Function(n) n).ToArray())
+    End Sub
+
+    <Fact>
     Public Sub Error_form_shows_the_title_and_text_the_caller_set()
         Dim caption As String = ""
         Dim text As String = ""

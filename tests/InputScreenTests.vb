@@ -173,6 +173,19 @@ Public Class InputScreenTests
     End Sub
 
     <Fact>
+    Public Sub Soil_grid_columns_stand_whole_beside_the_vertical_scroll_bar()
+        LicenceTests.RunOnSta(
+            Sub()
+                Dim g = Main().GridofDoso
+                Dim w As Integer = g.RowHeadersWidth + SystemInformation.VerticalScrollBarWidth
+                For Each c As DataGridViewColumn In g.Columns
+                    w += c.Width
+                Next
+                Assert.InRange(w, 0, g.ClientSize.Width)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Soil_layers_typed_on_the_soil_screen_are_stored_and_shown_again()
         LicenceTests.RunOnSta(
             Sub()

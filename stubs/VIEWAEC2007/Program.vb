@@ -51,7 +51,7 @@ Module Program
         Dim frm As New Form With {.Text = "帳票ビューア", .Size = New Size(900, 640), .StartPosition = FormStartPosition.CenterScreen}
         Dim lst As New ListBox With {.Dock = DockStyle.Left, .Width = 220}
         Dim txt As New TextBox With {.Dock = DockStyle.Fill, .Multiline = True, .ScrollBars = ScrollBars.Both, .WordWrap = False, _
-                                     .ReadOnly = noEdit, .Font = New Font(FontFamily.GenericMonospace, 10)}
+                                     .ReadOnly = noEdit, .Font = New Font("ＭＳ ゴシック", 9)}
         frm.Controls.Add(txt)
         frm.Controls.Add(lst)
         For Each pg() As String In P
