@@ -482,14 +482,15 @@ Module Draw_Dan
             Kzh.X(k) = Kzh.X(Ysw) + Blgdata.Kihon.W_Width : Kzh.Y(k) = Kzh.Y(Ysw) + Blgdata.Kihon.W_Width * Blgdata.Kihon.WEpron / 100
             Kzh.X(k + 1) = Kzh.X(k) : Kzh.Y(k + 1) = Kzh.Y(k) - Blgdata.Kihon.W_Atsu
             Kzh.X(k + 2) = Kzh.X(Ysw) : Kzh.Y(k + 2) = Kzh.Y(Ysw) - Blgdata.Kihon.W_Atsu
-            ' Segment slots are numbered from the point count k, the same numbers as the new
-            ' points. They run Ysw, k, k+1, k+2 and back to Ysw.
-            Kln.ps(k) = Ysw : Kln.pe(k) = k : Kln.tp(k) = 0 : Kln.SW(k) = 0
-            Kln.ps(k + 1) = k : Kln.pe(k + 1) = k + 1 : Kln.tp(k + 1) = 0 : Kln.SW(k + 1) = 0
-            Kln.ps(k + 2) = k + 1 : Kln.pe(k + 2) = k + 2 : Kln.tp(k + 2) = 0 : Kln.SW(k + 2) = 0
-            Kln.ps(k + 3) = k + 2 : Kln.pe(k + 3) = Ysw : Kln.tp(k + 3) = 0 : Kln.SW(k + 3) = 0
+            ' Segment slots are numbered from the segment count kk, after the existing
+            ' segments. They run Ysw, k, k+1, k+2 and back to Ysw.
+            kk = Kln.nl
+            Kln.ps(kk) = Ysw : Kln.pe(kk) = k : Kln.tp(kk) = 0 : Kln.SW(kk) = 0
+            Kln.ps(kk + 1) = k : Kln.pe(kk + 1) = k + 1 : Kln.tp(kk + 1) = 0 : Kln.SW(kk + 1) = 0
+            Kln.ps(kk + 2) = k + 1 : Kln.pe(kk + 2) = k + 2 : Kln.tp(kk + 2) = 0 : Kln.SW(kk + 2) = 0
+            Kln.ps(kk + 3) = k + 2 : Kln.pe(kk + 3) = Ysw : Kln.tp(kk + 3) = 0 : Kln.SW(kk + 3) = 0
             Kzh.np = k + 3
-            Kln.nl = Kzh.np + 1
+            Kln.nl = kk + 4
         End If
         kk = Kln.nl
         dx = 0
@@ -540,7 +541,7 @@ Module Draw_Dan
                     Else
                         beco(i) = Include_Pile.Pile(ix(KePos)).KRow(i).Kui.length
                         becoa(i) = Include_Pile.Pile(ix(KePos)).KRow(i).Kui.HenkaPos
-                        If becoa(i) <> 0 Then becoa(i) = becoa(i) + dx / System.Math.Cos(Include_Pile.Pile(KePos).KRow(i).Kui.Keisya * PI / 180)
+                        If becoa(i) <> 0 Then becoa(i) = becoa(i) + dx / System.Math.Cos(Include_Pile.Pile(ix(KePos)).KRow(i).Kui.Keisya * PI / 180)
                     End If
                 Else
                     beco(i) = Include_Pile.Pile(ix(KePos)).KRow(i).Kui.length - dx / System.Math.Cos(Include_Pile.Pile(ix(KePos)).KRow(i).Kui.Keisya * PI / 180)
@@ -629,8 +630,8 @@ Module Draw_Dan
 
                 bhky(i) = Include_Pile.Pile(iy(i)).KRow(KePos).Hky.sw_Hokyo * Blgdata.KuiSun.KuiHky
                 If Include_Pile.Pile(iy(i)).KRow(KePos).Hky.sw_Hokyo Then
-                    Hkb(i) = (Blgdata.Kihon.Jobu_Dw - Include_Pile.Pile(iy(i)).KRow(KePos).Hky.Hyoko(0)) / System.Math.Cos(Include_Pile.Pile(i).KRow(KePos).Kui.Keisya * PI / 180)
-                    Hkp(i) = (Blgdata.Kihon.Jobu_Dw - Include_Pile.Pile(iy(i)).KRow(KePos).Hky.Hyoko(1)) / System.Math.Cos(Include_Pile.Pile(i).KRow(KePos).Kui.Keisya * PI / 180)
+                    Hkb(i) = (Blgdata.Kihon.Jobu_Dw - Include_Pile.Pile(iy(i)).KRow(KePos).Hky.Hyoko(0)) / System.Math.Cos(Include_Pile.Pile(iy(i)).KRow(KePos).Kui.Keisya * PI / 180)
+                    Hkp(i) = (Blgdata.Kihon.Jobu_Dw - Include_Pile.Pile(iy(i)).KRow(KePos).Hky.Hyoko(1)) / System.Math.Cos(Include_Pile.Pile(iy(i)).KRow(KePos).Kui.Keisya * PI / 180)
                     If Include_Pile.Pile(iy(i)).KRow(KePos).Hky.sw_Hokyo = 1 Then
                         We(i) = (bhp(i) + Include_Pile.Pile(iy(i)).KRow(KePos).Hky.Atsu_C / 1000)
                     Else
@@ -1349,6 +1350,7 @@ Module Draw_Dan
         Next
         pen1.Dispose()
         pen2.Dispose()
+        pyoji.Dispose()
     End Sub
     ''' <summary>
     ''' Draws soil layer boundaries across the Nk piles of row Pos as red dotted lines, with the
@@ -1626,6 +1628,7 @@ Module Draw_Dan
                         End If
                     Next
                     If Dsl(i + 1).np = 1 Then
+                        gs2 = Dsl(i).np + 1
                         For gs = 1 To Dsl(i).np
                             If Dsl(i).n(gs) = Dsl(i + 1).n(1) And
                                    Dsl(i).C0(gs) = Dsl(i + 1).C0(1) And
@@ -1693,6 +1696,7 @@ Module Draw_Dan
                     Next
 
                     If Dsl(i).np = 1 Then
+                        gs2 = Dsl(i + 1).np + 1
                         For gk = 1 To Dsl(i + 1).np
                             If Dsl(i).n(1) = Dsl(i + 1).n(gk) And Dsl(i).C0(1) = Dsl(i + 1).C0(gk) And Dsl(i).kz(1) = Dsl(i + 1).kz(gk) Then
                                 gs2 = gk
@@ -1773,6 +1777,7 @@ Module Draw_Dan
                 Pic_bm.DrawLine(pen1, wgx, wgy, wg2, gwy2)
             End If
         Next
+        pen1.Dispose()
     End Sub
     ''' <summary>
     ''' Zooms to the dragged pixel rectangle. Drags under 0.3 world units in either direction are
