@@ -1289,8 +1289,8 @@ Module Draw_KuiSun
 
             For i = 0 To Grid.RowCount - 1
                 If (Grid.Rows(i).Cells(0).Value <> "" And Grid.Rows(i).Cells(2).Value <> "") Then
-                    wDm = Math.Abs(Val(Grid.Rows(i).Cells(1).Value))
-                    wPm = Math.Abs(Val(Grid.Rows(i).Cells(3).Value))
+                    wDm = Math.Abs(Val(Grid.Rows(i).Cells(2).Value))
+                    wPm = Math.Abs(Val(Grid.Rows(i).Cells(5).Value))
 
                     If iSrst < wDm Then iSrst = wDm
                     If iSrst < wPm Then iSrst = wPm
@@ -1351,10 +1351,9 @@ Module Draw_KuiSun
                         pxy(2).Y = gy(1)
                         pxy(3).X = hΣx
                         pxy(3).Y = gy(1)
-                    End If
                     ' A band with no positive value and at least one negative value hangs off the
                     ' right wall.
-                    If wDm < 0 And wPm < 0 Or wDm < 0 And wPm = 0 Or wDm = 0 And wPm < 0 Then
+                    ElseIf wDm < 0 And wPm < 0 Or wDm < 0 And wPm = 0 Or wDm = 0 And wPm < 0 Then
                         pxy(0).X = hΣy2
                         pxy(0).Y = gy(0)
                         pxy(1).X = hΣy2 + gx(0)
@@ -1363,6 +1362,8 @@ Module Draw_KuiSun
                         pxy(2).Y = gy(1)
                         pxy(3).X = hΣy2
                         pxy(3).Y = gy(1)
+                    Else
+                        Continue For
                     End If
 
                     ' The outline is drawn after the fill so the edge stays visible over the cyan.
