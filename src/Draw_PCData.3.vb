@@ -26,7 +26,12 @@ Partial Module Draw_PCData
 
         ' With sw_Hrs = 0 the method returns before the clear, so the previous drawing stays on
         ' screen.
-        If Blgdata.Jobuko.PC.sw_Hrs = 0 Then Exit Sub
+        If Blgdata.Jobuko.PC.sw_Hrs = 0 Then
+            ff1.Dispose()
+            ff2.Dispose()
+            ff3.Dispose()
+            Exit Sub
+        End If
 
         Pic_bm.Clear(Color.Black)
 
@@ -964,31 +969,31 @@ Partial Module Draw_PCData
         If ss1 <> 0 Then
             '************************************************
             If ref(11) > 0 And ref(12) > 0 Then
-                Pic_bm.DrawLine(Pens.White, x0 - ys * hsu(0) / 2 - 17, y0 + ys * hsu(7) / 2 - ys * (hsu(11) + hsu(12)) - 7, _
-                                           x0, y0 + ys * hsu(7) / 2 - ys * (hsu(11) + hsu(12)) - 7)
-                Pic_bm.DrawLine(Pens.White, x0 - ys * hsu(10) / 2, y0 + ys * hsu(7) / 2 - ys * (hsu(11) + hsu(12)) - 7, _
-                            x0 - ys * hsu(10) / 2 - ay, y0 + ys * hsu(7) / 2 - ys * (hsu(11) + hsu(12)) - 7 + ax)
-                Pic_bm.DrawLine(Pens.White, x0 - ys * hsu(10) / 2, y0 + ys * hsu(7) / 2 - ys * (hsu(11) + hsu(12)) - 7, _
-                    x0 - ys * hsu(10) / 2 - ay, y0 + ys * hsu(7) / 2 - ys * (hsu(11) + hsu(12)) - 7 - ax)
+                Pic_bm.DrawLine(Pens.White, x0 - ys * hsu(0) / 2 - 17, y0 + ys * hsu(7) / 2 - ys * (bsu(11) + bsu(12)) - 7, _
+                                           x0, y0 + ys * hsu(7) / 2 - ys * (bsu(11) + bsu(12)) - 7)
+                Pic_bm.DrawLine(Pens.White, x0 - ys * hsu(10) / 2, y0 + ys * hsu(7) / 2 - ys * (bsu(11) + bsu(12)) - 7, _
+                            x0 - ys * hsu(10) / 2 - ay, y0 + ys * hsu(7) / 2 - ys * (bsu(11) + bsu(12)) - 7 + ax)
+                Pic_bm.DrawLine(Pens.White, x0 - ys * hsu(10) / 2, y0 + ys * hsu(7) / 2 - ys * (bsu(11) + bsu(12)) - 7, _
+                    x0 - ys * hsu(10) / 2 - ay, y0 + ys * hsu(7) / 2 - ys * (bsu(11) + bsu(12)) - 7 - ax)
 
-                Pic_bm.DrawLine(Pens.White, x0 - ys * hsu(0) / 2, y0 + ys * hsu(7) / 2 - ys * (hsu(11) + hsu(12)) - 7, _
-                               x0 - ys * hsu(0) / 2 + ay, y0 + ys * hsu(7) / 2 - ys * (hsu(11) + hsu(12)) - 7 + ax)
-                Pic_bm.DrawLine(Pens.White, x0 - ys * hsu(0) / 2, y0 + ys * hsu(7) / 2 - ys * (hsu(11) + hsu(12)) - 7, _
-                                       x0 - ys * hsu(0) / 2 + ay, y0 + ys * hsu(7) / 2 - ys * (hsu(11) + hsu(12)) - 7 - ax)
+                Pic_bm.DrawLine(Pens.White, x0 - ys * hsu(0) / 2, y0 + ys * hsu(7) / 2 - ys * (bsu(11) + bsu(12)) - 7, _
+                               x0 - ys * hsu(0) / 2 + ay, y0 + ys * hsu(7) / 2 - ys * (bsu(11) + bsu(12)) - 7 + ax)
+                Pic_bm.DrawLine(Pens.White, x0 - ys * hsu(0) / 2, y0 + ys * hsu(7) / 2 - ys * (bsu(11) + bsu(12)) - 7, _
+                                       x0 - ys * hsu(0) / 2 + ay, y0 + ys * hsu(7) / 2 - ys * (bsu(11) + bsu(12)) - 7 - ax)
 
-                Pic_bm.DrawLine(Pens.White, x0 - ys * hsu(0) / 2 + ys * hsu(13), y0 + ys * hsu(7) / 2 - ys * (hsu(11) + hsu(12)) - 7, _
-                           x0 - ys * hsu(0) / 2 + ys * hsu(13) + ay, y0 + ys * hsu(7) / 2 - ys * (hsu(11) + hsu(12)) - 7 + ax)
-                Pic_bm.DrawLine(Pens.White, x0 - ys * hsu(0) / 2 + ys * hsu(13), y0 + ys * hsu(7) / 2 - ys * (hsu(11) + hsu(12)) - 7, _
-                           x0 - ys * hsu(0) / 2 + ys * hsu(13) + ay, y0 + ys * hsu(7) / 2 - ys * (hsu(11) + hsu(12)) - 7 - ax)
-                Pic_bm.DrawLine(Pens.White, x0 - ys * hsu(0) / 2 + ys * hsu(13), y0 + ys * hsu(7) / 2 - ys * (hsu(11) + hsu(12)) - 7, _
-                           x0 - ys * hsu(0) / 2 + ys * hsu(13) - ay, y0 + ys * hsu(7) / 2 - ys * (hsu(11) + hsu(12)) - 7 + ax)
-                Pic_bm.DrawLine(Pens.White, x0 - ys * hsu(0) / 2 + ys * hsu(13), y0 + ys * hsu(7) / 2 - ys * (hsu(11) + hsu(12)) - 7, _
-                           x0 - ys * hsu(0) / 2 + ys * hsu(13) - ay, y0 + ys * hsu(7) / 2 - ys * (hsu(11) + hsu(12)) - 7 - ax)
+                Pic_bm.DrawLine(Pens.White, x0 - ys * hsu(0) / 2 + ys * bsu(13), y0 + ys * hsu(7) / 2 - ys * (bsu(11) + bsu(12)) - 7, _
+                           x0 - ys * hsu(0) / 2 + ys * bsu(13) + ay, y0 + ys * hsu(7) / 2 - ys * (bsu(11) + bsu(12)) - 7 + ax)
+                Pic_bm.DrawLine(Pens.White, x0 - ys * hsu(0) / 2 + ys * bsu(13), y0 + ys * hsu(7) / 2 - ys * (bsu(11) + bsu(12)) - 7, _
+                           x0 - ys * hsu(0) / 2 + ys * bsu(13) + ay, y0 + ys * hsu(7) / 2 - ys * (bsu(11) + bsu(12)) - 7 - ax)
+                Pic_bm.DrawLine(Pens.White, x0 - ys * hsu(0) / 2 + ys * bsu(13), y0 + ys * hsu(7) / 2 - ys * (bsu(11) + bsu(12)) - 7, _
+                           x0 - ys * hsu(0) / 2 + ys * bsu(13) - ay, y0 + ys * hsu(7) / 2 - ys * (bsu(11) + bsu(12)) - 7 + ax)
+                Pic_bm.DrawLine(Pens.White, x0 - ys * hsu(0) / 2 + ys * bsu(13), y0 + ys * hsu(7) / 2 - ys * (bsu(11) + bsu(12)) - 7, _
+                           x0 - ys * hsu(0) / 2 + ys * bsu(13) - ay, y0 + ys * hsu(7) / 2 - ys * (bsu(11) + bsu(12)) - 7 - ax)
 
-                Pic_bm.DrawLine(Pens.White, x0, y0 + ys * hsu(7) / 2 - ys * (hsu(11) + hsu(12)) - 7, _
-                           x0 - ay, y0 + ys * hsu(7) / 2 - ys * (hsu(11) + hsu(12)) - 7 + ax)
-                Pic_bm.DrawLine(Pens.White, x0, y0 + ys * hsu(7) / 2 - ys * (hsu(11) + hsu(12)) - 7, _
-                           x0 - ay, y0 + ys * hsu(7) / 2 - ys * (hsu(11) + hsu(12)) - 7 - ax)
+                Pic_bm.DrawLine(Pens.White, x0, y0 + ys * hsu(7) / 2 - ys * (bsu(11) + bsu(12)) - 7, _
+                           x0 - ay, y0 + ys * hsu(7) / 2 - ys * (bsu(11) + bsu(12)) - 7 + ax)
+                Pic_bm.DrawLine(Pens.White, x0, y0 + ys * hsu(7) / 2 - ys * (bsu(11) + bsu(12)) - 7, _
+                           x0 - ay, y0 + ys * hsu(7) / 2 - ys * (bsu(11) + bsu(12)) - 7 - ax)
                 '**************************************************************
                 Moji = Format(ref(17) / 2, "##0")
                 ' Half the Horo_T void width is written left of x0. Its x uses the selected
@@ -1092,6 +1097,9 @@ Partial Module Draw_PCData
         End If
         ' Invalidate makes the picture box repaint once all drawing is done.
         Pic_gm.Invalidate()
+        ff1.Dispose()
+        ff2.Dispose()
+        ff3.Dispose()
     End Sub
 
 #End Region
