@@ -622,7 +622,7 @@ Partial Module Draw_PCData
                         Pic_bm.DrawLine(Pens.Cyan, d(13), d(8) + 20, d(13) + ay, d(8) + 20 - ax)
                         Pic_bm.DrawLine(Pens.Cyan, d(13) + d(12), d(8) + 20, d(13) + d(12) - ay, d(8) + 20 + ax)
                         Pic_bm.DrawLine(Pens.Cyan, d(13) + d(12), d(8) + 20, d(13) + d(12) - ay, d(8) + 20 - ax)
-                        Pic_bm.DrawString(Moji, Fnt, Brushes.Cyan, d(13) + d(12) / 2 - Longes * 5, d(8) + 5)
+                        Pic_bm.DrawString(Moji, Fnt, Brushes.Cyan, d(13) + d(12) / 2 - Longes * 4, d(8) + 5)
                         d(13) = d(13) + d(12) + d(10)
                     Next i
                 ElseIf (n = 9) Then
@@ -716,5 +716,6 @@ Partial Module Draw_PCData
             ' drawing is finished.
             Pic_gm.Invalidate()
         End If
+        Fnt.Dispose()
     End Sub
 End Module
