@@ -178,13 +178,13 @@ Partial Module Draw_PCData
                 Pic_bm.DrawLine(Pens.Yellow, PX(0) + PX(j), CY(0) + 20, PX(0) + PX(j), CY(0) + 65)
             Next
 
-            Font_20.Dispose()
-            Font_18.Dispose()
-            Font_16.Dispose()
-            Font_14.Dispose()
-
             'イメージの描画
             Pic_gm.Invalidate()
         End If
+
+        Font_20.Dispose()
+        Font_18.Dispose()
+        Font_16.Dispose()
+        Font_14.Dispose()
     End Sub
 End Module
