@@ -428,12 +428,12 @@ Partial Module Draw_PCData
             Else
                 If sw = 0 Then
                     Pic_bm.FillRectangle(nuribrush2, bxs(0) - bxs(1) - 140, bxs(6) - bxs(5), 140 - bxs(3), 20) '舗装範囲
-                    Pic_bm.DrawRectangle(Pens.Cyan, bxs(0) - bxs(1) - 100, bxs(6) - bxs(5), 100 - bxs(3), 20) '舗装範囲
+                    Pic_bm.DrawRectangle(Pens.Cyan, bxs(0) - bxs(1) - 140, bxs(6) - bxs(5), 140 - bxs(3), 20) '舗装範囲
                     bxd(1) = bxs(6) - bxs(5)
                     i = 1
                 Else
                     Pic_bm.FillRectangle(nuribrush2, bxs(0) - bxs(1) - 140, bxs(6) - bxs(5) - 20, 140 + bxs(1), 20) '舗装範囲
-                    Pic_bm.DrawRectangle(Pens.Cyan, bxs(0) - bxs(1) - 100, bxs(6) - bxs(5) - 20, 100 + bxs(1), 20) '舗装範囲
+                    Pic_bm.DrawRectangle(Pens.Cyan, bxs(0) - bxs(1) - 140, bxs(6) - bxs(5) - 20, 140 + bxs(1), 20) '舗装範囲
                     bxd(1) = bxs(6) - bxs(5) - 20
                     i = -1
                 End If
@@ -454,6 +454,8 @@ Partial Module Draw_PCData
         End If
         myFont.Dispose()
         myFont2.Dispose()
+        nuribrush.Dispose()
+        nuribrush2.Dispose()
 
         ' Drawing so far went only into the memory image. Invalidating makes the PictureBox
         ' repaint so the result appears.
