@@ -168,6 +168,8 @@ Partial Module Draw_PCData
 
         ' Asks the picture box to repaint so the new drawing appears.
         Pic_gm.Invalidate()
+        fontH.Dispose()
+        fontM.Dispose()
 
     End Sub
 End Module
