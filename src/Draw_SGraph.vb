@@ -312,7 +312,7 @@ MkSunpoTop:
         Catch ex As Exception
             i = 0
         Finally
-            '何もしない
+            sunpo_font.Dispose()
         End Try
 
     End Sub
