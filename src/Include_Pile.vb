@@ -218,10 +218,12 @@ Module Include_Pile
                 Kuikei = 0.0#
 
                 HenkaPos = 0.0#
+                Toshcy = 0.0#
 
                 m_dEss = 0.0#
                 W_Jiju = 0.0#
                 Ktlog = 0
+                sw_JCl = 0
                 P_Jiju = 0.0#
                 J_Jiju = 0.0#
 
@@ -405,7 +407,9 @@ Module Include_Pile
                 ReDim khCal(20)
                 ReDim KH(20)
                 ReDim N0(20)
-                ReDim KH(20)
+                ReDim Gnm(20)
+                ReDim fai(20)
+                ReDim Dlt(20)
                 ReDim E0(20)
 
             Else
@@ -418,7 +422,9 @@ Module Include_Pile
                 ReDim Preserve khCal(20)
                 ReDim Preserve KH(20)
                 ReDim Preserve N0(20)
-                ReDim Preserve KH(20)
+                ReDim Preserve Gnm(20)
+                ReDim Preserve fai(20)
+                ReDim Preserve Dlt(20)
                 ReDim Preserve E0(20)
 
             End If
