@@ -101,7 +101,7 @@ Module Msg_Lst
 
         Disp_Msg = ""
 
-        ' TabIndex 6, and any value other than 0 to 5, 7 and 8, matches no Case and returns the
+        ' Any TabIndex other than 0 to 8 matches no Case and returns the
         ' empty string. sw and Index pass through unchanged, and their meaning depends on which
         ' function the tab selects.
         Select Case TabIndex
@@ -117,6 +117,8 @@ Module Msg_Lst
                 Disp_Msg = Dsp_Msg_Dos(sw, Index)
             Case 5          '外力データ
                 Disp_Msg = Dsp_Msg_Gyk(sw, Index)
+            Case 6          '検討模式図
+                Disp_Msg = Dsp_Msg_Msk(sw, Index)
             Case 7          '検討条件
                 Disp_Msg = Dsp_Msg_Cal(sw, Index)
             Case 8          '部分係数
