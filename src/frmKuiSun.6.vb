@@ -26,7 +26,7 @@ Partial Public Class frmKuiSun
         End If
         ' Grid row i is stored at index i+1, because index 0 of kui_s holds the section-wide grade
         ' from Cmb_gm30.
-        For i = 0 To Pile(KuHNum(0)).KRow(Pil_Ret).Kui.KKS.m_in - 1
+        For i = 0 To Pile(KuHNum(0)).KRow(p).kui.kks.m_in - 1
             Pile(KuHNum(0)).KRow(p).kui.kks.m_dHyoko(i + 1) = Val(Grid.Rows(i).Cells(0).Value)
             ' With KUI_S_FLG 0 only two grades exist, so any text but SKK400 becomes 1. Otherwise
             ' unrecognised text becomes 2.
