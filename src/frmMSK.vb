@@ -23,6 +23,11 @@ Public Class frmMSK
 
     End Sub
 
+    Private Sub frmMSK_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        If Pic_bm IsNot Nothing Then Pic_bm.Dispose()
+        If Pic_gm.Image IsNot Nothing Then Pic_gm.Image.Dispose()
+    End Sub
+
     Private Sub frmMSK_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim idx As Integer
         TopMost = True
@@ -139,7 +144,7 @@ Public Class frmMSK
             Pic_gm.Invalidate()                                     'Paint発生
             If Mouse_sw > 0 Then
                 Call Draw_Dan.KzToGz(Mouse_kx, Mouse_ky, Mouse_xa, Mouse_ya)
-                Pic_bm.DrawRectangle(Pens.White, Mouse_xa, Mouse_ya, Mouse_xb, Mouse_yb)
+                Pic_bm.DrawRectangle(Pens.White, Math.Min(Mouse_xa, Mouse_xb), Math.Min(Mouse_ya, Mouse_yb), Math.Abs(Mouse_xb - Mouse_xa), Math.Abs(Mouse_yb - Mouse_ya))
             End If
             ' Resetting to zero makes each scroll step a single move, so only the sign matters.
             ' The reset fires this handler again, and the zero check ends that pass.
@@ -163,7 +168,7 @@ Public Class frmMSK
             Pic_gm.Invalidate()                                     'Paint発生
             If Mouse_sw > 0 Then
                 Call Draw_Dan.KzToGz(Mouse_kx, Mouse_ky, Mouse_xa, Mouse_ya)
-                Pic_bm.DrawRectangle(Pens.White, Mouse_xa, Mouse_ya, Mouse_xb, Mouse_yb)
+                Pic_bm.DrawRectangle(Pens.White, Math.Min(Mouse_xa, Mouse_xb), Math.Min(Mouse_ya, Mouse_yb), Math.Abs(Mouse_xb - Mouse_xa), Math.Abs(Mouse_yb - Mouse_ya))
             End If
             Sb_V_gm.Value = 0
         End If
@@ -329,6 +334,7 @@ Public Class frmMSK
         ' Both flags at -1 make drawing clicks do nothing until a zoom mode is picked again.
         Mouse_sw = -1
         Disp_mode = -1
+        Raver_DispSW = False
         Call Draw_Dan.MK_PIR_MIN_MAX(0)
         Call Draw_Dan.Mk_Pir_Scl()
         ' Unchecking does not change Disp_mode, because those handlers act only when a button
@@ -344,14 +350,14 @@ Public Class frmMSK
     Public Function Set_Cmb_Msk_Data() As Integer
         Dim i As Integer
         If Opt_gm0601.Checked = True Then                   '法方向と列数が異なる場合
-            ' The list is rebuilt only when its count differs from the row count, so the current
-            ' selection survives repeated calls.
-            If Cmb_gm0600.Items.Count = Kui_P(1) Then
+            ' The list is rebuilt only when its count or direction differs from the current one, so
+            ' the current selection survives repeated calls.
+            If Cmb_gm0600.Items.Count = Kui_P(1) AndAlso (Kui_P(1) = 0 OrElse CStr(Cmb_gm0600.Items(0)).StartsWith("法線直角方向")) Then
                 Set_Cmb_Msk_Data = 0
                 Exit Function
             End If
         Else                                                '平行方向と列数が異なる場合
-            If Cmb_gm0600.Items.Count = Kui_P(0) Then
+            If Cmb_gm0600.Items.Count = Kui_P(0) AndAlso (Kui_P(0) = 0 OrElse CStr(Cmb_gm0600.Items(0)).StartsWith("法線平行方向")) Then
                 Set_Cmb_Msk_Data = 0
                 Exit Function
             End If
