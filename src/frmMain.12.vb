@@ -12,7 +12,7 @@ Partial Public Class frmMain
         For ii = 0 To Blgdata.HNum - 1
             If Val(Grid.Rows(ii).Cells(5).Value) = 0.0 Then
                 piLen = 0.0
-                paLen = CDbl(Grid.Rows(ii).Cells(1).Value)
+                paLen = Val(Grid.Rows(ii).Cells(1).Value)
             Else
                 Const fLam As Double = 2.0
                 piLen = Val(Grid.Rows(ii).Cells(5).Value) - 1.0
