@@ -334,9 +334,8 @@ Change_KuiNum:
             ' 12" gives "  12", then 12 after Trim.
             Moji = Mid$(Moji, 9, 4)
             Moji = Trim$(Moji)
-            ' Unlike Val in the sibling handler, CInt raises an error when the cut text is empty
-            ' or not numeric.
-            kuiNum(ID) = CInt(Moji)
+            ' As in the sibling handler, Val turns empty or non-numeric cut text into 0.
+            kuiNum(ID) = Val(Moji)
         Else
             kuiNum(ID) = 1
         End If
@@ -438,6 +437,8 @@ Exit_KuT_Chg:
             i = 1
         ElseIf i = 12 Then
             i = 2
+        ElseIf i = 14 Then
+            i = 6
         ElseIf i = 40 Then
             i = 3
         ElseIf i = 70 Then
@@ -501,6 +502,9 @@ Exit_KuT_Chg:
         If i < 140 Then
             j = 0
             i = i - 130
+        ElseIf i < 160 Then
+            j = 2
+            i = i - 150
         ElseIf i < 500 Then
             j = 1
             i = i - 410
