@@ -322,10 +322,10 @@ Partial Public Class frmMain
             'SPAN上部工下面天端
             Pile(m).KRow(n).Fsk(sw_Kui).X(0) = Y_Pos(n)
             Pile(m).KRow(n).Fsk(sw_Kui).Y(0) = (Y_Jobu_Up + Y_Jobu_DW) / 2
-            ' At zero inclination only Y(8) is set. X(8) keeps its previous value.
+            ' At zero inclination X(8) is the pile position and only Y(8) depends on the ground.
             If J_Kei = 0 Then   '杭傾斜角＝水平
                 '
-                Pile(m).KRow(n).Fsk(sw_Kui).X(0) = Y_Pos(n)
+                Pile(m).KRow(n).Fsk(sw_Kui).X(8) = Y_Pos(n)
                 If Z_Yu(0) >= Y_Pos(n) Then
                     Pile(m).KRow(n).Fsk(sw_Kui).Y(8) = Yu_Jiban
                 ElseIf Z_Yu(1) <= Y_Pos(n) Then
