@@ -296,6 +296,7 @@ Partial Public Class frmMain
         ' Both switches go to -1 so clicks are ignored until a zoom option is chosen again.
         Mouse_sw = -1
         Disp_mode = -1                 '---   Add 2003.06.02
+        Raver_DispSW = False
         MK_PIR_MIN_MAX(0)
         Call Mk_Pir_Scl()
         ' Unchecking these options leaves Disp_mode at -1, since their handlers act only on
@@ -424,7 +425,7 @@ Partial Public Class frmMain
             Pic_gm(17).Invalidate()
             If Mouse_sw > 0 Then
                 KzToGz(Mouse_kx, Mouse_ky, Mouse_xa, Mouse_ya)
-                Pic_bm(17).DrawRectangle(Pens.White, Mouse_xa, Mouse_ya, Mouse_xb, Mouse_yb)
+                Pic_bm(17).DrawRectangle(Pens.White, System.Math.Min(Mouse_xa, Mouse_xb), System.Math.Min(Mouse_ya, Mouse_yb), System.Math.Abs(Mouse_xb - Mouse_xa), System.Math.Abs(Mouse_yb - Mouse_ya))
             End If
             Sb_V_gm.Value = 0
         End If
@@ -444,7 +445,7 @@ Partial Public Class frmMain
             Pic_gm(17).Invalidate()
             If Mouse_sw > 0 Then
                 KzToGz(Mouse_kx, Mouse_ky, Mouse_xa, Mouse_ya)
-                Pic_bm(17).DrawRectangle(Pens.White, Mouse_xa, Mouse_ya, Mouse_xb, Mouse_yb)
+                Pic_bm(17).DrawRectangle(Pens.White, System.Math.Min(Mouse_xa, Mouse_xb), System.Math.Min(Mouse_ya, Mouse_yb), System.Math.Abs(Mouse_xb - Mouse_xa), System.Math.Abs(Mouse_yb - Mouse_ya))
             End If
             Sb_H_gm.Value = 0
         End If
