@@ -539,7 +539,8 @@ Partial Public Class frmMain
         End If
 
         '存在していれば
-        File_Open(1, RecentFile(index).Text)      '2010/08/23
+        iRet = File_Open(1, RecentFile(index).Text)      '2010/08/23
+        If iRet <> 0 Then Return
 
         '2008/07/03
         '2008/03/03　スクロールバーが見えない不具合
