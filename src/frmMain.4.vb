@@ -499,7 +499,7 @@ Partial Public Class frmMain
                     Call Copy_KuiData()
                 Case 1
                     i = ChkTabData_Kui()
-                    i = ChkTabData_Hky()
+                    If ChkTabData_Hky() = -1 Then i = -1
                     Call Copy_KuiSun(Blgdata, Chk_Blg)
                     Call Copy_Kihon(Blgdata.Kihon, Chk_Blg.Kihon, Blgdata, Chk_Blg)
                     Call Copy_KuiData()
