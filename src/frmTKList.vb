@@ -712,6 +712,7 @@ Public Class frmTKList
 
             End Using
         Catch e As Exception
+            MsgBox(e.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
     '*******************************************************************************
@@ -731,23 +732,27 @@ Public Class frmTKList
                 Dim tp As String
                 'ファイルから文字列を1行読み込む。
                 tp = reader.ReadLine()
+                If tp Is Nothing Then Throw New EndOfStreamException()
                 TK.sw_TK_Ptn = Val(Mid(tp, 1, 11))
                 TK.sw_EK_Ptn = Val(Mid(tp, 12, 11))
                 TK.R_Wrms = Val(Mid(tp, 23, 11))
                 TK.sw_EK_Cal = Val(Mid(tp, 34, 11))
 
                 tp = reader.ReadLine()
+                If tp Is Nothing Then Throw New EndOfStreamException()
                 TK.TK_leng = Val(Mid(tp, 1, 11))
                 TK.Sk_Ds = Val(Mid(tp, 12, 11))
                 TK.Ns = Val(Mid(tp, 23, 11))
                 For I = 0 To TK.Ns - 1
                     tp = reader.ReadLine()
+                    If tp Is Nothing Then Throw New EndOfStreamException()
                     TK.DDx(I) = Val(Mid(tp, 1, 11))
                     TK.Dpv(I) = Val(Mid(tp, 12, 11))
                     TK.Dph(I) = Val(Mid(tp, 23, 11))
                 Next
             End Using
         Catch e As Exception
+            MsgBox(e.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
     '*******************************************************************************
@@ -949,7 +954,7 @@ Public Class frmTKList
 
     Private Sub Bt_Read_Click(sender As Object, e As EventArgs) Handles Bt_Read.Click, MenuItem_Read.Click, ToolStripButton1.Click
         '荷重データファイル取得
-        Call File_Opne_TK()
+        If File_Opne_TK() <> 0 Then Exit Sub
         'データ設定
         Call Set_TK_Data()
         '移動荷重 作用位置入力（グリッド再表示）
@@ -1002,15 +1007,19 @@ Public Class frmTKList
                 SW_ETK = 1
                 ' The old row may be past the new position count.
                 TGyo = 0
-                Call Set_Grid_TKPs_Data(GridofTKPos00, SW_ETK)
-                Call Set_Grid_ETK_Data(GridofTKData00, SW_ETK)
-                Call Draw_ETK(Pic_gm(1))
-                Pic_gm(1).Refresh()
-                Pic_gm(1).Invalidate()
+                Me.Invoke(New MethodInvoker(Sub()
+                                                Call Set_Grid_TKPs_Data(GridofTKPos00, SW_ETK)
+                                                Call Set_Grid_ETK_Data(GridofTKData00, SW_ETK)
+                                                Call Draw_ETK(Pic_gm(1))
+                                                Pic_gm(1).Refresh()
+                                                Pic_gm(1).Invalidate()
+                                            End Sub))
             Else
                 SW_ETK = 0
             End If
         Catch ex As Exception
+            SW_ETK = 0
+            Me.Invoke(New MethodInvoker(Sub() MsgBox(ex.Message, MsgBoxStyle.Exclamation)))
         End Try
     End Sub
 
