@@ -134,12 +134,14 @@ Public Class InputScreenTests
                         End If
                     End Sub
                 tm.Start()
+                FILE_IO.FState.Dirty = 0
                 Raise("GridofKuiSun_CellDoubleClick", m.GridofKuiSun, New DataGridViewCellEventArgs(1, 1))
                 tm.Dispose()
 
                 Assert.Equal(25.0, Pile(KuHNum(0)).KRow(2).Kui.length)
                 Assert.Equal("25.000", CStr(m.GridofKuiSun.Rows(1).Cells(1).Value))
                 Screen(0)
+                Assert.Equal(-1, FILE_IO.FState.Dirty)
                 Screen(1)
                 Assert.Equal("25.000", CStr(m.GridofKuiSun.Rows(1).Cells(1).Value))
             End Sub)

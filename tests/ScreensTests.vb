@@ -356,6 +356,12 @@ Public Class ScreensTests
                 Assert.Equal(2, c.SelectedIndex)
                 m.Btn_gm0100.PerformClick()                     ' <<
                 Assert.Equal(0, c.SelectedIndex)
+                ' The last-item buttons of the two copy-source lists on the third page.
+                m.Chk_gm0104.Checked = True : m.Chk_gm0105.Checked = True
+                Raise("Btn_gm0100_Click", m.Btn_gm0143, EventArgs.Empty)
+                Assert.Equal(3, m.Cmb_gm0104.SelectedIndex)
+                Raise("Btn_gm0130_Click", m.Btn_gm0153, EventArgs.Empty)
+                Assert.Equal(2, m.Cmb_gm0105.SelectedIndex)
 
                 Pile(1).KRow(2).Kui.length = 31.5
                 Pile(3).KRow(2).Kui.length = 0
