@@ -1,7 +1,7 @@
 Imports System.Diagnostics
 Imports System.Xml.Linq
 ''' <summary>
-''' The calculation run (issue 12) and the print routines (issue 15), tried behind the licence check:
+''' The calculation run and the print routines, tried behind the licence check:
 ''' the tests call the routines in the order of MenuItem_CalRun_Click / MenuItem_Print_Click and
 ''' ProgressDialog_DoWork on a data set entered into Blgdata / Pile, through the stand-in programs.
 ''' </summary>

@@ -1,5 +1,5 @@
 ''' <summary>
-''' File menu data file, recent-file list, partial-factor files and the catalogue readers (issue 8).
+''' File menu data file, recent-file list, partial-factor files and the catalogue readers.
 ''' </summary>
 <Collection("PIR_PATH")>
 Public Class FileTests

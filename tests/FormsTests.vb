@@ -1,5 +1,5 @@
 ''' <summary>
-''' The forms of issue 10.
+''' The forms and dialogs.
 ''' </summary>
 <Collection("PIR_PATH")>
 Public Class FormsTests

@@ -1,6 +1,6 @@
 ''' <summary>
-''' The grid control AEC_GRID / GARDENIA_GRID (issue 4), the results form's designer pieces and
-''' resources (issues 5 and 17).
+''' The grid control AEC_GRID / GARDENIA_GRID, the results form's designer pieces and
+''' resources.
 ''' </summary>
 Public Class GridTests
 

@@ -1,5 +1,5 @@
 ''' <summary>
-''' The input screens of frmMain and the pile dialog frmKuiSun (issue 6; jobs J09-J20 of issue 11):
+''' The input screens of frmMain and the pile dialog frmKuiSun:
 ''' a value entered on a screen survives leaving and re-entering it, and the rules the grids rest on.
 ''' </summary>
 <Collection("PIR_PATH")>

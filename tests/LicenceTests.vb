@@ -1,7 +1,7 @@
 Imports System.Threading
 
 ''' <summary>
-''' Licence check (issue 9), registry/version settings and the help opener (issues 16, 21).
+''' Licence check, registry/version settings and the help opener.
 ''' </summary>
 <Collection("PIR_PATH")>
 Public Class LicenceTests

@@ -1,6 +1,6 @@
 Imports System.Diagnostics
 ''' <summary>
-''' The results form frmRslt (issue 13): the calculation is run behind the licence check through the
+''' The results form frmRslt: the calculation is run behind the licence check through the
 ''' stand-in programs (as MenuItem_CalRun_Click does), then the form is opened as 計算結果 opens it.
 ''' </summary>
 <Collection("PIR_PATH")>

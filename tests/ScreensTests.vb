@@ -1,7 +1,7 @@
 Imports Sanbashi.Tests.InputScreenTests
 
 ''' <summary>
-''' The input screens as a new user meets them (issue 11): the gating of the toolbar, the change
+''' The input screens as a new user meets them: the gating of the toolbar, the change
 ''' marking, the dialogs opened from the screens (frmPYat, frmKuiNum, frmChinka), the side windows,
 ''' the row buttons and copy buttons, RC 上部工 with no direction and the girder-length page
 ''' shown for the first time.

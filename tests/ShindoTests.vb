@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports System.Threading
 
 ''' <summary>
-''' Issue 14: the design seismic coefficient (frmShindo) and the crane influence lines (frmTKList),
+''' The design seismic coefficient (frmShindo) and the crane influence lines (frmTKList),
 ''' through the program's own code and the ERES_pir / PirEffect stand-ins.
 ''' </summary>
 <Collection("PIR_PATH")>
