@@ -1139,7 +1139,7 @@ Module Draw_KuiSun
         Dim wB As Double
         Dim i As Integer
         Dim gx(3), gy(3) As Single
-        Dim hΣx As Single, hΣy2 As Single
+        Dim LeftWallX As Single, RightWallX As Single
 
 
         ' A negative index means there is no selection. The routine leaves before Clear, so the
@@ -1260,8 +1260,8 @@ Module Draw_KuiSun
 
             ' The wall x positions are saved because gx is reused for the level line and the load
             ' bands.
-            hΣx = gx(0)
-            hΣy2 = gx(1)
+            LeftWallX = gx(0)
+            RightWallX = gx(1)
 
             '下部基準高さの表示
 
@@ -1343,24 +1343,24 @@ Module Draw_KuiSun
                     ' A band with no negative value and at least one positive value hangs off the
                     ' left wall.
                     If wDm > 0 And wPm > 0 Or wDm > 0 And wPm = 0 Or wDm = 0 And wPm > 0 Then
-                        pxy(0).X = hΣx
+                        pxy(0).X = LeftWallX
                         pxy(0).Y = gy(0)
-                        pxy(1).X = hΣx + gx(0)
+                        pxy(1).X = LeftWallX + gx(0)
                         pxy(1).Y = gy(0)
-                        pxy(2).X = hΣx + gx(1)
+                        pxy(2).X = LeftWallX + gx(1)
                         pxy(2).Y = gy(1)
-                        pxy(3).X = hΣx
+                        pxy(3).X = LeftWallX
                         pxy(3).Y = gy(1)
                     ' A band with no positive value and at least one negative value hangs off the
                     ' right wall.
                     ElseIf wDm < 0 And wPm < 0 Or wDm < 0 And wPm = 0 Or wDm = 0 And wPm < 0 Then
-                        pxy(0).X = hΣy2
+                        pxy(0).X = RightWallX
                         pxy(0).Y = gy(0)
-                        pxy(1).X = hΣy2 + gx(0)
+                        pxy(1).X = RightWallX + gx(0)
                         pxy(1).Y = gy(0)
-                        pxy(2).X = hΣy2 + gx(1)
+                        pxy(2).X = RightWallX + gx(1)
                         pxy(2).Y = gy(1)
-                        pxy(3).X = hΣy2
+                        pxy(3).X = RightWallX
                         pxy(3).Y = gy(1)
                     Else
                         Continue For
