@@ -16,10 +16,11 @@ Public Class frmBKDsp
     Private Sub frmBKDsp_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         frmBKDsp_Flg = 0
         frmMain.MenuItem_Dsp_KuiPos.Checked = False
-        Pic_bm.Dispose()
-        Dim img As Image = Pic_gm.Image
-        Pic_gm.Image = Nothing
-        img.Dispose()
+    End Sub
+
+    Private Sub frmBKDsp_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        If Pic_bm IsNot Nothing Then Pic_bm.Dispose()
+        If Pic_gm.Image IsNot Nothing Then Pic_gm.Image.Dispose()
     End Sub
 
     Private Sub frmBKDsp_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
