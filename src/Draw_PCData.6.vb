@@ -213,8 +213,9 @@ Partial Module Draw_PCData
         ' Rough centring, as for the upper-width label: x - 7 - 2 × 10 / 2 = x - 17.
         Pic_bm.DrawString(Moji, myFont2, Brushes.Cyan, x - 7 - Len(Moji) * myFont2.Size * 1.0 / 2, bxs(6) + 21)
 
-        ' From here on sw, x and bxs describe the right curb, and the thickness and k = 2 drawings
-        ' below use these values.
+        ' From here on sw, x and bxs describe the right curb, and the thickness drawing below uses
+        ' these values. The left curb's are kept in bxl for the k = 2 overlay on work side 0.
+        Dim bxl() As Single = CType(bxs.Clone(), Single())
         sw = sw2
         If Blgdata.Kihon.UkehariPos = 0 Then
             mozi = "陸側地覆"
@@ -394,9 +395,12 @@ Partial Module Draw_PCData
             Moji = "幅"
             Pic_bm.DrawString(Moji, myFont2, Brushes.Cyan, x - 7, bxs(6) + 21)
         ElseIf k = 2 Then
-            ' j is the work side taken from p. A value of 0 draws the overlay with the left-hand
-            ' formulas, extending rightwards; any other value uses the mirrored ones.
+            ' j is the work side taken from p. A value of 0 draws the overlay on the left curb with
+            ' the left-hand formulas, extending rightwards; any other value uses the mirrored ones
+            ' on the right curb.
             If j = 0 Then
+                bxs = bxl
+                sw = sw1
                 If sw = 0 Then
                     ' The k = 2 overlay is 140 wide, 40 px beyond the white hatch, and cyan so it
                     ' can be told apart from it.

@@ -280,6 +280,11 @@ Public Class frmShindo
             Call Draw_Cmb_Point_Data()
             Pic_gm.Invalidate()
         Else
+            ' No spectrum came back: the flag and the points read so far are dropped, so
+            ' GetFrmData stores none and the period run stays off.
+            Blgdata.Spc(S_R_Index).Cal_Sp = 0
+            gzh.np = 0
+            gln.nl = 0
             Call MsgBox("spc.datファイルが正常に開けません")
         End If
 

@@ -66,6 +66,32 @@ Public Class ShindoTests
             End Using
         End Using
         Assert.InRange(Blgdata.Spc(1).SndData, 1.85, 2.15)
+
+        ' A still record through the dialog's own button: every response is 0, ReadFile_spc
+        ' refuses spc.dat, and no spectrum is kept (the natural-period run stays off).
+        File.WriteAllLines(Path.Combine(dir, "still.csv"), Enumerable.Repeat("0.0", 100))
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ERES_pir.exe"), Path.Combine(dir, "ERES_pir.exe"))
+        Dim d As frmShindo = Global.Sanbashi.My.MyProject.Forms.frmShindo
+        d.Txt_gm00.Text = "0.05" : d.Txt_gm01.Text = "0.01"
+        Dim tm As New System.Windows.Forms.Timer With {.Interval = 200}
+        AddHandler tm.Tick,
+            Sub()
+                Dim fd As Form = CType(GetType(FileDialog).GetField("form", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(d.OpenFileDialog1), Form)
+                If fd IsNot Nothing AndAlso fd.Visible Then
+                    CType(GetType(FileDialog).GetField("fileNameComboBox", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(d.OpenFileDialog1), ComboBox).Text = Path.Combine(dir, "still.csv")
+                    CType(GetType(FileDialog).GetField("openSaveButton", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(d.OpenFileDialog1), Button).PerformClick()
+                    Exit Sub
+                End If
+                For Each fm As Form In Application.OpenForms.Cast(Of Form).ToList()
+                    If fm.Visible AndAlso fm.Modal AndAlso fm.AcceptButton IsNot Nothing Then fm.AcceptButton.PerformClick()
+                Next
+            End Sub
+        tm.Start()
+        CallPrivate(d, "Btn_gm00_Click", d, EventArgs.Empty)
+        tm.Dispose()
+        Assert.Equal(0, Blgdata.Spc(1).Cal_Sp)
+        Assert.False(d.Btn_gm01.Enabled)
+        d.Dispose()
     End Sub
 
     ''' <summary>
