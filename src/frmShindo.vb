@@ -251,11 +251,13 @@ Public Class frmShindo
             Exit Sub
         End If
 
+        Dim Wk_Sp As Integer = Blgdata.Spc(S_R_Index).Cal_Sp
         Blgdata.Spc(S_R_Index).Cal_Sp = 1
         Call GetFrmData()
         ' GetFrmData copies gzh into Spc only when Cal_Sp is nonzero, so the flag is set before it
-        ' runs.
+        ' runs. Without a record the flag goes back to what it was.
         If FileOpen_spc(0, "") < 0 Then
+            Blgdata.Spc(S_R_Index).Cal_Sp = Wk_Sp
             Exit Sub
         End If
         ChDrive(PIR_PATH)

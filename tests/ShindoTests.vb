@@ -67,18 +67,21 @@ Public Class ShindoTests
         End Using
         Assert.InRange(Blgdata.Spc(1).SndData, 1.85, 2.15)
 
-        ' A still record through the dialog's own button: every response is 0, ReadFile_spc
-        ' refuses spc.dat, and no spectrum is kept (the natural-period run stays off).
+        ' Through the dialog's own button, first with the file choice cancelled, then with a still
+        ' record (every response is 0, ReadFile_spc refuses spc.dat): no spectrum is kept either
+        ' time (the natural-period run stays off).
         File.WriteAllLines(Path.Combine(dir, "still.csv"), Enumerable.Repeat("0.0", 100))
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "ERES_pir.exe"), Path.Combine(dir, "ERES_pir.exe"))
         Dim d As frmShindo = Global.Sanbashi.My.MyProject.Forms.frmShindo
         d.Txt_gm00.Text = "0.05" : d.Txt_gm01.Text = "0.01"
+        Dim choice As String = Nothing
         Dim tm As New System.Windows.Forms.Timer With {.Interval = 200}
         AddHandler tm.Tick,
             Sub()
                 Dim fd As Form = CType(GetType(FileDialog).GetField("form", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(d.OpenFileDialog1), Form)
                 If fd IsNot Nothing AndAlso fd.Visible Then
-                    CType(GetType(FileDialog).GetField("fileNameComboBox", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(d.OpenFileDialog1), ComboBox).Text = Path.Combine(dir, "still.csv")
+                    If choice Is Nothing Then fd.CancelButton.PerformClick() : Exit Sub
+                    CType(GetType(FileDialog).GetField("fileNameComboBox", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(d.OpenFileDialog1), ComboBox).Text = choice
                     CType(GetType(FileDialog).GetField("openSaveButton", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(d.OpenFileDialog1), Button).PerformClick()
                     Exit Sub
                 End If
@@ -87,9 +90,11 @@ Public Class ShindoTests
                 Next
             End Sub
         tm.Start()
-        CallPrivate(d, "Btn_gm00_Click", d, EventArgs.Empty)
+        For Each choice In {Nothing, Path.Combine(dir, "still.csv")}
+            CallPrivate(d, "Btn_gm00_Click", d, EventArgs.Empty)
+            Assert.Equal(0, Blgdata.Spc(1).Cal_Sp)
+        Next
         tm.Dispose()
-        Assert.Equal(0, Blgdata.Spc(1).Cal_Sp)
         Assert.False(d.Btn_gm01.Enabled)
         d.Dispose()
     End Sub
